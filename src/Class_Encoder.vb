@@ -8,7 +8,7 @@ Public Class Class_Encoder
     ''' File layout: two bytes into Encoding_Bit1 and Encoding_Bit2, 998 bytes that are read and
     ''' dropped, an Int32 length, then that many data bytes. Each data byte is stored plus 3.
     ''' </summary>
-    Sub QuaveRa(ByVal LicenseFileName As String)
+    Sub AeLicenseEncoder(ByVal LicenseFileName As String)
 
         Encoding_Text = ""
 

@@ -1,0 +1,244 @@
+' Stand-in for DevComponents.DotNetBar: buttons, labels, panels and input controls, each on the
+' nearest WinForms control.
+Imports System.Text.RegularExpressions
+
+Namespace DevComponents.DotNetBar
+
+    ''' <summary>A button; with SubItems a click opens them as a drop-down menu.</summary>
+    Public Class ButtonX
+        Inherits Button
+
+        Private ReadOnly _menu As New ContextMenuStrip()
+
+        Public Sub New()
+            SubItems = New SubItemsCollection(Function() _menu.Items)
+        End Sub
+
+        Public ReadOnly Property SubItems As SubItemsCollection
+        Public Property ColorTable As eButtonColor
+        Public Property Style As eDotNetBarStyle
+        Public Property AutoExpandOnClick As Boolean
+
+        Protected Overrides Sub OnClick(e As EventArgs)
+            MyBase.OnClick(e)
+            If SubItems.Count > 0 Then _menu.Show(Me, New Point(0, Height))
+        End Sub
+    End Class
+
+    Public Class LabelX
+        Inherits Label
+        Public ReadOnly Property BackgroundStyle As New ElementStyle
+    End Class
+
+    ''' <summary>A panel with a colour style.</summary>
+    Public Class PanelEx
+        Inherits Panel
+        Public Property CanvasColor As Color
+        Public Property ColorSchemeStyle As eDotNetBarStyle
+        Public Property DisabledBackColor As Color
+        Public ReadOnly Property Style As New ItemStyle
+    End Class
+
+    ''' <summary>The panel of a SuperTabItem.</summary>
+    Public Class SuperTabControlPanel
+        Inherits Panel
+        Public Property TabItem As SuperTabItem
+    End Class
+
+    ''' <summary>The panel of a TabItem.</summary>
+    Public Class TabControlPanel
+        Inherits Panel
+        Public Property DisabledBackColor As Color
+        Public Property TabItem As TabItem
+        Public ReadOnly Property Style As New ItemStyle
+    End Class
+
+End Namespace
+
+Namespace DevComponents.DotNetBar.Controls
+
+    ''' <summary>Label whose Text holds markup; the tags are not shown.</summary>
+    Public Class ReflectionLabel
+        Inherits Label
+        Public ReadOnly Property BackgroundStyle As New ElementStyle
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            Dim plain As String = Regex.Replace(If(Text, ""), "<br\s*/?>", vbCrLf, RegexOptions.IgnoreCase)
+            plain = Regex.Replace(plain, "<[^>]*>", "")
+            Using brush As New SolidBrush(ForeColor)
+                e.Graphics.DrawString(plain, Font, brush, ClientRectangle)
+            End Using
+        End Sub
+    End Class
+
+    ''' <summary>A text box that can show a small button (ButtonCustom) raising ButtonCustomClick.</summary>
+    Public Class TextBoxX
+        Inherits TextBox
+
+        Private ReadOnly _button As New Button()
+
+        Public Event ButtonCustomClick As EventHandler
+
+        Public Sub New()
+            _button.Dock = DockStyle.Right
+            _button.Width = 22
+            _button.Visible = False
+            _button.Cursor = Cursors.Default
+            Controls.Add(_button)
+            AddHandler _button.Click, Sub(s, e) RaiseEvent ButtonCustomClick(Me, e)
+            ButtonCustom.Changed = Sub()
+                                       _button.Visible = ButtonCustom.Visible
+                                       _button.Text = ButtonCustom.Text
+                                       _button.Image = ButtonCustom.Image
+                                   End Sub
+        End Sub
+
+        Public ReadOnly Property ButtonCustom As New InputButtonSettings
+        Public ReadOnly Property Border As New ElementStyle
+        Public Property FocusHighlightEnabled As Boolean
+        Public Property PreventEnterBeep As Boolean
+        Public Property WatermarkText As String = ""
+    End Class
+
+    ''' <summary>A check box; with the RadioButton style checking it unchecks its radio siblings.</summary>
+    Public Class CheckBoxX
+        Inherits CheckBox
+
+        Public ReadOnly Property BackgroundStyle As New ElementStyle
+        Public Property CheckBoxStyle As eCheckBoxStyle
+        Public Property CheckValue As Object
+        Public Property Style As eDotNetBarStyle
+
+        Protected Overrides Sub OnCheckedChanged(e As EventArgs)
+            If Checked AndAlso CheckBoxStyle = eCheckBoxStyle.RadioButton AndAlso Parent IsNot Nothing Then
+                For Each sibling As Control In Parent.Controls
+                    Dim other As CheckBoxX = TryCast(sibling, CheckBoxX)
+                    If other IsNot Nothing AndAlso other IsNot Me AndAlso other.CheckBoxStyle = eCheckBoxStyle.RadioButton Then
+                        other.Checked = False
+                    End If
+                Next
+            End If
+            MyBase.OnCheckedChanged(e)
+        End Sub
+
+        Protected Overrides Sub OnClick(e As EventArgs)
+            ' A radio button is not unchecked by clicking it again.
+            If CheckBoxStyle = eCheckBoxStyle.RadioButton AndAlso Checked Then Return
+            MyBase.OnClick(e)
+        End Sub
+    End Class
+
+    Public Class ComboBoxEx
+        Inherits ComboBox
+        Public Property Style As eDotNetBarStyle
+    End Class
+
+    ''' <summary>A panel that shows its Text as a caption band above its controls.</summary>
+    Public Class GroupPanel
+        Inherits Panel
+
+        Private Const CaptionHeight As Integer = 18
+
+        Public Sub New()
+            SetStyle(ControlStyles.ResizeRedraw, True)
+        End Sub
+
+        Public Property CanvasColor As Color
+        Public Property ColorSchemeStyle As eDotNetBarStyle
+        Public Property DisabledBackColor As Color
+        Public ReadOnly Property Style As New ElementStyle
+        Public ReadOnly Property StyleMouseDown As New ElementStyle
+        Public ReadOnly Property StyleMouseOver As New ElementStyle
+
+        <Browsable(True)> Public Overrides Property Text As String
+            Get
+                Return MyBase.Text
+            End Get
+            Set(value As String)
+                MyBase.Text = value
+                Invalidate()
+            End Set
+        End Property
+
+        Protected Overrides Sub OnControlAdded(e As ControlEventArgs)
+            MyBase.OnControlAdded(e)
+            If e.Control.Dock = DockStyle.None Then e.Control.Top += CaptionHeight
+        End Sub
+
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            Dim r As Rectangle = ClientRectangle
+            r.Width -= 1
+            r.Height -= 1
+            e.Graphics.DrawRectangle(SystemPens.ControlDark, r)
+            If Not String.IsNullOrEmpty(Text) Then
+                Dim band As New Rectangle(1, 1, Width - 2, CaptionHeight - 2)
+                e.Graphics.FillRectangle(SystemBrushes.ControlLight, band)
+                TextRenderer.DrawText(e.Graphics, Text, Font, band, ForeColor, TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
+            End If
+        End Sub
+    End Class
+
+    Public Class DataGridViewX
+        Inherits DataGridView
+    End Class
+
+    Public Class RichTextBoxEx
+        Inherits RichTextBox
+        Public ReadOnly Property BackgroundStyle As New ElementStyle
+    End Class
+
+    ''' <summary>An on/off switch: a click toggles Value and raises ValueChanged.</summary>
+    Public Class SwitchButton
+        Inherits Control
+
+        Private _value As Boolean
+
+        Public Event ValueChanged As EventHandler
+
+        Public Sub New()
+            SetStyle(ControlStyles.ResizeRedraw Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.UserPaint Or ControlStyles.AllPaintingInWmPaint, True)
+            Size = New Size(66, 22)
+        End Sub
+
+        Public ReadOnly Property BackgroundStyle As New ElementStyle
+        Public Property OnText As String = "ON"
+        Public Property OffText As String = "OFF"
+        Public Property Style As eDotNetBarStyle
+
+        Public Property Value As Boolean
+            Get
+                Return _value
+            End Get
+            Set(value As Boolean)
+                If _value = value Then Return
+                _value = value
+                Invalidate()
+                RaiseEvent ValueChanged(Me, EventArgs.Empty)
+            End Set
+        End Property
+
+        Protected Overrides Sub OnClick(e As EventArgs)
+            MyBase.OnClick(e)
+            If Enabled Then Value = Not Value
+        End Sub
+
+        Protected Overrides Sub OnEnabledChanged(e As EventArgs)
+            MyBase.OnEnabledChanged(e)
+            Invalidate()
+        End Sub
+
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            Dim r As New Rectangle(0, 0, Width - 1, Height - 1)
+            Dim back As Color = If(Not Enabled, SystemColors.Control, If(_value, Color.FromArgb(120, 200, 120), SystemColors.ControlLight))
+            Using b As New SolidBrush(back)
+                e.Graphics.FillRectangle(b, r)
+            End Using
+            e.Graphics.DrawRectangle(SystemPens.ControlDark, r)
+            Dim knob As New Rectangle(If(_value, Width \ 2, 0), 0, Width \ 2, Height - 1)
+            e.Graphics.FillRectangle(SystemBrushes.ControlDark, knob)
+            Dim textRect As New Rectangle(If(_value, 0, Width \ 2), 0, Width \ 2, Height)
+            TextRenderer.DrawText(e.Graphics, If(_value, OnText, OffText), Font, textRect, If(Enabled, ForeColor, SystemColors.GrayText), TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
+        End Sub
+    End Class
+
+End Namespace
