@@ -65,6 +65,8 @@ Namespace DevComponents.DotNetBar
         Protected Sub New(item As ToolStripItem)
             Strip = item
             Strip.Tag = Me
+            ' Mono disposes a hosted control from the finalizer, after the display is gone.
+            If TypeOf item Is ToolStripControlHost Then GC.SuppressFinalize(item)
             Separator.Available = False
             SubItems = New SubItemsCollection(Function() If(TypeOf Strip Is ToolStripDropDownItem, DirectCast(Strip, ToolStripDropDownItem).DropDownItems, Nothing))
             AddHandler Strip.Click, Sub(s, e) OnClick(e)

@@ -1,0 +1,58 @@
+''' <summary>
+''' One run of the program for the whole test collection: the program keeps its table in Shared
+''' fields, so like a user's session it is started once. Start-up is job 1: a user name (an empty
+''' one warns first) and a new XML file.
+''' </summary>
+Public Class RunningProgram
+    Implements IDisposable
+
+    Public ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "melnetor-tests-" & Guid.NewGuid().ToString("N"))
+    Public ReadOnly XmlFile As String
+    Public ReadOnly EmptyNameWarning As String
+    Public ReadOnly Main As Form
+
+    Public Sub New()
+        Directory.CreateDirectory(Folder)
+        XmlFile = Path.Combine(Folder, "lager.xml")
+        ProgramDriver.Start()
+
+        Dim user As Form = ProgramDriver.WaitForm(Of MelneTor.Form_User)()
+        Dim nameBox As Control = ProgramDriver.Find(Of Control)(user, "TextBoxUser")
+        Dim passwordBox As Control = ProgramDriver.Find(Of Control)(user, "TextBoxX_Password")
+        ProgramDriver.OnUi(Sub()
+                               nameBox.Text = ""
+                               user.ActiveControl = nameBox
+                           End Sub)
+        ProgramDriver.Later(Sub() user.ActiveControl = passwordBox)
+        EmptyNameWarning = ProgramDriver.Answer(DialogResult.OK)
+        ProgramDriver.SetText(user, "TextBoxUser", "Anna")
+        ProgramDriver.ClickButton(user, "ButtonX1")
+
+        Dim login As Form = ProgramDriver.WaitForm(Of MelneTor.FormLogin)()
+        ProgramDriver.ClickItem(login, "SuperTabItem2")
+        ProgramDriver.ClickButton(login, "ButtonX4_NewFile")
+        ProgramDriver.AnswerFileDialog(XmlFile)
+        ProgramDriver.WaitGone(login)
+        Main = ProgramDriver.Main
+    End Sub
+
+    Public ReadOnly Property Grid As DataGridView
+        Get
+            Return ProgramDriver.Find(Of DataGridView)(Main, "DataGridViewX1")
+        End Get
+    End Property
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Try
+            ProgramDriver.Later(Sub() Main.Close())
+            ProgramDriver.HasEnded(TimeSpan.FromSeconds(10))
+            Directory.Delete(Folder, True)
+        Catch ex As Exception
+        End Try
+    End Sub
+End Class
+
+<CollectionDefinition("program")>
+Public Class ProgramCollection
+    Implements ICollectionFixture(Of RunningProgram)
+End Class

@@ -1,0 +1,26 @@
+#!/usr/bin/env bash
+# Builds the program and its tests, then runs the tests under Mono (in Xvfb when there is no display).
+set -uo pipefail
+cd "$(dirname "$0")/.."
+dotnet build tests/MelneTor.Tests/MelneTor.Tests.vbproj -nologo -v q || exit 1
+packages=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')
+runner="$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
+xvfb=""
+if [ -z "${DISPLAY:-}" ]; then
+  Xvfb :97 -screen 0 1280x1024x24 >/dev/null 2>&1 &
+  xvfb=$!
+  export DISPLAY=:97
+  sleep 1
+fi
+export MONO_IOMAP=all
+mono --debug "$runner" tests/MelneTor.Tests/bin/Debug/net48/MelneTor.Tests.dll -noappdomain -parallel none 2>&1 | tee /tmp/melnetor-tests.log
+rc=${PIPESTATUS[0]}
+[ -n "$xvfb" ] && kill "$xvfb" 2>/dev/null
+python3 - <<'PY'
+import re
+text = open('/tmp/melnetor-tests.log', encoding='utf-8', errors='replace').read()
+m = re.findall(r'Total: (\d+), Errors: (\d+), Failed: (\d+), Skipped: (\d+)', text)
+total, errors, failed, skipped = map(int, m[-1]) if m else (0, 1, 0, 0)
+print(f'{total - errors - failed - skipped} passed, {failed + errors} failed, {skipped} skipped')
+PY
+exit $rc
