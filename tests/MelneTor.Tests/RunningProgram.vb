@@ -14,6 +14,8 @@ Public Class RunningProgram
     Public Sub New()
         Directory.CreateDirectory(Folder)
         XmlFile = Path.Combine(Folder, "lager.xml")
+        ' Started from its own folder, as the README says, where the default .ini lies.
+        Environment.CurrentDirectory = Path.GetDirectoryName(GetType(MelneTor.Form1).Assembly.Location)
         ProgramDriver.Start()
 
         Dim user As Form = ProgramDriver.WaitForm(Of MelneTor.Form_User)()
