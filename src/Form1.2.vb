@@ -124,6 +124,7 @@ Partial Public Class Form1
 
         Me.BindingNavigatorAddNewItem.Text = "Neuer Datensatz"
         ButtonItem_Auslagerung.Text = Class1.t_Auslagerung
+        ButtonItem_Einlagerung.Text = Class1.t_Einlagerung
 
         Me.ButtonItem_AddArtErweiterung.Text = "Art Nr Erweiterung hinzufügen"
 

@@ -7,6 +7,7 @@ Partial Class Form1
     Friend WithEvents ButtonItem_Import1 As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents ButtonItem_buchen As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents ButtonItem_Auslagerung As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem_Einlagerung As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents ButtonItem8 As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents BT_showlock As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents BT_LockEnable As DevComponents.DotNetBar.ButtonItem

@@ -325,7 +325,7 @@ Partial Public Class Form1
             Catch ex As Exception
             End Try
             Try
-                Ek = ParseValueDRV(Row, "ItemUnit")
+                Ek = ParseValueDRV(Row, "Unit")
                 If Not String.IsNullOrEmpty(Ek) Then
                     If Not _GBEinheiten.Contains(Ek) Then
                         _GBEinheiten.Add(Ek)
@@ -360,7 +360,7 @@ Partial Public Class Form1
         FA.ShowDialog()
     End Sub
 
-    Private Sub BT_Details_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BT_Details.Click
+    Private Sub BT_Details_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BT_Details.Click, BT_DetailsItem.Click
         OpenDetails()
     End Sub
 

@@ -110,7 +110,7 @@ Partial Public Class Form1
             ' FilterCondition is a shared member that is read after the dialog closes. A non-empty
             ' condition replaces the current filter.
             If String.IsNullOrEmpty(Form_QuickSelect.FilterCondition) Then Exit Sub
-            If Form1.DebugMode Then MessageBox.Show(Form_QuickSelect.FilterCondition, "Filter:")
+            If BT_DebugMode.Checked Then MessageBox.Show(Form_QuickSelect.FilterCondition, "Filter:")
             Try
                 SetFilter(Form_QuickSelect.FilterCondition)
             Catch ex As Exception
@@ -172,7 +172,7 @@ Partial Public Class Form1
         Me.TextBoxX_SearchArtNr.Text = _Form.TextBoxX1.Text
         If _Form.DialogResult = Windows.Forms.DialogResult.OK Then
             If String.IsNullOrEmpty(Form_SuchMehr.FilterCondition) Then Exit Sub
-            If Form1.DebugMode Then MessageBox.Show(Form_SuchMehr.FilterCondition, "Filter:")
+            If BT_DebugMode.Checked Then MessageBox.Show(Form_SuchMehr.FilterCondition, "Filter:")
             Try
                 SetFilter(Form_SuchMehr.FilterCondition)
             Catch ex As Exception
@@ -268,6 +268,9 @@ Partial Public Class Form1
             Me.BindingSource1.Filter = _tempFilter
         End If
 
+    End Sub
+    Private Sub ButtonItem_Einlagerung_Click(ByVal sender As System.Object, ByVal e As EventArgs) Handles ButtonItem_Einlagerung.Click
+        Action_Zugang()
     End Sub
     ''' <summary>
     ''' Records an arrival. It works like adding an item, but when the ArtNr already exists and the
@@ -371,7 +374,7 @@ Partial Public Class Form1
     ''' in "1345073.Admin". Two keys from the same five-letter user prefix within one tenth of a
     ''' second are identical.
     ''' </summary>
-    Private Function GetPrimaryKey() As String
+    Friend Function GetPrimaryKey() As String
         Dim iLenght As Integer = Me.Label_User.Text.Length
         Dim iChar As Integer
 

@@ -51,6 +51,7 @@ Partial Class Form1
         Me.ButtonItem9_Warengruppen = New DevComponents.DotNetBar.ButtonItem()
         Me.ButtonItem_buchen = New DevComponents.DotNetBar.ButtonItem()
         Me.ButtonItem_Auslagerung = New DevComponents.DotNetBar.ButtonItem()
+        Me.ButtonItem_Einlagerung = New DevComponents.DotNetBar.ButtonItem()
         Me.ButtonItem5 = New DevComponents.DotNetBar.ButtonItem()
         Me.BT_DebugMode = New DevComponents.DotNetBar.ButtonItem()
         Me.ButtonItem_RWTable = New DevComponents.DotNetBar.ButtonItem()
@@ -413,13 +414,18 @@ Partial Class Form1
         Me.ButtonItem_buchen.AutoExpandOnClick = True
         Me.ButtonItem_buchen.Name = "ButtonItem_buchen"
         Me.ButtonItem_buchen.ShowSubItems = False
-        Me.ButtonItem_buchen.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.ButtonItem_Auslagerung})
+        Me.ButtonItem_buchen.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.ButtonItem_Einlagerung, Me.ButtonItem_Auslagerung})
         Me.ButtonItem_buchen.Text = "Buchen"
         '
         'ButtonItem_Auslagerung
         '
         Me.ButtonItem_Auslagerung.Name = "ButtonItem_Auslagerung"
         Me.ButtonItem_Auslagerung.Text = "t_Auslagerung"
+        '
+        'ButtonItem_Einlagerung
+        '
+        Me.ButtonItem_Einlagerung.Name = "ButtonItem_Einlagerung"
+        Me.ButtonItem_Einlagerung.Text = "t_Einlagerung"
         '
         'ButtonItem5
         '

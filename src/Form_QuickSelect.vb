@@ -296,7 +296,7 @@ Public Class Form_QuickSelect
             Catch ex As Exception
                 ' A bad line is reported only in debug mode. Parsing always continues with the
                 ' next line.
-                If Form1.DebugMode Then
+                If Form1.BT_DebugMode.Checked Then
                     MessageBox.Show(ex.Message)
                 End If
             End Try

@@ -70,6 +70,8 @@ Public Class Form_XLSImport
         Dim Cn1 As SqlClient.SqlConnection
         Dim SrcCol1 As Integer
         Dim SrcCol2 As Integer
+        Dim sIdx As String = ""
+        Dim sLastIdx As String = ""
 
         idx_ArtNr = -1
         idx_ArtText = -1
@@ -187,6 +189,13 @@ Public Class Form_XLSImport
             Me.Update()
             adr_Y = CType(Me.BindingSourceImport.Item(x1), DataRowView)
             adr_N = CType(Form1.BindingSource1.AddNew, DataRowView)
+            ' Each row gets its own key as new rows do; keys change every tenth of a second.
+            Do
+                sIdx = Form1.GetPrimaryKey()
+                If sIdx = sLastIdx Then Threading.Thread.Sleep(10)
+            Loop While sIdx = sLastIdx
+            sLastIdx = sIdx
+            adr_N("Idx") = sIdx
             iCount += 1
 
 
@@ -261,7 +270,6 @@ Public Class Form_XLSImport
                                              & "VALUES (@Idx, @ArtNr, @ArtText, @Charge, @Value, @Unit, @Info, @ItemLocation, @ItemGroup, @ItemCodeId" _
                                              & ", @HomeDir1, @ApproachDT, @ApproachUser, @ApproachF1, @ApproachF2, @ApproachF3, @DispatchDT, @DispatchUser" _
                                              & ", @DispatchF1, @DispatchF2, @DispatchF3, @TextF1, @TextF2, @TextF3)", Cn1)
-                ' Idx is not set by this import. It takes whatever the new row holds after AddNew.
                 comm.Parameters.AddWithValue("@Idx", adr_N.Item("Idx"))
                 comm.Parameters.AddWithValue("@ArtNr", adr_N.Item("ArtNr"))
                 comm.Parameters.AddWithValue("@ArtText", adr_N.Item("ArtText"))

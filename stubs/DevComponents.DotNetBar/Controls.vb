@@ -1,5 +1,7 @@
 ' Stand-in for DevComponents.DotNetBar: buttons, labels, panels and input controls, each on the
 ' nearest WinForms control.
+Imports System.Collections
+Imports System.Data
 Imports System.Text.RegularExpressions
 
 Namespace DevComponents.DotNetBar
@@ -178,8 +180,96 @@ Namespace DevComponents.DotNetBar.Controls
         End Sub
     End Class
 
+    ''' <summary>A grid; it binds its columns again when its BindingSource gets a new data source.</summary>
     Public Class DataGridViewX
         Inherits DataGridView
+
+        Private _source As BindingSource
+
+        Protected Overrides Sub OnDataSourceChanged(e As EventArgs)
+            MyBase.OnDataSourceChanged(e)
+            If _source IsNot Nothing Then
+                RemoveHandler _source.DataSourceChanged, AddressOf Rebind
+                RemoveHandler _source.PositionChanged, AddressOf FollowPosition
+                RemoveHandler _source.ListChanged, AddressOf FollowPosition
+                RemoveHandler _source.ListChanged, AddressOf MoveToAdded
+            End If
+            _source = TryCast(DataSource, BindingSource)
+            If _source IsNot Nothing Then
+                AddHandler _source.DataSourceChanged, AddressOf Rebind
+                AddHandler _source.PositionChanged, AddressOf FollowPosition
+                AddHandler _source.ListChanged, AddressOf MoveToAdded
+                AddHandler _source.ListChanged, AddressOf FollowPosition
+            End If
+        End Sub
+
+        ' Mono maps the columns' DataPropertyName only when DataSource is set.
+        Private Sub Rebind(sender As Object, e As EventArgs)
+            Dim source As Object = DataSource
+            DataSource = Nothing
+            DataSource = source
+        End Sub
+
+        ''' <summary>The current row follows the BindingSource's position, also after the list changed.</summary>
+        Private Sub FollowPosition(sender As Object, e As EventArgs)
+            If _source Is Nothing OrElse _source.Position < 0 OrElse _source.Position >= Rows.Count Then Return
+            If CurrentRow IsNot Nothing AndAlso CurrentRow.Index = _source.Position Then Return
+            For Each column As DataGridViewColumn In Columns
+                If column.Visible Then
+                    CurrentCell = Rows(_source.Position).Cells(column.Index)
+                    Return
+                End If
+            Next
+        End Sub
+
+        ''' <summary>
+        ''' A row added with AddNew becomes current, as in .NET; Mono's BindingSource leaves the
+        ''' position where it was.
+        ''' </summary>
+        Private Sub MoveToAdded(sender As Object, e As ListChangedEventArgs)
+            If e.ListChangedType <> ListChangedType.ItemAdded OrElse e.NewIndex < 0 OrElse e.NewIndex >= _source.Count Then Return
+            Dim added As DataRowView = TryCast(_source(e.NewIndex), DataRowView)
+            If added IsNot Nothing AndAlso added.IsNew Then _source.Position = e.NewIndex
+        End Sub
+
+        ''' <summary>Selects every cell and, with row header selection, every row.</summary>
+        Public Shadows Sub SelectAll()
+            MyBase.SelectAll()
+            If SelectionMode = DataGridViewSelectionMode.RowHeaderSelect Then
+                For Each row As DataGridViewRow In Rows
+                    row.Selected = True
+                Next
+            End If
+        End Sub
+
+        Protected Overrides Function CreateRowsInstance() As DataGridViewRowCollection
+            Return New BoundRowCollection(Me)
+        End Function
+
+        ''' <summary>Removes a bound row by its data item, which stays right while other rows go.</summary>
+        Private Class BoundRowCollection
+            Inherits DataGridViewRowCollection
+
+            Public Sub New(owner As DataGridView)
+                MyBase.New(owner)
+            End Sub
+
+            Public Overrides Sub Remove(dataGridViewRow As DataGridViewRow)
+                Dim list As IList = TryCast(DataGridView.DataSource, IList)
+                Dim item As DataRowView = TryCast(dataGridViewRow.DataBoundItem, DataRowView)
+                If list Is Nothing OrElse item Is Nothing Then
+                    MyBase.Remove(dataGridViewRow)
+                    Return
+                End If
+                For i As Integer = 0 To list.Count - 1
+                    Dim candidate As DataRowView = TryCast(list(i), DataRowView)
+                    If candidate IsNot Nothing AndAlso candidate.Row Is item.Row Then
+                        list.RemoveAt(i)
+                        Return
+                    End If
+                Next
+            End Sub
+        End Class
     End Class
 
     Public Class RichTextBoxEx

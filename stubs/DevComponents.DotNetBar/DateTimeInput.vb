@@ -16,6 +16,17 @@ Namespace DevComponents.Editors.DateTimeAdv
         Public Property IsPopupCalendarOpen As Boolean
         Public Property Style As DevComponents.DotNetBar.eDotNetBarStyle
 
+        ''' <summary>The date as text; setting it parses the text into Value.</summary>
+        Public Overrides Property Text As String
+            Get
+                Return Value.ToString()
+            End Get
+            Set(value As String)
+                Dim d As Date
+                If Date.TryParse(value, d) Then Me.Value = d
+            End Set
+        End Property
+
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
 

@@ -30,11 +30,27 @@ Public NotInheritable Class ProgramDriver
         Return _thread Is Nothing OrElse _thread.Join(wait)
     End Function
 
+    Private Shared _main As Form
+
     Public Shared ReadOnly Property Main As Form
         Get
-            Return WaitForm(Function(f) TypeOf f Is MelneTor.Form1, True)
+            If _main Is Nothing Then _main = WaitForm(Function(f) TypeOf f Is MelneTor.Form1, True)
+            Return _main
         End Get
     End Property
+
+    ''' <summary>Closes what a failed test left open, newest first, so the next test starts at the main window.</summary>
+    Public Shared Sub CloseDialogs()
+        For Each f As Form In OpenForms().Reverse()
+            If f IsNot Main AndAlso f.Visible Then
+                Later(Sub()
+                          f.DialogResult = DialogResult.Cancel
+                          f.Close()
+                      End Sub)
+                WaitGone(f)
+            End If
+        Next
+    End Sub
 
     ''' <summary>Open forms, newest last.</summary>
     Public Shared Function OpenForms() As Form()
@@ -53,7 +69,7 @@ Public NotInheritable Class ProgramDriver
         Do
             Dim found As Form = OpenForms().Reverse().FirstOrDefault(Function(f) match(f) AndAlso (anyVisibility OrElse f.Visible))
             If found IsNot Nothing Then Return found
-            If Date.Now > until Then Throw New TimeoutException("no such window; open: " & String.Join(", ", OpenForms().Select(Function(f) f.GetType().Name & " '" & f.Text & "'")))
+            If Date.Now > until Then Throw New TimeoutException("no such window; open: " & String.Join(", ", OpenForms().Select(Function(f) f.GetType().Name & " '" & f.Text & If(IsMessageBox(f), ": " & MessageText(f), "") & "'")))
             Thread.Sleep(50)
         Loop
     End Function
@@ -115,7 +131,23 @@ Public NotInheritable Class ProgramDriver
 
     ''' <summary>Runs on the program's thread without waiting (for steps that open a modal dialog).</summary>
     Public Shared Sub Later(a As Action)
-        Main.BeginInvoke(a)
+        SyncLock _pending
+            _pending.Add(Main.BeginInvoke(a))
+        End SyncLock
+    End Sub
+
+    Private Shared ReadOnly _pending As New List(Of IAsyncResult)
+
+    ''' <summary>Waits until the steps started with Later have run to their end (their dialogs answered).</summary>
+    Public Shared Sub Settle()
+        Dim waiting As IAsyncResult()
+        SyncLock _pending
+            waiting = _pending.ToArray()
+            _pending.Clear()
+        End SyncLock
+        For Each r As IAsyncResult In waiting
+            If Not r.AsyncWaitHandle.WaitOne(Timeout) Then Throw New TimeoutException("a step is still running; open: " & String.Join(", ", OpenForms().Select(Function(f) f.Text)))
+        Next
     End Sub
 
     Public Shared Iterator Function AllControls(parent As Control) As IEnumerable(Of Control)

@@ -27,7 +27,7 @@ Public Class RunningProgram
                            End Sub)
         ProgramDriver.Later(Sub() user.ActiveControl = passwordBox)
         EmptyNameWarning = ProgramDriver.Answer(DialogResult.OK)
-        ProgramDriver.SetText(user, "TextBoxUser", "Anna")
+        ProgramDriver.SetText(user, "TextBoxUser", "Admin")
         ProgramDriver.ClickButton(user, "ButtonX1")
 
         Dim login As Form = ProgramDriver.WaitForm(Of MelneTor.FormLogin)()
@@ -46,6 +46,7 @@ Public Class RunningProgram
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Try
+            ProgramDriver.CloseDialogs()
             ProgramDriver.Later(Sub() Main.Close())
             ProgramDriver.HasEnded(TimeSpan.FromSeconds(10))
             Directory.Delete(Folder, True)

@@ -9,7 +9,7 @@ Public Class StartTests
     <Fact>
     Public Sub Start_AsksUserThenNewXmlFile_ShowsGridInDemoMode()
         Assert.Equal("User Name: Bitte User eingeben!", P.EmptyNameWarning)
-        Assert.Equal("Anna", ProgramDriver.OnUi(Function() ProgramDriver.Item(P.Main, "Label_User").Text))
+        Assert.Equal("Admin", ProgramDriver.OnUi(Function() ProgramDriver.Item(P.Main, "Label_User").Text))
         Assert.Equal(P.XmlFile, ProgramDriver.OnUi(Function() ProgramDriver.Item(P.Main, "Label_Connection").Text))
         Assert.True(MelneTor.Form1.DemoVersion)
         Assert.Equal(MelneTor.Form1.OpenXml, MelneTor.Form1.OpenMode)
