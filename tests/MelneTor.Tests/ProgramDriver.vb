@@ -147,6 +147,7 @@ Public NotInheritable Class ProgramDriver
         End SyncLock
         For Each r As IAsyncResult In waiting
             If Not r.AsyncWaitHandle.WaitOne(Timeout) Then Throw New TimeoutException("a step is still running; open: " & String.Join(", ", OpenForms().Select(Function(f) f.Text)))
+            Main.EndInvoke(r)
         Next
     End Sub
 
@@ -171,6 +172,12 @@ Public NotInheritable Class ProgramDriver
     Public Shared Sub SetText(form As Form, name As String, text As String)
         Dim c As Control = Find(Of Control)(form, name)
         OnUi(Sub() c.Text = text)
+    End Sub
+
+    ''' <summary>Raises a control's own event (OnClick, OnCellContentClick...) as the user's action does.</summary>
+    Public Shared Sub Raise(target As Object, onMethod As String, args As EventArgs)
+        Dim m As MethodInfo = target.GetType().GetMethod(onMethod, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public, Nothing, {args.GetType()}, Nothing)
+        Later(Sub() m.Invoke(target, {args}))
     End Sub
 
     Public Shared Sub ClickButton(form As Form, name As String)
@@ -221,7 +228,12 @@ Public NotInheritable Class ProgramDriver
                       owner = owner.OwnerItem
                   End While
                   For Each parent As ToolStripDropDownItem In chain
-                      parent.ShowDropDown()
+                      Try
+                          parent.ShowDropDown()
+                      Catch ex As NullReferenceException
+                          ' Mono cannot place the drop-down of an item in the overflow; a user
+                          ' opens it from there. The item still reacts to its click.
+                      End Try
                   Next
                   target.PerformClick()
                   For Each parent As ToolStripDropDownItem In chain
