@@ -227,6 +227,11 @@ Namespace DevComponents.DotNetBar.Controls
         ''' position where it was.
         ''' </summary>
         Private Sub MoveToAdded(sender As Object, e As ListChangedEventArgs)
+            ' Mono keeps a stale row when an added row is committed into its sorted place.
+            If Rows.Count <> _source.Count + If(AllowUserToAddRows, 1, 0) Then
+                Rebind(sender, e)
+                Return
+            End If
             If e.ListChangedType <> ListChangedType.ItemAdded OrElse e.NewIndex < 0 OrElse e.NewIndex >= _source.Count Then Return
             Dim added As DataRowView = TryCast(_source(e.NewIndex), DataRowView)
             If added IsNot Nothing AndAlso added.IsNew Then _source.Position = e.NewIndex

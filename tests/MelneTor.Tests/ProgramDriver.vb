@@ -41,15 +41,18 @@ Public NotInheritable Class ProgramDriver
 
     ''' <summary>Closes what a failed test left open, newest first, so the next test starts at the main window.</summary>
     Public Shared Sub CloseDialogs()
-        For Each f As Form In OpenForms().Reverse()
-            If f IsNot Main AndAlso f.Visible Then
-                Later(Sub()
-                          f.DialogResult = DialogResult.Cancel
-                          f.Close()
-                      End Sub)
-                WaitGone(f)
-            End If
-        Next
+        Dim until As Date = Date.Now + Timeout
+        Do
+            Dim open As Form() = OpenForms().Where(Function(f) f IsNot Main AndAlso f.Visible).ToArray()
+            If open.Length = 0 Then Exit Do
+            If Date.Now > until Then Throw New TimeoutException("cannot close " & open.Last().Text)
+            Dim newest As Form = open.Last()
+            Later(Sub()
+                      newest.DialogResult = DialogResult.Cancel
+                      newest.Close()
+                  End Sub)
+            Thread.Sleep(200)
+        Loop
     End Sub
 
     ''' <summary>Open forms, newest last.</summary>
