@@ -13,6 +13,8 @@ if [ -z "${DISPLAY:-}" ]; then
   sleep 1
 fi
 export MONO_IOMAP=all
+# The program is used on German machines.
+export LANG=de_DE.UTF-8
 mono --debug "$runner" tests/MelneTor.Tests/bin/Debug/net48/MelneTor.Tests.dll -noappdomain -parallel none 2>&1 | tee /tmp/melnetor-tests.log
 rc=${PIPESTATUS[0]}
 [ -n "$xvfb" ] && kill "$xvfb" 2>/dev/null

@@ -30,7 +30,43 @@ Namespace DevComponents.DotNetBar
     Public Class LabelX
         Inherits Label
         Public ReadOnly Property BackgroundStyle As New ElementStyle
+
+        Protected Overrides Sub OnTextChanged(e As EventArgs)
+            MyBase.OnTextChanged(e)
+            BoundText.Write(Me)
+        End Sub
     End Class
+
+    ''' <summary>
+    ''' Puts a bound control's text into its data, parsed in the current culture, as .NET's
+    ''' bindings do; Mono's neither pull it on EndCurrentEdit nor parse a German date.
+    ''' </summary>
+    Friend Module BoundText
+        ''' <summary>True while bindings show their data again: that text is no edit.</summary>
+        Friend Reading As Boolean
+
+        Friend Sub Write(c As Control)
+            If Reading Then Return
+            For Each b As Binding In c.DataBindings
+                If b.PropertyName <> "Text" OrElse b.BindingManagerBase Is Nothing OrElse b.BindingManagerBase.Position < 0 Then Continue For
+                Dim field As PropertyDescriptor = b.BindingManagerBase.GetItemProperties().Find(b.BindingMemberInfo.BindingField, True)
+                If field Is Nothing Then Continue For
+                Dim target As Type = If(Nullable.GetUnderlyingType(field.PropertyType), field.PropertyType)
+                Dim value As Object = DBNull.Value
+                If c.Text <> "" Then
+                    Try
+                        value = Convert.ChangeType(c.Text, target, Globalization.CultureInfo.CurrentCulture)
+                    Catch ex As FormatException
+                        ' A text that does not parse stays in the control only.
+                        Continue For
+                    End Try
+                End If
+                Dim current As Object = field.GetValue(b.BindingManagerBase.Current)
+                If Equals(current, value) OrElse (TypeOf current Is DBNull AndAlso c.Text = "") Then Continue For
+                field.SetValue(b.BindingManagerBase.Current, value)
+            Next
+        End Sub
+    End Module
 
     ''' <summary>A panel with a colour style.</summary>
     Public Class PanelEx
@@ -92,6 +128,16 @@ Namespace DevComponents.DotNetBar.Controls
                                        _button.Text = ButtonCustom.Text
                                        _button.Image = ButtonCustom.Image
                                    End Sub
+        End Sub
+
+        Protected Overrides Sub OnTextChanged(e As EventArgs)
+            MyBase.OnTextChanged(e)
+            If Not Focused Then DevComponents.DotNetBar.BoundText.Write(Me)
+        End Sub
+
+        Protected Overrides Sub OnValidated(e As EventArgs)
+            MyBase.OnValidated(e)
+            DevComponents.DotNetBar.BoundText.Write(Me)
         End Sub
 
         Public ReadOnly Property ButtonCustom As New InputButtonSettings
@@ -193,6 +239,8 @@ Namespace DevComponents.DotNetBar.Controls
                 RemoveHandler _source.PositionChanged, AddressOf FollowPosition
                 RemoveHandler _source.ListChanged, AddressOf FollowPosition
                 RemoveHandler _source.ListChanged, AddressOf MoveToAdded
+                RemoveHandler _source.ListChanged, AddressOf RefreshBindings
+                RemoveHandler _source.PositionChanged, AddressOf RefreshBindings
             End If
             _source = TryCast(DataSource, BindingSource)
             If _source IsNot Nothing Then
@@ -200,6 +248,8 @@ Namespace DevComponents.DotNetBar.Controls
                 AddHandler _source.PositionChanged, AddressOf FollowPosition
                 AddHandler _source.ListChanged, AddressOf MoveToAdded
                 AddHandler _source.ListChanged, AddressOf FollowPosition
+                AddHandler _source.ListChanged, AddressOf RefreshBindings
+                AddHandler _source.PositionChanged, AddressOf RefreshBindings
             End If
         End Sub
 
@@ -235,6 +285,24 @@ Namespace DevComponents.DotNetBar.Controls
             If e.ListChangedType <> ListChangedType.ItemAdded OrElse e.NewIndex < 0 OrElse e.NewIndex >= _source.Count Then Return
             Dim added As DataRowView = TryCast(_source(e.NewIndex), DataRowView)
             If added IsNot Nothing AndAlso added.IsNew Then _source.Position = e.NewIndex
+        End Sub
+
+        ''' <summary>
+        ''' Bound controls show the current row again when it changed, as .NET's CurrencyManager
+        ''' does; Mono leaves them stale, and EndEdit would write the stale text back.
+        ''' </summary>
+        Private Sub RefreshBindings(sender As Object, e As EventArgs)
+            Dim changed As ListChangedEventArgs = TryCast(e, ListChangedEventArgs)
+            If changed IsNot Nothing AndAlso changed.ListChangedType <> ListChangedType.ItemChanged AndAlso changed.ListChangedType <> ListChangedType.Reset Then Return
+            If _source.Position < 0 Then Return
+            DevComponents.DotNetBar.BoundText.Reading = True
+            Try
+                For Each b As Binding In _source.CurrencyManager.Bindings
+                    If b.Control IsNot Nothing AndAlso Not b.Control.IsDisposed Then b.ReadValue()
+                Next
+            Finally
+                DevComponents.DotNetBar.BoundText.Reading = False
+            End Try
         End Sub
 
         ''' <summary>Selects every cell and, with row header selection, every row.</summary>

@@ -141,17 +141,27 @@ Public NotInheritable Class ProgramDriver
 
     Private Shared ReadOnly _pending As New List(Of IAsyncResult)
 
-    ''' <summary>Waits until the steps started with Later have run to their end (their dialogs answered).</summary>
+    ''' <summary>
+    ''' Waits until the steps started with Later have run to their end, or wait on a dialog that is
+    ''' open (their rest runs when it closes).
+    ''' </summary>
     Public Shared Sub Settle()
-        Dim waiting As IAsyncResult()
-        SyncLock _pending
-            waiting = _pending.ToArray()
-            _pending.Clear()
-        End SyncLock
-        For Each r As IAsyncResult In waiting
-            If Not r.AsyncWaitHandle.WaitOne(Timeout) Then Throw New TimeoutException("a step is still running; open: " & String.Join(", ", OpenForms().Select(Function(f) f.Text)))
-            Main.EndInvoke(r)
-        Next
+        OnUi(Sub()
+             End Sub)
+        Dim until As Date = Date.Now + Timeout
+        Do
+            Dim running As IAsyncResult()
+            SyncLock _pending
+                For Each r As IAsyncResult In _pending.Where(Function(x) x.IsCompleted).ToArray()
+                    _pending.Remove(r)
+                    Main.EndInvoke(r)
+                Next
+                running = _pending.ToArray()
+            End SyncLock
+            If running.Length = 0 OrElse OpenForms().Any(Function(f) f IsNot Main AndAlso f.Visible) Then Return
+            If Date.Now > until Then Throw New TimeoutException("a step is still running")
+            Thread.Sleep(20)
+        Loop
     End Sub
 
     Public Shared Iterator Function AllControls(parent As Control) As IEnumerable(Of Control)
@@ -195,10 +205,11 @@ Public NotInheritable Class ProgramDriver
                         For Each c As Control In AllControls(form).Concat({form})
                             If TypeOf c Is ToolStrip Then strips.Add(DirectCast(c, ToolStrip).Items)
                             If c.ContextMenuStrip IsNot Nothing Then strips.Add(c.ContextMenuStrip.Items)
-                        Next
-                        For Each f As FieldInfo In form.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public)
-                            Dim menu As ContextMenuStrip = TryCast(f.GetValue(form), ContextMenuStrip)
-                            If menu IsNot Nothing Then strips.Add(menu.Items)
+                            ' Menus a form or a drop-down button holds in a field.
+                            For Each f As FieldInfo In c.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public)
+                                Dim menu As ContextMenuStrip = TryCast(f.GetValue(c), ContextMenuStrip)
+                                If menu IsNot Nothing Then strips.Add(menu.Items)
+                            Next
                         Next
                         For Each items As ToolStripItemCollection In strips
                             Dim hit As ToolStripItem = FindItem(items, name)

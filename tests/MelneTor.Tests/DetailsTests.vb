@@ -1,0 +1,148 @@
+''' <summary>Job 8: the details of an article.</summary>
+<Collection("program")>
+Public Class DetailsTests
+    Private ReadOnly P As RunningProgram
+
+    Public Sub New(p As RunningProgram)
+        Me.P = p
+    End Sub
+
+    Private Function OpenDetails(artNr As String) As Form
+        SelectRows(P, artNr)
+        ProgramDriver.ClickButton(P.Main, "BT_Details")
+        Return ProgramDriver.WaitForm(Of MelneTor.Form_Details)()
+    End Function
+
+    Private Sub Close(details As Form)
+        ProgramDriver.ClickButton(details, "ButtonX_Exit")
+        ProgramDriver.WaitGone(details)
+        ProgramDriver.Settle()
+    End Sub
+
+    ''' <summary>Types into a box as a user does: focus in, text, focus out.</summary>
+    Private Sub Type(details As Form, box As String, text As String)
+        Dim c As Control = ProgramDriver.Find(Of Control)(details, box)
+        Dim other As Control = ProgramDriver.Find(Of Control)(details, "TB_ItemCodeId")
+        ProgramDriver.OnUi(Sub()
+                               details.ActiveControl = c
+                               c.Text = text
+                               details.ActiveControl = other
+                           End Sub)
+    End Sub
+
+    Private Sub ClickBoxButton(details As Form, box As String)
+        Dim inner As Button = ProgramDriver.OnUi(Function() ProgramDriver.Find(Of Control)(details, box).Controls.OfType(Of Button)().First())
+        ProgramDriver.Raise(inner, "OnClick", EventArgs.Empty)
+    End Sub
+
+    <Fact>
+    Public Sub Details_ShowsFields_LocksWhileOpen_SavesEditAndUnlocks()
+        Seed(P, "A1|Schraube|5|Regal 1|Metall")
+        Dim details As Form = OpenDetails("A1")
+        Assert.Equal("Schraube", ProgramDriver.Prop(details, "TB_arttext", "Text"))
+        Assert.Equal("LOCKED", Value(P, "A1", "LockState"))
+        Type(details, "TB_charge", "C-7")
+        Close(details)
+        Assert.Equal("C-7", Value(P, "A1", "Charge"))
+        Assert.Equal("", If(TryCast(Value(P, "A1", "LockState"), String), ""))
+    End Sub
+
+    <Fact>
+    Public Sub Details_LockedByOtherWarnsReadOnly_KeepsLock()
+        Seed(P, "A1|Schraube|5")
+        ProgramDriver.OnUi(Sub() Table.Rows(0)("LockState") = "LOCKED")
+        SelectRows(P, "A1")
+        ProgramDriver.ClickButton(P.Main, "BT_Details")
+        Assert.Contains("Datensatz in Bearbeitung!", ProgramDriver.Answer(DialogResult.OK))
+        Dim details As Form = ProgramDriver.WaitForm(Of MelneTor.Form_Details)()
+        Assert.False(ProgramDriver.OnUi(Function() ProgramDriver.Item(details, "ButtonItem_Auslagerung").Enabled))
+        Close(details)
+        Assert.Equal("LOCKED", Value(P, "A1", "LockState"))
+    End Sub
+
+    <Fact>
+    Public Sub Details_CalendarTemplateAndArtNrExtension_FillFields()
+        Seed(P, "A1|Schraube|5")
+        MelneTor.Form1._GBArtTextVorlagen.Clear()
+        Dim details As Form = OpenDetails("A1")
+        ClickBoxButton(details, "TB_arttext")
+        Assert.Contains("Keine Daten vorhanden, Liste leer!", ProgramDriver.Answer(DialogResult.OK))
+        MelneTor.Form1._GBArtTextVorlagen.Add("Vorlage Holzschraube")
+        ClickBoxButton(details, "TB_arttext")
+        Dim pick As Form = ProgramDriver.WaitForm(Of MelneTor.Form_SelectWg)()
+        ProgramDriver.OnUi(Sub() ProgramDriver.Find(Of ListBox)(pick, "ListBox1").SelectedIndex = 0)
+        ProgramDriver.ClickButton(pick, "ButtonX_OK")
+        ProgramDriver.WaitGone(pick)
+        Assert.Equal("Vorlage Holzschraube", ProgramDriver.Prop(details, "TB_arttext", "Text"))
+
+        ClickBoxButton(details, "TB_approachdt")
+        Dim calendar As Form = ProgramDriver.WaitForm(Of MelneTor.Form_Kalender)()
+        Dim month As MonthCalendar = ProgramDriver.Find(Of MonthCalendar)(calendar, "MonthCalendar1")
+        ProgramDriver.Raise(month, "OnDateSelected", New DateRangeEventArgs(New Date(2026, 11, 20), New Date(2026, 11, 20)))
+        ProgramDriver.WaitGone(calendar)
+        Assert.Equal("20.11.2026", ProgramDriver.Prop(details, "TB_approachdt", "Text"))
+
+        ProgramDriver.ClickItem(details, "ButtonItem_AddArtErweiterung")
+        AnswerInput("-X")
+        Assert.Equal("A1-X", ProgramDriver.Prop(details, "TB_artnr", "Text"))
+        Close(details)
+    End Sub
+
+    <Fact>
+    Public Sub Details_NoteEditorFormatsSelection()
+        Seed(P, "A1|Schraube|5")
+        Dim details As Form = OpenDetails("A1")
+        Dim note As RichTextBox = ProgramDriver.Find(Of RichTextBox)(details, "rtfText")
+        ProgramDriver.OnUi(Sub()
+                               note.Text = "Hallo Welt"
+                               note.Select(6, 4)
+                           End Sub)
+        For Each button As String In {"BT_Bold", "BT_Italic", "BT_Underline", "BT_Strike", "BT_AlignCenter"}
+            ProgramDriver.ClickItem(details, button)
+        Next
+        ProgramDriver.Settle()
+        Dim font As Font = ProgramDriver.OnUi(Function() note.SelectionFont)
+        Assert.True(font.Bold AndAlso font.Italic AndAlso font.Underline AndAlso font.Strikeout)
+        Assert.Equal(HorizontalAlignment.Center, ProgramDriver.OnUi(Function() note.SelectionAlignment))
+        ProgramDriver.ClickItem(details, "BT_Bold")
+        ProgramDriver.Settle()
+        Assert.False(ProgramDriver.OnUi(Function() note.SelectionFont.Bold))
+        Dim combo As ToolStripComboBox = DirectCast(ProgramDriver.Item(details, "ComboBoxItem2"), ToolStripComboBox)
+        ProgramDriver.OnUi(Sub() combo.SelectedItem = "14")
+        Assert.Equal(14.0F, ProgramDriver.OnUi(Function() note.Font.Size))
+        Close(details)
+    End Sub
+
+    <Fact>
+    Public Sub Details_PictureIsChosenAndStored()
+        Seed(P, "A1|Schraube|5")
+        Dim picture As String = Path.Combine(P.Folder, "bild.bmp")
+        Using bmp As New Bitmap(16, 16)
+            bmp.Save(picture, Imaging.ImageFormat.Bmp)
+        End Using
+        Dim details As Form = OpenDetails("A1")
+        ProgramDriver.ClickItem(details, "BT_PictureSet")
+        ProgramDriver.AnswerFileDialog(picture)
+        ProgramDriver.Settle()
+        Assert.NotNull(ProgramDriver.Prop(details, "PictureBox1", "Image"))
+        Close(details)
+        Assert.Equal(picture, Value(P, "A1", "Picture1"))
+    End Sub
+
+    <Fact>
+    Public Sub Details_BookOutSetsZeroAndDispatchData()
+        Seed(P, "A1|Schraube|5")
+        Dim details As Form = OpenDetails("A1")
+        ProgramDriver.ClickItem(details, "ButtonItem_Auslagerung")
+        Dim booking As Form = ProgramDriver.WaitForm(Of MelneTor.FormBuchen)()
+        ProgramDriver.SetText(booking, "TB_X1", "Kunde Y")
+        ProgramDriver.ClickButton(booking, "ButtonX2")
+        ProgramDriver.WaitGone(booking)
+        ProgramDriver.Settle()
+        Assert.False(ProgramDriver.OnUi(Function() ProgramDriver.Item(details, "ButtonItem_Auslagerung").Enabled))
+        Close(details)
+        Assert.Equal(0D, CDec(Value(P, "A1", "Value")))
+        Assert.Equal("Kunde Y", Value(P, "A1", "DispatchF1"))
+        Assert.Equal("Admin", Value(P, "A1", "DispatchUser"))
+    End Sub
+End Class
