@@ -120,7 +120,7 @@ Public Class FilterTests
             ProgramDriver.ClickItem(P.Main, "ButtonItem7")
             Assert.Contains("Nur im Premium Mode", ProgramDriver.Answer(DialogResult.OK))
             Dim quick As Form = ProgramDriver.WaitForm(Of MelneTor.Form_QuickSelect)()
-            Assert.Equal("Holz", ProgramDriver.Prop(quick, "ButtonX1", "Text"))
+            ProgramDriver.WaitUntil(Function() ProgramDriver.Find(Of Control)(quick, "ButtonX1").Text = "Holz")
             ProgramDriver.ClickButton(quick, "ButtonX1")
             Assert.Equal({"A100", "A101"}, Shown(P))
         Finally

@@ -81,6 +81,14 @@ Public NotInheritable Class ProgramDriver
         Return DirectCast(WaitForm(Function(f) TypeOf f Is T), T)
     End Function
 
+    Public Shared Sub WaitUntil(condition As Func(Of Boolean))
+        Dim until As Date = Date.Now + Timeout
+        While Not OnUi(condition)
+            If Date.Now > until Then Throw New TimeoutException("condition not met")
+            Thread.Sleep(50)
+        End While
+    End Sub
+
     Public Shared Function IsMessageBox(f As Form) As Boolean
         Return f.GetType().Name = "MessageBoxForm"
     End Function
