@@ -305,6 +305,18 @@ Namespace DevComponents.DotNetBar.Controls
             End Try
         End Sub
 
+        ''' <summary>
+        ''' Unlocking the grid unlocks its columns: .NET ignores a column's ReadOnly set while the
+        ''' grid is read-only, Mono keeps it.
+        ''' </summary>
+        Protected Overrides Sub OnReadOnlyChanged(e As EventArgs)
+            MyBase.OnReadOnlyChanged(e)
+            If Me.ReadOnly Then Return
+            For Each column As DataGridViewColumn In Columns
+                column.ReadOnly = False
+            Next
+        End Sub
+
         ''' <summary>Selects every cell and, with row header selection, every row.</summary>
         Public Shadows Sub SelectAll()
             MyBase.SelectAll()
