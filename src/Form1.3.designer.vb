@@ -21,7 +21,7 @@ Partial Class Form1
     Friend WithEvents BTx1_F4 As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents BTx1_F5 As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents ButtonItem7 As DevComponents.DotNetBar.ButtonItem
-    Friend WithEvents dgv1 As System.Windows.Forms.DataGridView
+    Friend WithEvents dgv1 As DevComponents.DotNetBar.Controls.DataGridViewX
     Friend WithEvents DataGridViewX1 As DevComponents.DotNetBar.Controls.DataGridViewX
     Friend WithEvents BT_Ansicht As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents BT_Spaltenbreite1 As DevComponents.DotNetBar.ButtonItem

@@ -122,7 +122,7 @@ Partial Class Form1
         Me.BTx1_F4 = New DevComponents.DotNetBar.ButtonItem()
         Me.BTx1_F5 = New DevComponents.DotNetBar.ButtonItem()
         Me.ButtonItem7 = New DevComponents.DotNetBar.ButtonItem()
-        Me.dgv1 = New System.Windows.Forms.DataGridView()
+        Me.dgv1 = New DevComponents.DotNetBar.Controls.DataGridViewX()
         Me.DataGridViewX1 = New DevComponents.DotNetBar.Controls.DataGridViewX()
         Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.DetailsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()

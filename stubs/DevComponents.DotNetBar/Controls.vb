@@ -317,6 +317,20 @@ Namespace DevComponents.DotNetBar.Controls
             Next
         End Sub
 
+        ''' <summary>
+        ''' A column's style gets the grid's font where it has none: Mono's InheritedStyle does not
+        ''' take it from the grid as .NET does.
+        ''' </summary>
+        Protected Overrides Sub OnColumnAdded(e As DataGridViewColumnEventArgs)
+            MyBase.OnColumnAdded(e)
+            If e.Column.DefaultCellStyle.Font Is Nothing Then e.Column.DefaultCellStyle.Font = Font
+        End Sub
+
+        Protected Overrides Sub OnColumnDefaultCellStyleChanged(e As DataGridViewColumnEventArgs)
+            MyBase.OnColumnDefaultCellStyleChanged(e)
+            If e.Column.DefaultCellStyle.Font Is Nothing Then e.Column.DefaultCellStyle.Font = Font
+        End Sub
+
         ''' <summary>Selects every cell and, with row header selection, every row.</summary>
         Public Shadows Sub SelectAll()
             MyBase.SelectAll()

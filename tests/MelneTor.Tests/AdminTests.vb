@@ -42,3 +42,108 @@ Public Class AdminTests
         Assert.True(ProgramDriver.OnUi(Function() g.ReadOnly))
     End Sub
 End Class
+
+<Collection("program")>
+Public Class SetupAndInfoTests
+    Private ReadOnly P As RunningProgram
+
+    Public Sub New(p As RunningProgram)
+        Me.P = p
+    End Sub
+
+    <Fact>
+    Public Sub Setup_HeaderAndVisibilityGoToGridAndIni()
+        Seed(P, "A1|Eins|5")
+        ProgramDriver.ClickItem(P.Main, "BT_Setup")
+        Dim setup As Form = ProgramDriver.WaitForm(Of MelneTor.Form_Setup)()
+        Dim rows As DataGridView = ProgramDriver.Find(Of DataGridView)(setup, "dgvKonfig")
+        ProgramDriver.WaitUntil(Function() rows.Rows.Count > 0)
+        ProgramDriver.OnUi(Sub()
+                               Dim charge As DataGridViewRow = rows.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells("ColFeldname").Value) = "Charge")
+                               charge.Cells("ColHeadertext").Value = "Los"
+                               charge.Cells("ColVisible").Value = False
+                           End Sub)
+        ProgramDriver.ClickButton(setup, "ButtonX_Exit")
+        Assert.Contains("INI Values Saved:", ProgramDriver.Answer(DialogResult.OK))
+        ProgramDriver.Settle()
+        Dim g As DataGridView = P.Grid
+        Try
+            Assert.Equal("Los", ProgramDriver.OnUi(Function() g.Columns("Charge").HeaderText))
+            Assert.False(ProgramDriver.OnUi(Function() g.Columns("Charge").Visible))
+            Dim ini As String() = File.ReadAllLines(P.XmlFile & ".ini")
+            Assert.Contains("Table_ColName: Charge=Los", ini)
+            Assert.Contains("Table_ColField: Charge=False", ini)
+        Finally
+            ProgramDriver.OnUi(Sub()
+                                   g.Columns("Charge").HeaderText = "Charge"
+                                   g.Columns("Charge").Visible = True
+                               End Sub)
+            File.Delete(P.XmlFile & ".ini")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ConfigReload_AppliesIni_BadFlagStopsReading_NamesShown()
+        Seed(P, "A1|Eins|5")
+        Dim ini As String = P.XmlFile & ".ini"
+        File.WriteAllLines(ini, {"Table_ColName: TextF1=Farbe", "Table_ColName: Preis=Euro", "FilterAutoSuggest: False", "PrintUnit: ja", "DetailViewAfterNewItem: True"})
+        Try
+            ProgramDriver.ClickItem(P.Main, "BT_ConfigReload")
+            ' A print flag that is not True or False ends the reading with an error.
+            Dim failure As Exception = Assert.ThrowsAny(Of Exception)(Sub() ProgramDriver.Settle())
+            Assert.IsType(Of FormatException)(If(failure.InnerException, failure))
+            Dim g As DataGridView = P.Grid
+            Assert.Equal("Farbe", ProgramDriver.OnUi(Function() g.Columns("TextF1").HeaderText))
+            Assert.False(MelneTor.Form1._FilterAutoSuggest)
+            Assert.False(MelneTor.Form1._DetailsAfterNewItem)
+            ProgramDriver.ClickItem(P.Main, "BT_Name_Ini")
+            Assert.EndsWith(ini, ProgramDriver.Answer(DialogResult.OK))
+            ProgramDriver.ClickItem(P.Main, "BT_Name_Conf")
+            Assert.EndsWith(P.XmlFile & "CONF.txt", ProgramDriver.Answer(DialogResult.OK))
+        Finally
+            File.Delete(ini)
+            MelneTor.Form1._FilterAutoSuggest = True
+            ProgramDriver.OnUi(Sub() P.Grid.Columns("TextF1").HeaderText = "TextF1")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub About_ShowsVersionWithoutLicenceId()
+        Seed(P)
+        ProgramDriver.ClickItem(P.Main, "BT_Info")
+        Dim about As Form = ProgramDriver.WaitForm(Of MelneTor.FormAbout)()
+        Assert.Equal("DE 1.2.3a", ProgramDriver.Prop(about, "TBVersion", "Text"))
+        Assert.Equal("", ProgramDriver.Prop(about, "TBS1", "Text"))
+        ProgramDriver.ClickButton(about, "ButtonX_Exit")
+        ProgramDriver.WaitGone(about)
+    End Sub
+
+    <Fact>
+    Public Sub DebugMode_ShowsTheFilterBeforeSettingIt()
+        Seed(P, "A1|Eins|5||Holz")
+        ProgramDriver.ClickItem(P.Main, "BT_DebugMode")
+        Try
+            ProgramDriver.SetText(P.Main, "TextBoxX_SearchArtNr", "Holz")
+            ProgramDriver.ClickButton(P.Main, "BT_SearchMehr")
+            Dim more As Form = ProgramDriver.WaitForm(Of MelneTor.Form_SuchMehr)()
+            ProgramDriver.ClickButton(more, "BT_Warengruppe")
+            Assert.Equal("Filter:: (ItemGroup like 'Holz')", ProgramDriver.Answer(DialogResult.OK))
+        Finally
+            ProgramDriver.ClickItem(P.Main, "BT_DebugMode")
+            ProgramDriver.Settle()
+        End Try
+        Assert.Equal({"A1"}, Shown(P))
+    End Sub
+
+    <Fact>
+    Public Sub PrintPreview_ShowsTheTablePages()
+        Seed(P, "A1|Eins|5", "A2|Zwei|3")
+        ProgramDriver.ClickItem(P.Main, "BT_PagePreview")
+        Dim preview As PrintPreviewDialog = DirectCast(ProgramDriver.WaitForm(Function(f) TypeOf f Is PrintPreviewDialog), PrintPreviewDialog)
+        ' The preview control renders the document's pages when it first paints.
+        Dim pageInfos As Reflection.FieldInfo = GetType(PrintPreviewControl).GetField("page_infos", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        ProgramDriver.WaitUntil(Function() If(DirectCast(pageInfos.GetValue(preview.PrintPreviewControl), Array)?.Length, 0) >= 1)
+        ProgramDriver.Later(Sub() preview.Close())
+        ProgramDriver.WaitGone(preview)
+    End Sub
+End Class
