@@ -402,6 +402,8 @@ Partial Public Class Form1
 
 
     Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' A row just added is still pending; commit it so that it is written below.
+        BindingSource1.EndEdit()
         BindingSource1.RemoveFilter()
 
         '----------------------------------------------------------------------------------

@@ -12,8 +12,14 @@ Public Class RunningProgram
     Public ReadOnly Main As Form
 
     Public Sub New()
+        Me.New(Nothing)
+    End Sub
+
+    ''' <summary>Starts the program after prepare has put files into the (new) folder.</summary>
+    Friend Sub New(prepare As Action(Of String))
         Directory.CreateDirectory(Folder)
         XmlFile = Path.Combine(Folder, "lager.xml")
+        prepare?.Invoke(Folder)
         ' Started from its own folder, as the README says, where the default .ini lies.
         Environment.CurrentDirectory = Path.GetDirectoryName(GetType(MelneTor.Form1).Assembly.Location)
         ProgramDriver.Start()
