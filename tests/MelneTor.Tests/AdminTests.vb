@@ -147,3 +147,33 @@ Public Class SetupAndInfoTests
         ProgramDriver.WaitGone(preview)
     End Sub
 End Class
+
+<Collection("program")>
+Public Class PrintAndViewTests
+    Private ReadOnly P As RunningProgram
+
+    Public Sub New(p As RunningProgram)
+        Me.P = p
+    End Sub
+
+    <Fact>
+    Public Sub TablePrint_GoesThroughThePrintDialogToThePrinter()
+        Seed(P, "A1|Eins|5")
+        ProgramDriver.ClickItem(P.Main, "BT_TablePrint")
+        Dim dialog As Form = ProgramDriver.WaitForm(Function(f) f.Text = "Print")
+        ProgramDriver.Later(Sub() dialog.DialogResult = DialogResult.OK)
+        ProgramDriver.WaitGone(dialog)
+        ProgramDriver.Settle()
+        Assert.Empty(ProgramDriver.OpenForms().Where(Function(f) ProgramDriver.IsMessageBox(f)))
+    End Sub
+
+    <Fact>
+    Public Sub ColumnWidths_FitTheContent()
+        Seed(P, "A1|Ein recht langer Artikeltext|5")
+        Dim g As DataGridView = P.Grid
+        ProgramDriver.OnUi(Sub() g.Columns("ArtText").Width = 10)
+        ProgramDriver.ClickItem(P.Main, "BT_Spaltenbreite1")
+        ProgramDriver.Settle()
+        Assert.True(ProgramDriver.OnUi(Function() g.Columns("ArtText").Width) > 100)
+    End Sub
+End Class
