@@ -10,7 +10,7 @@ Namespace DevComponents.DotNetBar
 
         Public Sub New()
             MyBase.New(New ToolStripItem() {})
-            Items = New SubItemsCollection(Function() MyBase.Items)
+            Items = New SubItemsCollection(Function() MyBase.Items, Sub(item) If TypeOf item Is ButtonItem Then DirectCast(item, ButtonItem).InBar = True)
             GripStyle = ToolStripGripStyle.Hidden
             RenderMode = ToolStripRenderMode.System
         End Sub

@@ -207,10 +207,41 @@ Namespace DevComponents.DotNetBar
             MyBase.OnClick(e)
         End Sub
 
+        Private _inBar As Boolean
+        Private _buttonStyle As eButtonStyle
+
         Public ReadOnly Property Shortcuts As ShortcutsCollection
         Public Property AutoCheckOnClick As Boolean
         Public Property AutoExpandOnClick As Boolean
+
         Public Property ButtonStyle As eButtonStyle
+            Get
+                Return _buttonStyle
+            End Get
+            Set(value As eButtonStyle)
+                _buttonStyle = value
+                UpdateDisplay()
+            End Set
+        End Property
+
+        ''' <summary>Set when the item sits directly on a bar, not in a menu.</summary>
+        Friend Property InBar As Boolean
+            Get
+                Return _inBar
+            End Get
+            Set(value As Boolean)
+                _inBar = value
+                UpdateDisplay()
+            End Set
+        End Property
+
+        ''' <summary>On a bar, a button of the default style with an image shows the image only; its text is the tooltip.</summary>
+        Private Sub UpdateDisplay()
+            Dim imageOnly As Boolean = _inBar AndAlso _buttonStyle = eButtonStyle.Default AndAlso Menu.Image IsNot Nothing
+            Menu.DisplayStyle = If(imageOnly, ToolStripItemDisplayStyle.Image, ToolStripItemDisplayStyle.ImageAndText)
+            Menu.AutoToolTip = imageOnly
+        End Sub
+
         Public Property DisabledImage As Image
         Public Property ImageIndex As Integer = -1
         Public Property PopupAnimation As ePopupAnimation
@@ -231,6 +262,7 @@ Namespace DevComponents.DotNetBar
             End Get
             Set(value As Image)
                 Menu.Image = value
+                UpdateDisplay()
             End Set
         End Property
     End Class
