@@ -288,7 +288,7 @@ Module Module1
         'myTableName = _DSTabellenName1 meist
 
         If Form1.OpenMode <> Form1.OpenSql Then Exit Function
-        Form1.DS_Data.Clear()
+        myDS1.Clear()
 
         Dim SQLAdapter = New SqlClient.SqlDataAdapter("Select * from " & mySQLTable, Form1.SQLConnectionstringNeu)
         Try

@@ -1,3 +1,9 @@
+''' <summary>The running program as the helpers see it.</summary>
+Public Interface IProgram
+    ReadOnly Property Main As Form
+    ReadOnly Property Grid As DataGridView
+End Interface
+
 ''' <summary>
 ''' Test data: puts articles into the program's table and reads the table and grid back, on the
 ''' program's thread.
@@ -10,17 +16,17 @@ Public Module Articles
         End Get
     End Property
 
-    Public Function Grid(p As RunningProgram) As DataGridView
+    Public Function Grid(p As IProgram) As DataGridView
         Return p.Grid
     End Function
 
-    Public Function Source(p As RunningProgram) As BindingSource
+    Public Function Source(p As IProgram) As BindingSource
         Dim g As DataGridView = p.Grid
         Return ProgramDriver.OnUi(Function() DirectCast(g.DataSource, BindingSource))
     End Function
 
     ''' <summary>Replaces the rows with articles given as "ArtNr|ArtText|Value|ItemLocation|ItemGroup|Unit".</summary>
-    Public Sub Seed(p As RunningProgram, ParamArray specs As String())
+    Public Sub Seed(p As IProgram, ParamArray specs As String())
         ProgramDriver.CloseDialogs()
         ProgramDriver.Settle()
         Dim bs As BindingSource = Source(p)
@@ -47,7 +53,7 @@ Public Module Articles
     End Sub
 
     ''' <summary>The rows as the program's list holds them, an added row before it is committed too.</summary>
-    Public Function Rows(p As RunningProgram, artNr As String) As DataRowView()
+    Public Function Rows(p As IProgram, artNr As String) As DataRowView()
         ProgramDriver.Settle()
         Dim bs As BindingSource = Source(p)
         Return ProgramDriver.OnUi(Function()
@@ -57,24 +63,24 @@ Public Module Articles
                                   End Function)
     End Function
 
-    Public Function Row(p As RunningProgram, artNr As String) As DataRowView
+    Public Function Row(p As IProgram, artNr As String) As DataRowView
         Return Rows(p, artNr).FirstOrDefault()
     End Function
 
-    Public Function Value(p As RunningProgram, artNr As String, column As String) As Object
+    Public Function Value(p As IProgram, artNr As String, column As String) As Object
         Dim r As DataRowView = Row(p, artNr)
         Return ProgramDriver.OnUi(Function() r(column))
     End Function
 
     ''' <summary>ArtNr of the rows the grid shows, in order.</summary>
-    Public Function Shown(p As RunningProgram) As String()
+    Public Function Shown(p As IProgram) As String()
         ProgramDriver.Settle()
         Dim g As DataGridView = p.Grid
         Return ProgramDriver.OnUi(Function() g.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("ArtNr").Value)).ToArray())
     End Function
 
     ''' <summary>Selects the grid rows of these articles, the first one current.</summary>
-    Public Sub SelectRows(p As RunningProgram, ParamArray artNrs As String())
+    Public Sub SelectRows(p As IProgram, ParamArray artNrs As String())
         Dim g As DataGridView = p.Grid
         ProgramDriver.OnUi(Sub()
                                Dim rows As List(Of DataGridViewRow) = g.Rows.Cast(Of DataGridViewRow)().Where(Function(r) artNrs.Contains(CStr(r.Cells("ArtNr").Value))).ToList()

@@ -4,12 +4,12 @@
 ''' one warns first) and a new XML file.
 ''' </summary>
 Public Class RunningProgram
-    Implements IDisposable
+    Implements IDisposable, IProgram
 
     Public ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "melnetor-tests-" & Guid.NewGuid().ToString("N"))
     Public ReadOnly XmlFile As String
     Public ReadOnly EmptyNameWarning As String
-    Public ReadOnly Main As Form
+    Private ReadOnly _main As Form
 
     Public Sub New()
         Me.New(Nothing)
@@ -41,10 +41,16 @@ Public Class RunningProgram
         ProgramDriver.ClickButton(login, "ButtonX4_NewFile")
         ProgramDriver.AnswerFileDialog(XmlFile)
         ProgramDriver.WaitGone(login)
-        Main = ProgramDriver.Main
+        _main = ProgramDriver.Main
     End Sub
 
-    Public ReadOnly Property Grid As DataGridView
+    Public ReadOnly Property Main As Form Implements IProgram.Main
+        Get
+            Return _main
+        End Get
+    End Property
+
+    Public ReadOnly Property Grid As DataGridView Implements IProgram.Grid
         Get
             Return ProgramDriver.Find(Of DataGridView)(Main, "DataGridViewX1")
         End Get
