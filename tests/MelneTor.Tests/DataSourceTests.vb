@@ -44,6 +44,30 @@ Public Class DataSourceTests
     End Sub
 
     <Fact>
+    Public Sub ConnectionList_EditedAndSavedToSqlConnectionIni()
+        Seed(P)
+        File.WriteAllLines("SQLConnection.ini", {"Data Source=127.0.0.1,1;Initial Catalog=alt"})
+        Try
+            ProgramDriver.Later(Sub() Call New MelneTor.FormLogin().ShowDialog())
+            Dim login As Form = ProgramDriver.WaitForm(Of MelneTor.FormLogin)()
+            ProgramDriver.ClickButton(login, "ButtonX1")
+            Dim edit As Form = ProgramDriver.WaitForm(Of MelneTor.Form_ChangeINI)()
+            Assert.StartsWith("Data Source=127.0.0.1,1;Initial Catalog=alt", CStr(ProgramDriver.Prop(edit, "TextBox1", "Text")))
+            ProgramDriver.SetText(edit, "TextBox1", "Data Source=127.0.0.1,2;Initial Catalog=neu" & vbNewLine & vbNewLine & "Data Source=127.0.0.1,3;Initial Catalog=zwei")
+            ProgramDriver.OnUi(Sub() ProgramDriver.Find(Of CheckBox)(edit, "CheckBox_Save").Checked = True)
+            ProgramDriver.ClickButton(edit, "ButtonX_Exit")
+            Assert.Contains("SQL Connection File gespeichert", ProgramDriver.Answer(DialogResult.OK))
+            Dim list As ListBox = ProgramDriver.Find(Of ListBox)(login, "ListBox1")
+            Assert.Equal(2, ProgramDriver.OnUi(Function() list.Items.Count))
+            Assert.Equal({"Data Source=127.0.0.1,2;Initial Catalog=neu", "Data Source=127.0.0.1,3;Initial Catalog=zwei"}, File.ReadAllLines("SQLConnection.ini").Where(Function(l) l <> "").ToArray())
+            ProgramDriver.Later(Sub() login.Close())
+            ProgramDriver.WaitGone(login)
+        Finally
+            File.Delete("SQLConnection.ini")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub RecentFile_MissingOneIsOfferedForRemoval_ExistingOneOpens()
         Seed(P)
         Dim xmlFile As String = WriteArticleFile("zuletzt.xml", "R1")
