@@ -190,12 +190,6 @@ Namespace DevComponents.DotNetBar
             AddHandler Menu.DropDownOpening, Sub(s, e) RaiseEvent PopupOpen(Me, New PopupOpenEventArgs())
         End Sub
 
-        Public Sub New(name As String, text As String)
-            Me.New()
-            Me.Name = name
-            Me.Text = text
-        End Sub
-
         Friend ReadOnly Property Menu As ToolStripMenuItem
             Get
                 Return DirectCast(Strip, ToolStripMenuItem)
@@ -395,14 +389,6 @@ Namespace DevComponents.DotNetBar
             End Get
             Set(value As Integer)
                 Bar.Maximum = value
-            End Set
-        End Property
-        Public Property Value As Integer
-            Get
-                Return Bar.Value
-            End Get
-            Set(value As Integer)
-                Bar.Value = value
             End Set
         End Property
         Public Sub Increment(value As Integer)

@@ -10,8 +10,6 @@ Namespace DevComponents.DotNetBar
         Protected ReadOnly TabStrip As New ToolStrip()
         Private _selected As Integer = -1
 
-        Public Event SelectedTabChanged As EventHandler
-
         Protected Sub New()
             TabStrip.GripStyle = ToolStripGripStyle.Hidden
             TabStrip.Dock = DockStyle.Top
@@ -48,7 +46,6 @@ Namespace DevComponents.DotNetBar
                 If value = _selected Then Return
                 _selected = value
                 ShowSelected()
-                RaiseEvent SelectedTabChanged(Me, EventArgs.Empty)
             End Set
         End Property
 

@@ -1,8 +1,28 @@
-''' <summary>The running program as the helpers see it.</summary>
-Public Interface IProgram
-    ReadOnly Property Main As Form
-    ReadOnly Property Grid As DataGridView
-End Interface
+''' <summary>A run of the program: its main window and grid; disposing closes it.</summary>
+Public MustInherit Class ProgramRun
+    Implements IDisposable
+
+    Public ReadOnly Property Main As Form
+        Get
+            Return ProgramDriver.Main
+        End Get
+    End Property
+
+    Public ReadOnly Property Grid As DataGridView
+        Get
+            Return ProgramDriver.Find(Of DataGridView)(Main, "DataGridViewX1")
+        End Get
+    End Property
+
+    Public Overridable Sub Dispose() Implements IDisposable.Dispose
+        Try
+            ProgramDriver.CloseDialogs()
+            ProgramDriver.Later(Sub() Main.Close())
+            ProgramDriver.HasEnded(TimeSpan.FromSeconds(10))
+        Catch ex As Exception
+        End Try
+    End Sub
+End Class
 
 ''' <summary>
 ''' Test data: puts articles into the program's table and reads the table and grid back, on the
@@ -16,17 +36,17 @@ Public Module Articles
         End Get
     End Property
 
-    Public Function Grid(p As IProgram) As DataGridView
+    Public Function Grid(p As ProgramRun) As DataGridView
         Return p.Grid
     End Function
 
-    Public Function Source(p As IProgram) As BindingSource
+    Public Function Source(p As ProgramRun) As BindingSource
         Dim g As DataGridView = p.Grid
         Return ProgramDriver.OnUi(Function() DirectCast(g.DataSource, BindingSource))
     End Function
 
     ''' <summary>Replaces the rows with articles given as "ArtNr|ArtText|Value|ItemLocation|ItemGroup|Unit".</summary>
-    Public Sub Seed(p As IProgram, ParamArray specs As String())
+    Public Sub Seed(p As ProgramRun, ParamArray specs As String())
         ProgramDriver.CloseDialogs()
         ProgramDriver.Settle()
         Dim bs As BindingSource = Source(p)
@@ -53,7 +73,7 @@ Public Module Articles
     End Sub
 
     ''' <summary>The rows as the program's list holds them, an added row before it is committed too.</summary>
-    Public Function Rows(p As IProgram, artNr As String) As DataRowView()
+    Public Function Rows(p As ProgramRun, artNr As String) As DataRowView()
         ProgramDriver.Settle()
         Dim bs As BindingSource = Source(p)
         Return ProgramDriver.OnUi(Function()
@@ -63,24 +83,24 @@ Public Module Articles
                                   End Function)
     End Function
 
-    Public Function Row(p As IProgram, artNr As String) As DataRowView
+    Public Function Row(p As ProgramRun, artNr As String) As DataRowView
         Return Rows(p, artNr).FirstOrDefault()
     End Function
 
-    Public Function Value(p As IProgram, artNr As String, column As String) As Object
+    Public Function Value(p As ProgramRun, artNr As String, column As String) As Object
         Dim r As DataRowView = Row(p, artNr)
         Return ProgramDriver.OnUi(Function() r(column))
     End Function
 
     ''' <summary>ArtNr of the rows the grid shows, in order.</summary>
-    Public Function Shown(p As IProgram) As String()
+    Public Function Shown(p As ProgramRun) As String()
         ProgramDriver.Settle()
         Dim g As DataGridView = p.Grid
         Return ProgramDriver.OnUi(Function() g.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("ArtNr").Value)).ToArray())
     End Function
 
     ''' <summary>Selects the grid rows of these articles, the first one current.</summary>
-    Public Sub SelectRows(p As IProgram, ParamArray artNrs As String())
+    Public Sub SelectRows(p As ProgramRun, ParamArray artNrs As String())
         Dim g As DataGridView = p.Grid
         ProgramDriver.OnUi(Sub()
                                Dim rows As List(Of DataGridViewRow) = g.Rows.Cast(Of DataGridViewRow)().Where(Function(r) artNrs.Contains(CStr(r.Cells("ArtNr").Value))).ToList()

@@ -4,12 +4,11 @@
 ''' one warns first) and a new XML file.
 ''' </summary>
 Public Class RunningProgram
-    Implements IDisposable, IProgram
+    Inherits ProgramRun
 
     Public ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "melnetor-tests-" & Guid.NewGuid().ToString("N"))
     Public ReadOnly XmlFile As String
     Public ReadOnly EmptyNameWarning As String
-    Private ReadOnly _main As Form
 
     Public Sub New()
         Me.New(Nothing)
@@ -41,28 +40,14 @@ Public Class RunningProgram
         ProgramDriver.ClickButton(login, "ButtonX4_NewFile")
         ProgramDriver.AnswerFileDialog(XmlFile)
         ProgramDriver.WaitGone(login)
-        _main = ProgramDriver.Main
+        ProgramDriver.Settle()
     End Sub
 
-    Public ReadOnly Property Main As Form Implements IProgram.Main
-        Get
-            Return _main
-        End Get
-    End Property
-
-    Public ReadOnly Property Grid As DataGridView Implements IProgram.Grid
-        Get
-            Return ProgramDriver.Find(Of DataGridView)(Main, "DataGridViewX1")
-        End Get
-    End Property
-
-    Public Sub Dispose() Implements IDisposable.Dispose
+    Public Overrides Sub Dispose()
+        MyBase.Dispose()
         Try
-            ProgramDriver.CloseDialogs()
-            ProgramDriver.Later(Sub() Main.Close())
-            ProgramDriver.HasEnded(TimeSpan.FromSeconds(10))
             Directory.Delete(Folder, True)
-        Catch ex As Exception
+        Catch ex As IOException
         End Try
     End Sub
 End Class

@@ -43,9 +43,8 @@ End Module
 ''' the connection string from SQLConnection.ini (an empty selection warns first) and table Lager.
 ''' </summary>
 Public Class SqlProgram
-    Implements IDisposable, IProgram
+    Inherits ProgramRun
 
-    Private ReadOnly _main As Form
     Public ReadOnly EmptySelectionWarning As String
 
     Public Sub New()
@@ -74,29 +73,9 @@ Public Class SqlProgram
         ProgramDriver.WaitGone(login)
         ' No Lager.ini beside the program: the code's own notice.
         ProgramDriver.Answer(DialogResult.OK)
-        _main = ProgramDriver.Main
+        ProgramDriver.Settle()
     End Sub
 
-    Public ReadOnly Property Main As Form Implements IProgram.Main
-        Get
-            Return _main
-        End Get
-    End Property
-
-    Public ReadOnly Property Grid As DataGridView Implements IProgram.Grid
-        Get
-            Return ProgramDriver.Find(Of DataGridView)(Main, "DataGridViewX1")
-        End Get
-    End Property
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Try
-            ProgramDriver.CloseDialogs()
-            ProgramDriver.Later(Sub() Main.Close())
-            ProgramDriver.HasEnded(TimeSpan.FromSeconds(10))
-        Catch ex As Exception
-        End Try
-    End Sub
 End Class
 
 <CollectionDefinition("sql")>
