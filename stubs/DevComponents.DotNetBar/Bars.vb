@@ -29,11 +29,14 @@ Namespace DevComponents.DotNetBar
             End Set
         End Property
 
+        Private _itemSpacing As Integer
+
         Public Property ItemSpacing As Integer
             Get
-                Return Padding.Left
+                Return _itemSpacing
             End Get
             Set(value As Integer)
+                _itemSpacing = value
                 For Each item As ToolStripItem In MyBase.Items
                     item.Margin = New Padding(value \ 2, 1, value \ 2, 2)
                 Next

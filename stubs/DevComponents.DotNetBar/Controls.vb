@@ -236,21 +236,31 @@ Namespace DevComponents.DotNetBar.Controls
             MyBase.OnDataSourceChanged(e)
             If _source IsNot Nothing Then
                 RemoveHandler _source.DataSourceChanged, AddressOf Rebind
-                RemoveHandler _source.PositionChanged, AddressOf FollowPosition
-                RemoveHandler _source.ListChanged, AddressOf FollowPosition
-                RemoveHandler _source.ListChanged, AddressOf MoveToAdded
-                RemoveHandler _source.ListChanged, AddressOf RefreshBindings
-                RemoveHandler _source.PositionChanged, AddressOf RefreshBindings
+                RemoveHandler _source.ListChanged, AddressOf SourceListChanged
+                RemoveHandler _source.PositionChanged, AddressOf SourcePositionChanged
             End If
             _source = TryCast(DataSource, BindingSource)
             If _source IsNot Nothing Then
                 AddHandler _source.DataSourceChanged, AddressOf Rebind
-                AddHandler _source.PositionChanged, AddressOf FollowPosition
-                AddHandler _source.ListChanged, AddressOf MoveToAdded
-                AddHandler _source.ListChanged, AddressOf FollowPosition
-                AddHandler _source.ListChanged, AddressOf RefreshBindings
-                AddHandler _source.PositionChanged, AddressOf RefreshBindings
+                AddHandler _source.ListChanged, AddressOf SourceListChanged
+                AddHandler _source.PositionChanged, AddressOf SourcePositionChanged
             End If
+        End Sub
+
+        Private Sub SourceListChanged(sender As Object, e As ListChangedEventArgs)
+            ' Mono keeps a stale row when an added row is committed into its sorted place.
+            If Rows.Count <> _source.Count + If(AllowUserToAddRows, 1, 0) Then
+                Rebind(sender, e)
+            Else
+                MoveToAdded(e)
+            End If
+            FollowPosition()
+            If e.ListChangedType = ListChangedType.ItemChanged OrElse e.ListChangedType = ListChangedType.Reset Then RefreshBindings()
+        End Sub
+
+        Private Sub SourcePositionChanged(sender As Object, e As EventArgs)
+            FollowPosition()
+            RefreshBindings()
         End Sub
 
         ' Mono maps the columns' DataPropertyName only when DataSource is set.
@@ -261,8 +271,8 @@ Namespace DevComponents.DotNetBar.Controls
         End Sub
 
         ''' <summary>The current row follows the BindingSource's position, also after the list changed.</summary>
-        Private Sub FollowPosition(sender As Object, e As EventArgs)
-            If _source Is Nothing OrElse _source.Position < 0 OrElse _source.Position >= Rows.Count Then Return
+        Private Sub FollowPosition()
+            If _source.Position < 0 OrElse _source.Position >= Rows.Count Then Return
             If CurrentRow IsNot Nothing AndAlso CurrentRow.Index = _source.Position Then Return
             For Each column As DataGridViewColumn In Columns
                 If column.Visible Then
@@ -276,12 +286,7 @@ Namespace DevComponents.DotNetBar.Controls
         ''' A row added with AddNew becomes current, as in .NET; Mono's BindingSource leaves the
         ''' position where it was.
         ''' </summary>
-        Private Sub MoveToAdded(sender As Object, e As ListChangedEventArgs)
-            ' Mono keeps a stale row when an added row is committed into its sorted place.
-            If Rows.Count <> _source.Count + If(AllowUserToAddRows, 1, 0) Then
-                Rebind(sender, e)
-                Return
-            End If
+        Private Sub MoveToAdded(e As ListChangedEventArgs)
             If e.ListChangedType <> ListChangedType.ItemAdded OrElse e.NewIndex < 0 OrElse e.NewIndex >= _source.Count Then Return
             Dim added As DataRowView = TryCast(_source(e.NewIndex), DataRowView)
             If added IsNot Nothing AndAlso added.IsNew Then _source.Position = e.NewIndex
@@ -291,9 +296,7 @@ Namespace DevComponents.DotNetBar.Controls
         ''' Bound controls show the current row again when it changed, as .NET's CurrencyManager
         ''' does; Mono leaves them stale, and EndEdit would write the stale text back.
         ''' </summary>
-        Private Sub RefreshBindings(sender As Object, e As EventArgs)
-            Dim changed As ListChangedEventArgs = TryCast(e, ListChangedEventArgs)
-            If changed IsNot Nothing AndAlso changed.ListChangedType <> ListChangedType.ItemChanged AndAlso changed.ListChangedType <> ListChangedType.Reset Then Return
+        Private Sub RefreshBindings()
             If _source.Position < 0 Then Return
             DevComponents.DotNetBar.BoundText.Reading = True
             Try
@@ -323,12 +326,16 @@ Namespace DevComponents.DotNetBar.Controls
         ''' </summary>
         Protected Overrides Sub OnColumnAdded(e As DataGridViewColumnEventArgs)
             MyBase.OnColumnAdded(e)
-            If e.Column.DefaultCellStyle.Font Is Nothing Then e.Column.DefaultCellStyle.Font = Font
+            GiveFont(e.Column)
         End Sub
 
         Protected Overrides Sub OnColumnDefaultCellStyleChanged(e As DataGridViewColumnEventArgs)
             MyBase.OnColumnDefaultCellStyleChanged(e)
-            If e.Column.DefaultCellStyle.Font Is Nothing Then e.Column.DefaultCellStyle.Font = Font
+            GiveFont(e.Column)
+        End Sub
+
+        Private Sub GiveFont(column As DataGridViewColumn)
+            If column.DefaultCellStyle.Font Is Nothing Then column.DefaultCellStyle.Font = Font
         End Sub
 
         ''' <summary>Selects every cell and, with row header selection, every row.</summary>

@@ -77,9 +77,8 @@ Public Module Articles
         ProgramDriver.Settle()
         Dim bs As BindingSource = Source(p)
         Return ProgramDriver.OnUi(Function()
-                                      Dim filter As String = bs.Filter
-                                      Dim all As DataRowView() = New DataView(Table, "", "", DataViewRowState.CurrentRows).Cast(Of DataRowView)().Concat(bs.List.Cast(Of DataRowView)()).Where(Function(v) CStr(If(IsDBNull(v("ArtNr")), "", v("ArtNr"))) = artNr).Select(Function(v) v).ToArray()
-                                      Return all.GroupBy(Function(v) v.Row).Select(Function(g) g.First()).ToArray()
+                                      Dim all As IEnumerable(Of DataRowView) = New DataView(Table, "", "", DataViewRowState.CurrentRows).Cast(Of DataRowView)().Concat(bs.List.Cast(Of DataRowView)())
+                                      Return all.Where(Function(v) CStr(If(IsDBNull(v("ArtNr")), "", v("ArtNr"))) = artNr).GroupBy(Function(v) v.Row).Select(Function(g) g.First()).ToArray()
                                   End Function)
     End Function
 
