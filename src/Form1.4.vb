@@ -280,7 +280,7 @@ Partial Public Class Form1
         Me.Cursor = Cursors.Default
     End Sub
     Private Sub ButtonItem9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem9.Click
-        Me.LB_LoginCtr.Text = DatabaseSQLCount(Me.Label_SQLTabelle.Text).ToString
+        Me.LB_LoginCtr.Text = DatabaseSQLCount(Me.Label_SQLTabelle.Text & "USR").ToString
     End Sub
 
     Private Sub ButtonItem_ListScanner_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonItem_ListScanner.Click

@@ -270,6 +270,10 @@ Partial Public Class Form1
 
     End Sub
     Private Sub ButtonItem_Einlagerung_Click(ByVal sender As System.Object, ByVal e As EventArgs) Handles ButtonItem_Einlagerung.Click
+        If DemoVersion And BindingSource1.Count >= Demo_Max Then
+            MessageBox.Show("Demoversion am Limit! Bitte upgraden Sie auf die Vollversion. Erlaubt max. Datensätze: " & Demo_Max.ToString, "Sorry!", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
         Action_Zugang()
     End Sub
     ''' <summary>

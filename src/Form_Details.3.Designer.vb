@@ -27,13 +27,6 @@ Partial Class Form_Details
     Friend WithEvents BT_Copy As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents BT_Paste As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents BT_find As DevComponents.DotNetBar.ButtonItem
-    Friend WithEvents BT_Bold As DevComponents.DotNetBar.ButtonItem
-    Friend WithEvents BT_Italic As DevComponents.DotNetBar.ButtonItem
-    Friend WithEvents BT_Underline As DevComponents.DotNetBar.ButtonItem
-    Friend WithEvents BT_Strike As DevComponents.DotNetBar.ButtonItem
-    Friend WithEvents BT_AlignLeft As DevComponents.DotNetBar.ButtonItem
-    Friend WithEvents BT_AlignCenter As DevComponents.DotNetBar.ButtonItem
-    Friend WithEvents BT_AlignRight As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents ComboBoxItem1 As DevComponents.DotNetBar.ComboBoxItem
     Friend WithEvents ComboBoxItem2 As DevComponents.DotNetBar.ComboBoxItem
     Friend WithEvents item_140 As DevComponents.DotNetBar.CustomizeItem

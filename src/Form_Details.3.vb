@@ -70,11 +70,6 @@ Partial Public Class Form_Details
         ExecuteCommand("bPaste", Nothing)
     End Sub
 
-    Private Sub BT_Format_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BT_Bold.Click, BT_Italic.Click, BT_Underline.Click, BT_Strike.Click, BT_AlignLeft.Click, BT_AlignCenter.Click, BT_AlignRight.Click
-        ' Each format button names its command in GlobalName, as the other editor buttons do.
-        ExecuteCommand(sender.GlobalName, Nothing)
-    End Sub
-
     Private Sub BT_find_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BT_find.Click
         ' InputBox returns an empty string on cancel, which skips the search; the current
         ' selection is offered as the default.

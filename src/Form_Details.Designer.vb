@@ -82,13 +82,6 @@ Partial Class Form_Details
         Me.BT_Copy = New DevComponents.DotNetBar.ButtonItem
         Me.BT_Paste = New DevComponents.DotNetBar.ButtonItem
         Me.BT_find = New DevComponents.DotNetBar.ButtonItem
-        Me.BT_Bold = New DevComponents.DotNetBar.ButtonItem
-        Me.BT_Italic = New DevComponents.DotNetBar.ButtonItem
-        Me.BT_Underline = New DevComponents.DotNetBar.ButtonItem
-        Me.BT_Strike = New DevComponents.DotNetBar.ButtonItem
-        Me.BT_AlignLeft = New DevComponents.DotNetBar.ButtonItem
-        Me.BT_AlignCenter = New DevComponents.DotNetBar.ButtonItem
-        Me.BT_AlignRight = New DevComponents.DotNetBar.ButtonItem
         Me.ComboBoxItem1 = New DevComponents.DotNetBar.ComboBoxItem
         Me.ComboBoxItem2 = New DevComponents.DotNetBar.ComboBoxItem
         Me.item_140 = New DevComponents.DotNetBar.CustomizeItem
@@ -1156,7 +1149,7 @@ Partial Class Form_Details
         Me.edit.DockSide = DevComponents.DotNetBar.eDockSide.Document
         Me.edit.Enabled = False
         Me.edit.Font = New System.Drawing.Font("Segoe UI", 9.0!)
-        Me.edit.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.BT_Undo, Me.BT_Cut, Me.BT_Copy, Me.BT_Paste, Me.BT_find, Me.BT_Bold, Me.BT_Italic, Me.BT_Underline, Me.BT_Strike, Me.BT_AlignLeft, Me.BT_AlignCenter, Me.BT_AlignRight, Me.ComboBoxItem1, Me.ComboBoxItem2, Me.item_140})
+        Me.edit.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.BT_Undo, Me.BT_Cut, Me.BT_Copy, Me.BT_Paste, Me.BT_find, Me.ComboBoxItem1, Me.ComboBoxItem2, Me.item_140})
         Me.edit.Location = New System.Drawing.Point(13, 3)
         Me.edit.Name = "edit"
         Me.edit.Size = New System.Drawing.Size(448, 28)
@@ -1217,50 +1210,6 @@ Partial Class Form_Details
         Me.BT_find.PopupAnimation = DevComponents.DotNetBar.ePopupAnimation.SystemDefault
         Me.BT_find.Shortcuts.Add(DevComponents.DotNetBar.eShortcut.CtrlF)
         Me.BT_find.Text = "&Find..."
-        '
-        'BT_Bold
-        '
-        Me.BT_Bold.BeginGroup = True
-        Me.BT_Bold.GlobalName = "bBold"
-        Me.BT_Bold.Name = "BT_Bold"
-        Me.BT_Bold.Text = "&Bold"
-        '
-        'BT_Italic
-        '
-        Me.BT_Italic.GlobalName = "bItalic"
-        Me.BT_Italic.Name = "BT_Italic"
-        Me.BT_Italic.Text = "&Italic"
-        '
-        'BT_Underline
-        '
-        Me.BT_Underline.GlobalName = "bUnderline"
-        Me.BT_Underline.Name = "BT_Underline"
-        Me.BT_Underline.Text = "U&nderline"
-        '
-        'BT_Strike
-        '
-        Me.BT_Strike.GlobalName = "bStrikethrough"
-        Me.BT_Strike.Name = "BT_Strike"
-        Me.BT_Strike.Text = "&Strikethrough"
-        '
-        'BT_AlignLeft
-        '
-        Me.BT_AlignLeft.BeginGroup = True
-        Me.BT_AlignLeft.GlobalName = "bAlignLeft"
-        Me.BT_AlignLeft.Name = "BT_AlignLeft"
-        Me.BT_AlignLeft.Text = "Align &Left"
-        '
-        'BT_AlignCenter
-        '
-        Me.BT_AlignCenter.GlobalName = "bAlignCenter"
-        Me.BT_AlignCenter.Name = "BT_AlignCenter"
-        Me.BT_AlignCenter.Text = "Align &Center"
-        '
-        'BT_AlignRight
-        '
-        Me.BT_AlignRight.GlobalName = "bAlignRight"
-        Me.BT_AlignRight.Name = "BT_AlignRight"
-        Me.BT_AlignRight.Text = "Align &Right"
         Me.BT_find.Tooltip = "Find text in active document"
         '
         'ComboBoxItem1

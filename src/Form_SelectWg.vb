@@ -6,9 +6,4 @@ Public Class Form_SelectWg
         Me.Close()
     End Sub
 
-    Private Sub Form_SelectWg_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' The callers only test ListBox1.SelectedIndex: closing without OK leaves no choice.
-        If Me.DialogResult <> Windows.Forms.DialogResult.OK Then ListBox1.SelectedIndex = -1
-    End Sub
-
 End Class

@@ -24,18 +24,21 @@ standin=$!
 export MELNETOR_SQL="Data Source=127.0.0.1,$port;Initial Catalog=lager;User ID=sa;Password=x"
 sleep 1
 # The program runs once per process: the main run, then runs that end the program.
+runs="exit openxml recent sql sqlexit sqllimit"
+parts=("$(for r in $runs; do printf -- '-notrait run=%s ' "$r"; done)")
+for r in $runs; do parts+=("-trait run=$r"); done
 : > /tmp/melnetor-tests.log
-for part in '-notrait run=exit -notrait run=sql -notrait run=sqlexit -notrait run=sqllimit' '-trait run=exit' '-trait run=sql' '-trait run=sqlexit' '-trait run=sqllimit'; do
+for part in "${parts[@]}"; do
   mono --debug "$runner" tests/MelneTor.Tests/bin/Debug/net48/MelneTor.Tests.dll -noappdomain -parallel none $part 2>&1 | tee -a /tmp/melnetor-tests.log
 done
 kill "$standin" 2>/dev/null
 [ -n "$xvfb" ] && kill "$xvfb" 2>/dev/null
 # The runner's summary decides: Mono may still crash while it finalizes forms at exit.
-python3 - <<'PY'
-import re, sys
+PARTS=${#parts[@]} python3 - <<'PY'
+import os, re, sys
 text = open('/tmp/melnetor-tests.log', encoding='utf-8', errors='replace').read()
 m = re.findall(r'Total: (\d+), Errors: (\d+), Failed: (\d+), Skipped: (\d+)', text)
-total, errors, failed, skipped = [sum(int(x[i]) for x in m) for i in range(4)] if len(m) == 5 else (0, 1, 0, 0)
+total, errors, failed, skipped = [sum(int(x[i]) for x in m) for i in range(4)] if len(m) == int(os.environ['PARTS']) else (0, 1, 0, 0)
 print(f'{total - errors - failed - skipped} passed, {failed + errors} failed, {skipped} skipped')
 sys.exit(0 if total > 0 and failed + errors == 0 else 1)
 PY

@@ -70,9 +70,6 @@ Namespace DevComponents.DotNetBar.Controls
         Private _first, _previous, _next, _last, _addNew, _delete As ButtonItem
         Private _position As TextBoxItem
 
-        Public Sub New()
-        End Sub
-
         Public Sub New(container As IContainer)
             container?.Add(Me)
         End Sub

@@ -175,9 +175,19 @@ Namespace DevComponents.DotNetBar.Controls
         End Sub
     End Class
 
+    ''' <summary>A combo box; in an owner-draw mode it draws its items' text, as DotNetBar does.</summary>
     Public Class ComboBoxEx
         Inherits ComboBox
         Public Property Style As eDotNetBarStyle
+
+        Protected Overrides Sub OnDrawItem(e As DrawItemEventArgs)
+            e.DrawBackground()
+            If e.Index >= 0 AndAlso e.Index < Items.Count Then
+                TextRenderer.DrawText(e.Graphics, GetItemText(Items(e.Index)), e.Font, e.Bounds, e.ForeColor, TextFormatFlags.Left Or TextFormatFlags.VerticalCenter)
+            End If
+            e.DrawFocusRectangle()
+            MyBase.OnDrawItem(e)
+        End Sub
     End Class
 
     ''' <summary>A panel that shows its Text as a caption band above its controls.</summary>
@@ -238,22 +248,53 @@ Namespace DevComponents.DotNetBar.Controls
                 RemoveHandler _source.DataSourceChanged, AddressOf Rebind
                 RemoveHandler _source.ListChanged, AddressOf SourceListChanged
                 RemoveHandler _source.PositionChanged, AddressOf SourcePositionChanged
+                RemoveHandler _source.CurrencyManager.Bindings.CollectionChanged, AddressOf BindingsChanged
             End If
             _source = TryCast(DataSource, BindingSource)
             If _source IsNot Nothing Then
                 AddHandler _source.DataSourceChanged, AddressOf Rebind
                 AddHandler _source.ListChanged, AddressOf SourceListChanged
                 AddHandler _source.PositionChanged, AddressOf SourcePositionChanged
+                AddHandler _source.CurrencyManager.Bindings.CollectionChanged, AddressOf BindingsChanged
             End If
         End Sub
 
+        ''' <summary>
+        ''' An empty text leaves a DBNull value as it is: Mono validates every bound control when
+        ''' its form closes (.NET only the active one), and each would write "" over DBNull.
+        ''' </summary>
+        Private Sub BindingsChanged(sender As Object, e As CollectionChangeEventArgs)
+            For Each b As Binding In _source.CurrencyManager.Bindings
+                RemoveHandler b.Parse, AddressOf KeepNull
+                AddHandler b.Parse, AddressOf KeepNull
+            Next
+        End Sub
+
+        Private Shared Sub KeepNull(sender As Object, e As ConvertEventArgs)
+            Dim b As Binding = DirectCast(sender, Binding)
+            Dim field As PropertyDescriptor = b.BindingManagerBase.GetItemProperties().Find(b.BindingMemberInfo.BindingField, True)
+            If "".Equals(e.Value) AndAlso field IsNot Nothing AndAlso IsDBNull(field.GetValue(b.BindingManagerBase.Current)) Then e.Value = DBNull.Value
+        End Sub
+
+        Private _movedCurrent As DataRowView
+
         Private Sub SourceListChanged(sender As Object, e As ListChangedEventArgs)
+            ' A current row that the list moves (an added row committed into its sorted place)
+            ' stays current, as .NET's CurrencyManager keeps it; Mono's keeps the index, and shifts
+            ' it once more on the ItemAdded that Mono's DataView sends right after the move.
+            Dim moved As DataRowView = _movedCurrent
+            _movedCurrent = Nothing
+            If e.ListChangedType = ListChangedType.ItemMoved AndAlso e.OldIndex = _source.Position Then
+                _movedCurrent = TryCast(_source(e.NewIndex), DataRowView)
+                moved = _movedCurrent
+            End If
             ' Mono keeps a stale row when an added row is committed into its sorted place.
             If Rows.Count <> _source.Count + If(AllowUserToAddRows, 1, 0) Then
                 Rebind(sender, e)
             Else
                 MoveToAdded(e)
             End If
+            If moved IsNot Nothing Then _source.Position = _source.IndexOf(moved)
             FollowPosition()
             If e.ListChangedType = ListChangedType.ItemChanged OrElse e.ListChangedType = ListChangedType.Reset Then RefreshBindings()
         End Sub
@@ -261,6 +302,33 @@ Namespace DevComponents.DotNetBar.Controls
         Private Sub SourcePositionChanged(sender As Object, e As EventArgs)
             FollowPosition()
             RefreshBindings()
+        End Sub
+
+        ''' <summary>
+        ''' An added row that is still pending is committed before the current cell moves to
+        ''' another row: Mono's grid commits it in the middle of the move, and the row, sorted into
+        ''' its place, leaves the rest of the move on rows that are gone.
+        ''' </summary>
+        Protected Overrides Function SetCurrentCellAddressCore(columnIndex As Integer, rowIndex As Integer, setAnchorCellAddress As Boolean, validateCurrentCell As Boolean, throughMouseClick As Boolean) As Boolean
+            If _source IsNot Nothing AndAlso _source.Position >= 0 AndAlso rowIndex <> _source.Position Then
+                Dim pending As DataRowView = TryCast(_source.Current, DataRowView)
+                If pending IsNot Nothing AndAlso pending.IsNew Then _source.EndEdit()
+            End If
+            Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+        End Function
+
+        ''' <summary>A click on a row header makes its row current, as in .NET; Mono only selects it.</summary>
+        Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
+            Dim hit As HitTestInfo = HitTest(e.X, e.Y)
+            If hit.Type = DataGridViewHitTestType.RowHeader AndAlso (CurrentRow Is Nothing OrElse CurrentRow.Index <> hit.RowIndex) Then MoveToRow(hit.RowIndex)
+            MyBase.OnMouseDown(e)
+        End Sub
+
+        ''' <summary>A double-click on a row header raises RowHeaderMouseDoubleClick, as in .NET; Mono raises it nowhere.</summary>
+        Protected Overrides Sub OnMouseDoubleClick(e As MouseEventArgs)
+            MyBase.OnMouseDoubleClick(e)
+            Dim hit As HitTestInfo = HitTest(e.X, e.Y)
+            If hit.Type = DataGridViewHitTestType.RowHeader Then OnRowHeaderMouseDoubleClick(New DataGridViewCellMouseEventArgs(-1, hit.RowIndex, e.X - hit.ColumnX, e.Y - hit.RowY, e))
         End Sub
 
         ' Mono maps the columns' DataPropertyName only when DataSource is set.
@@ -274,9 +342,13 @@ Namespace DevComponents.DotNetBar.Controls
         Private Sub FollowPosition()
             If _source.Position < 0 OrElse _source.Position >= Rows.Count Then Return
             If CurrentRow IsNot Nothing AndAlso CurrentRow.Index = _source.Position Then Return
+            MoveToRow(_source.Position)
+        End Sub
+
+        Private Sub MoveToRow(index As Integer)
             For Each column As DataGridViewColumn In Columns
                 If column.Visible Then
-                    CurrentCell = Rows(_source.Position).Cells(column.Index)
+                    CurrentCell = Rows(index).Cells(column.Index)
                     Return
                 End If
             Next
@@ -321,21 +393,22 @@ Namespace DevComponents.DotNetBar.Controls
         End Sub
 
         ''' <summary>
-        ''' A column's style gets the grid's font where it has none: Mono's InheritedStyle does not
-        ''' take it from the grid as .NET does.
+        ''' A column's style gets the grid's font and fore colour where it has none: Mono's
+        ''' InheritedStyle does not take them from the grid as .NET does.
         ''' </summary>
         Protected Overrides Sub OnColumnAdded(e As DataGridViewColumnEventArgs)
             MyBase.OnColumnAdded(e)
-            GiveFont(e.Column)
+            GiveStyle(e.Column)
         End Sub
 
         Protected Overrides Sub OnColumnDefaultCellStyleChanged(e As DataGridViewColumnEventArgs)
             MyBase.OnColumnDefaultCellStyleChanged(e)
-            GiveFont(e.Column)
+            GiveStyle(e.Column)
         End Sub
 
-        Private Sub GiveFont(column As DataGridViewColumn)
+        Private Sub GiveStyle(column As DataGridViewColumn)
             If column.DefaultCellStyle.Font Is Nothing Then column.DefaultCellStyle.Font = Font
+            If column.DefaultCellStyle.ForeColor.IsEmpty Then column.DefaultCellStyle.ForeColor = DefaultCellStyle.ForeColor
         End Sub
 
         ''' <summary>Selects every cell and, with row header selection, every row.</summary>

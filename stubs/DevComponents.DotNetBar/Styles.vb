@@ -210,12 +210,6 @@ Namespace DevComponents.DotNetBar.Metro.ColorTables
     End Class
 End Namespace
 
-Namespace DevComponents.DotNetBar.Rendering
-    ''' <summary>Only imported by the project; the stand-in renders with WinForms.</summary>
-    Public Class RenderingPlaceholder
-    End Class
-End Namespace
-
 Namespace DevComponents.Editors
     Public Enum eHorizontalAlignment
         Left

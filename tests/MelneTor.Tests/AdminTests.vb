@@ -7,16 +7,6 @@ Public Class AdminTests
         Me.P = p
     End Sub
 
-    ''' <summary>Answers VB's InputBox with a text.</summary>
-    Private Sub AnswerInputBox(text As String)
-        Dim box As Form = ProgramDriver.WaitForm(Function(f) f.GetType() Is GetType(Form))
-        ProgramDriver.OnUi(Sub()
-                               ProgramDriver.AllControls(box).OfType(Of TextBox)().First().Text = text
-                               ProgramDriver.AllControls(box).OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "OK").PerformClick()
-                           End Sub)
-        ProgramDriver.WaitGone(box)
-    End Sub
-
     <Fact>
     Public Sub EditCell_AfterAdminUnlocksGrid_KeepsArrivalText()
         Seed(P, "A1|Eins|5")
@@ -136,13 +126,25 @@ Public Class SetupAndInfoTests
     End Sub
 
     <Fact>
-    Public Sub PrintPreview_ShowsTheTablePages()
+    Public Sub PrintPreview_ShowsTheTablePagesWithColumnTitles()
         Seed(P, "A1|Eins|5", "A2|Zwei|3")
         ProgramDriver.ClickItem(P.Main, "BT_PagePreview")
         Dim preview As PrintPreviewDialog = DirectCast(ProgramDriver.WaitForm(Function(f) TypeOf f Is PrintPreviewDialog), PrintPreviewDialog)
         ' The preview control renders the document's pages when it first paints.
         Dim pageInfos As Reflection.FieldInfo = GetType(PrintPreviewControl).GetField("page_infos", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         ProgramDriver.WaitUntil(Function() If(DirectCast(pageInfos.GetValue(preview.PrintPreviewControl), Array)?.Length, 0) >= 1)
+        Dim page As Bitmap = ProgramDriver.OnUi(Function() New Bitmap(DirectCast(pageInfos.GetValue(preview.PrintPreviewControl), Drawing.Printing.PreviewPageInfo())(0).Image))
+        ' The column headers are a light grey band; their titles are dark marks in it, beside the
+        ' column borders that cross the whole band.
+        Dim bits As Imaging.BitmapData = page.LockBits(New Rectangle(Point.Empty, page.Size), Imaging.ImageLockMode.ReadOnly, Imaging.PixelFormat.Format32bppArgb)
+        Dim pixels(page.Width * page.Height - 1) As Integer
+        Runtime.InteropServices.Marshal.Copy(bits.Scan0, pixels, 0, pixels.Length)
+        page.UnlockBits(bits)
+        Dim w As Integer = page.Width
+        Dim dark As Func(Of Integer, Integer, Boolean) = Function(x, y) Color.FromArgb(pixels(y * w + x)).GetBrightness() < 0.5F
+        Dim band As Integer() = Enumerable.Range(0, page.Height).Where(Function(y) Enumerable.Range(0, w).Count(Function(x) pixels(y * w + x) = Color.LightGray.ToArgb()) > w \ 4).ToArray()
+        Assert.NotEmpty(band)
+        Assert.Contains(Enumerable.Range(0, w), Function(x) band.Any(Function(y) dark(x, y)) AndAlso Not band.All(Function(y) dark(x, y)))
         ProgramDriver.Later(Sub() preview.Close())
         ProgramDriver.WaitGone(preview)
     End Sub

@@ -65,7 +65,7 @@ Public Module Articles
                                    If f.Length > 3 AndAlso f(3) <> "" Then r("ItemLocation") = f(3)
                                    If f.Length > 4 AndAlso f(4) <> "" Then r("ItemGroup") = f(4)
                                    If f.Length > 5 AndAlso f(5) <> "" Then r("Unit") = f(5)
-                                   r("ApproachDT") = New Date(2026, 12, 1).AddDays(n)
+                                   r("ApproachDT") = Today.AddDays(n)
                                    Table.Rows.Add(r)
                                Next
                                bs.Position = 0
@@ -110,6 +110,30 @@ Public Module Articles
                                    r.Selected = True
                                Next
                            End Sub)
+    End Sub
+
+    ''' <summary>Clicks (clicks = 2: double-clicks) an article's cell in a column, or its row header without a column.</summary>
+    Public Sub ClickCell(p As ProgramRun, artNr As String, Optional column As String = Nothing, Optional clicks As Integer = 1)
+        Dim g As DataGridView = p.Grid
+        ProgramDriver.Settle()
+        Dim at As Point = ProgramDriver.OnUi(Function()
+                                                 Dim row As Integer = g.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells("ArtNr").Value) = artNr).Index
+                                                 Dim box As Rectangle = g.GetRowDisplayRectangle(row, False)
+                                                 If column IsNot Nothing Then box = g.GetCellDisplayRectangle(g.Columns(column).Index, row, False) Else box.Width = g.RowHeadersWidth
+                                                 Return New Point(box.X + box.Width \ 2, box.Y + box.Height \ 2)
+                                             End Function)
+        ProgramDriver.MouseClick(g, at, clicks)
+        ProgramDriver.Settle()
+    End Sub
+
+    ''' <summary>Answers VB's InputBox with a text.</summary>
+    Public Sub AnswerInputBox(text As String)
+        Dim box As Form = ProgramDriver.WaitForm(Function(f) f.GetType() Is GetType(Form))
+        ProgramDriver.OnUi(Sub()
+                               ProgramDriver.AllControls(box).OfType(Of TextBox)().First().Text = text
+                               ProgramDriver.AllControls(box).OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "OK").PerformClick()
+                           End Sub)
+        ProgramDriver.WaitGone(box)
     End Sub
 
     ''' <summary>Waits for the input box, types the text and presses OK.</summary>

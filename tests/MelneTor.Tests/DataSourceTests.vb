@@ -1,95 +1,62 @@
-''' <summary>Job 2: the data source dialog, shown as Form1_Shown shows it.</summary>
-<Collection("program")>
+''' <summary>
+''' Job 2: an existing or a recent XML file, chosen in the data source dialog that Form1_Shown
+''' shows at start. The program ends with each, so each runs in a process of its own.
+''' </summary>
 Public Class DataSourceTests
-    Private ReadOnly P As RunningProgram
 
-    Public Sub New(p As RunningProgram)
-        Me.P = p
-    End Sub
-
-    Private Function WriteArticleFile(name As String, artNr As String) As String
-        Dim target As String = Path.Combine(P.Folder, name)
-        Dim articles As DataTable = ProgramDriver.OnUi(Function() Table.Clone())
-        Dim r As DataRow = articles.NewRow()
-        r("Idx") = "X-" & artNr
-        r("ArtNr") = artNr
-        articles.Rows.Add(r)
-        articles.WriteXml(target)
+    ''' <summary>An article file as the program writes it, holding one article.</summary>
+    Private Shared Function WriteArticleFile(folder As String, name As String, artNr As String) As String
+        Dim target As String = Path.Combine(folder, name)
+        File.WriteAllText(target, "<NewDataSet><Table1><Idx>X-" & artNr & "</Idx><ArtNr>" & artNr & "</ArtNr></Table1></NewDataSet>")
         Return target
     End Function
 
-    Private Function ShowLogin() As Form
-        ProgramDriver.Later(Sub() Call New MelneTor.FormLogin().ShowDialog())
-        Dim login As Form = ProgramDriver.WaitForm(Of MelneTor.FormLogin)()
-        ProgramDriver.ClickItem(login, "SuperTabItem2")
-        Return login
+    Private Shared Function Connection(p As ProgramRun) As String
+        Return ProgramDriver.OnUi(Function() ProgramDriver.Item(p.Main, "Label_Connection").Text)
     End Function
 
-    <Fact>
+    <Fact, Trait("run", "openxml")>
     Public Sub OpenXmlFile_ReadsItsArticlesAndConnectsToIt()
-        Seed(P)
-        Dim xmlFile As String = WriteArticleFile("andere.xml", "O1")
-        Dim connection As ToolStripItem = ProgramDriver.Item(P.Main, "Label_Connection")
-        Dim before As String = ProgramDriver.OnUi(Function() connection.Text)
+        Dim xmlFile As String = Nothing
+        Dim p As New RunningProgram(Sub(folder) xmlFile = WriteArticleFile(folder, "andere.xml", "O1"),
+                                    Sub(login)
+                                        ProgramDriver.ClickButton(login, "ButtonX3")
+                                        ProgramDriver.AnswerFileDialog(xmlFile)
+                                    End Sub)
         Try
-            Dim login As Form = ShowLogin()
-            ProgramDriver.ClickButton(login, "ButtonX3")
-            ProgramDriver.AnswerFileDialog(xmlFile)
-            ProgramDriver.WaitGone(login)
-            Assert.Equal({"O1"}, Shown(P))
-            Assert.Equal(xmlFile, ProgramDriver.OnUi(Function() connection.Text))
+            Assert.Equal({"O1"}, Shown(p))
+            Assert.Equal(xmlFile, Connection(p))
         Finally
-            ProgramDriver.OnUi(Sub() connection.Text = before)
+            p.Dispose()
         End Try
     End Sub
 
-    <Fact>
-    Public Sub ConnectionList_EditedAndSavedToSqlConnectionIni()
-        Seed(P)
-        File.WriteAllLines("SQLConnection.ini", {"Data Source=127.0.0.1,1;Initial Catalog=alt"})
-        Try
-            ProgramDriver.Later(Sub() Call New MelneTor.FormLogin().ShowDialog())
-            Dim login As Form = ProgramDriver.WaitForm(Of MelneTor.FormLogin)()
-            ProgramDriver.ClickButton(login, "ButtonX1")
-            Dim edit As Form = ProgramDriver.WaitForm(Of MelneTor.Form_ChangeINI)()
-            Assert.StartsWith("Data Source=127.0.0.1,1;Initial Catalog=alt", CStr(ProgramDriver.Prop(edit, "TextBox1", "Text")))
-            ProgramDriver.SetText(edit, "TextBox1", "Data Source=127.0.0.1,2;Initial Catalog=neu" & vbNewLine & vbNewLine & "Data Source=127.0.0.1,3;Initial Catalog=zwei")
-            ProgramDriver.OnUi(Sub() ProgramDriver.Find(Of CheckBox)(edit, "CheckBox_Save").Checked = True)
-            ProgramDriver.ClickButton(edit, "ButtonX_Exit")
-            Assert.Contains("SQL Connection File gespeichert", ProgramDriver.Answer(DialogResult.OK))
-            Dim list As ListBox = ProgramDriver.Find(Of ListBox)(login, "ListBox1")
-            Assert.Equal(2, ProgramDriver.OnUi(Function() list.Items.Count))
-            Assert.Equal({"Data Source=127.0.0.1,2;Initial Catalog=neu", "Data Source=127.0.0.1,3;Initial Catalog=zwei"}, File.ReadAllLines("SQLConnection.ini").Where(Function(l) l <> "").ToArray())
-            ProgramDriver.Later(Sub() login.Close())
-            ProgramDriver.WaitGone(login)
-        Finally
-            File.Delete("SQLConnection.ini")
-        End Try
-    End Sub
-
-    <Fact>
+    <Fact, Trait("run", "recent")>
     Public Sub RecentFile_MissingOneIsOfferedForRemoval_ExistingOneOpens()
-        Seed(P)
-        Dim xmlFile As String = WriteArticleFile("zuletzt.xml", "R1")
-        Dim missing As String = Path.Combine(P.Folder, "weg.xml")
-        File.WriteAllLines(Path.Combine(Application.UserAppDataPath, "Recent_Files_List.txt"), {missing, xmlFile})
-        Dim connection As ToolStripItem = ProgramDriver.Item(P.Main, "Label_Connection")
-        Dim before As String = ProgramDriver.OnUi(Function() connection.Text)
+        Dim xmlFile As String = Nothing
+        Dim question As String = Nothing
+        Dim left As String() = Nothing
+        Dim p As New RunningProgram(Sub(folder)
+                                        xmlFile = WriteArticleFile(folder, "zuletzt.xml", "R1")
+                                        File.WriteAllLines(Path.Combine(Application.UserAppDataPath, "Recent_Files_List.txt"), {Path.Combine(folder, "weg.xml"), xmlFile})
+                                    End Sub,
+                                    Sub(login)
+                                        Dim recent As ListBox = ProgramDriver.Find(Of ListBox)(login, "ListBox_XMLFile")
+                                        ProgramDriver.WaitUntil(Function() recent.Items.Count = 2)
+                                        ProgramDriver.OnUi(Sub() recent.SelectedIndex = 0)
+                                        ProgramDriver.ClickButton(login, "ButtonX4")
+                                        question = ProgramDriver.Answer(DialogResult.Yes)
+                                        left = ProgramDriver.OnUi(Function() recent.Items.Cast(Of String)().ToArray())
+                                        ProgramDriver.OnUi(Sub() recent.SelectedIndex = 0)
+                                        ProgramDriver.Raise(recent, "OnDoubleClick", EventArgs.Empty)
+                                    End Sub)
         Try
-            Dim login As Form = ShowLogin()
-            Dim recent As ListBox = ProgramDriver.Find(Of ListBox)(login, "ListBox_XMLFile")
-            ProgramDriver.WaitUntil(Function() recent.Items.Count = 2)
-            ProgramDriver.OnUi(Sub() recent.SelectedIndex = 0)
-            ProgramDriver.ClickButton(login, "ButtonX4")
-            Assert.Contains("Markierte Datei existiert nicht", ProgramDriver.Answer(DialogResult.Yes))
-            Assert.Equal({xmlFile}, ProgramDriver.OnUi(Function() recent.Items.Cast(Of String)().ToArray()))
-            ProgramDriver.OnUi(Sub() recent.SelectedIndex = 0)
-            ProgramDriver.Raise(recent, "OnDoubleClick", EventArgs.Empty)
-            ProgramDriver.WaitGone(login)
-            Assert.Equal({"R1"}, Shown(P))
-            Assert.Equal(xmlFile, ProgramDriver.OnUi(Function() connection.Text))
+            Assert.Contains("Markierte Datei existiert nicht", question)
+            Assert.Equal({xmlFile}, left)
+            Assert.Equal({"R1"}, Shown(p))
+            Assert.Equal(xmlFile, Connection(p))
         Finally
-            ProgramDriver.OnUi(Sub() connection.Text = before)
+            p.Dispose()
         End Try
     End Sub
 End Class

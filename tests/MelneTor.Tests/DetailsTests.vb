@@ -44,7 +44,9 @@ Public Class DetailsTests
         Type(details, "TB_charge", "C-7")
         Close(details)
         Assert.Equal("C-7", Value(P, "A1", "Charge"))
-        Assert.Equal("", If(TryCast(Value(P, "A1", "LockState"), String), ""))
+        Assert.True(IsDBNull(Value(P, "A1", "LockState")))
+        ProgramDriver.ClickItem(P.Main, "BT_showlock")
+        Assert.Empty(Shown(P))
     End Sub
 
     <Fact>
@@ -89,27 +91,28 @@ Public Class DetailsTests
     End Sub
 
     <Fact>
-    Public Sub Details_NoteEditorFormatsSelection()
-        Seed(P, "A1|Schraube|5")
-        Dim details As Form = OpenDetails("A1")
-        Dim note As RichTextBox = ProgramDriver.Find(Of RichTextBox)(details, "rtfText")
+    Public Sub RowHeaderDoubleClick_OpensThatArticle_DropDownsDrawTheirItems()
+        Seed(P, "A1|Schraube|5", "A2|Mutter|3")
+        SelectRows(P, "A1")
+        Dim places As ListBox = ProgramDriver.Find(Of ListBox)(P.Main, "ListBoxLagerorte")
         ProgramDriver.OnUi(Sub()
-                               note.Text = "Hallo Welt"
-                               note.Select(6, 4)
+                               places.Items.Clear()
+                               places.Items.AddRange({"Regal1", "Regal2"})
                            End Sub)
-        For Each button As String In {"BT_Bold", "BT_Italic", "BT_Underline", "BT_Strike", "BT_AlignCenter"}
-            ProgramDriver.ClickItem(details, button)
-        Next
-        ProgramDriver.Settle()
-        Dim font As Font = ProgramDriver.OnUi(Function() note.SelectionFont)
-        Assert.True(font.Bold AndAlso font.Italic AndAlso font.Underline AndAlso font.Strikeout)
-        Assert.Equal(HorizontalAlignment.Center, ProgramDriver.OnUi(Function() note.SelectionAlignment))
-        ProgramDriver.ClickItem(details, "BT_Bold")
-        ProgramDriver.Settle()
-        Assert.False(ProgramDriver.OnUi(Function() note.SelectionFont.Bold))
-        Dim combo As ToolStripComboBox = DirectCast(ProgramDriver.Item(details, "ComboBoxItem2"), ToolStripComboBox)
-        ProgramDriver.OnUi(Sub() combo.SelectedItem = "14")
-        Assert.Equal(14.0F, ProgramDriver.OnUi(Function() note.Font.Size))
+        ClickCell(P, "A2", clicks:=2)
+        Dim details As Form = ProgramDriver.WaitForm(Of MelneTor.Form_Details)()
+        Assert.Equal("A2", ProgramDriver.Prop(details, "TB_artnr", "Text"))
+        Dim combo As ComboBox = ProgramDriver.Find(Of ComboBox)(details, "CB_Location")
+        Using page As New Bitmap(100, 20)
+            ProgramDriver.OnUi(Sub()
+                                   Using g As Graphics = Graphics.FromImage(page)
+                                       g.Clear(Color.White)
+                                       Dim e As New DrawItemEventArgs(g, combo.Font, New Rectangle(0, 0, 100, 20), 1, DrawItemState.None)
+                                       GetType(ComboBox).GetMethod("OnDrawItem", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(combo, {e})
+                                   End Using
+                               End Sub)
+            Assert.True(Enumerable.Range(0, 100).Any(Function(x) page.GetPixel(x, 10).GetBrightness() < 0.5F), "no item text drawn")
+        End Using
         Close(details)
     End Sub
 

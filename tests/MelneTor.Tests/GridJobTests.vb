@@ -29,13 +29,40 @@ Public Class GridJobTests
         Assert.Equal(1, ProgramDriver.OnUi(Function() Table.Rows.Count))
     End Sub
 
-    <Fact>
-    Public Sub NewArticle_DemoStopsAtTwelveRecords()
+    <Theory>
+    <InlineData("BindingNavigatorAddNewItem")>
+    <InlineData("ButtonItem_Einlagerung")>
+    Public Sub NewArticleAndArrival_DemoStopAtTwelveRecords(item As String)
         Seed(P, Enumerable.Range(1, 12).Select(Function(i) "D" & i).ToArray())
-        ProgramDriver.ClickItem(P.Main, "BindingNavigatorAddNewItem")
+        ProgramDriver.ClickItem(P.Main, item)
         Assert.Contains("Erlaubt max. Datensätze: 12", ProgramDriver.Answer(DialogResult.OK))
         ProgramDriver.Settle()
         Assert.Equal(12, ProgramDriver.OnUi(Function() Table.Rows.Count))
+    End Sub
+
+    <Fact>
+    Public Sub NewArticle_ThenClickOnAnotherRow_KeepsTheArticle()
+        Seed(P, "A1|Eins|5", "A2|Zwei|3")
+        ProgramDriver.ClickItem(P.Main, "BindingNavigatorAddNewItem")
+        AnswerInput("N1")
+        ClickCell(P, "A2", "ArtText")
+        Assert.Equal({"A1", "A2", "N1"}, Shown(P).OrderBy(Function(nr) nr))
+        Dim g As DataGridView = P.Grid
+        Dim bs As BindingSource = Source(P)
+        Assert.Equal(ProgramDriver.OnUi(Function() g.CurrentRow.Cells("ArtNr").Value), ProgramDriver.OnUi(Function() DirectCast(bs.Current, DataRowView)("ArtNr")))
+    End Sub
+
+    <Fact>
+    Public Sub NewArticle_ThenDetails_ShowsTheNewArticle()
+        Seed(P, "A1|Eins|5", "A2|Zwei|3")
+        ProgramDriver.ClickItem(P.Main, "BindingNavigatorAddNewItem")
+        AnswerInput("N1")
+        ProgramDriver.ClickButton(P.Main, "BT_Details")
+        Dim details As Form = ProgramDriver.WaitForm(Of MelneTor.Form_Details)()
+        Assert.Equal("N1", ProgramDriver.Prop(details, "TB_artnr", "Text"))
+        ProgramDriver.ClickButton(details, "ButtonX_Exit")
+        ProgramDriver.WaitGone(details)
+        Assert.Equal("Zwei", Value(P, "A2", "ArtText"))
     End Sub
 
     <Fact>

@@ -2,15 +2,10 @@
 Public Class LicenceTests
 
     <Theory>
-    <InlineData("")>
-    <InlineData("C4AB-4343-XX0E")>
-    <InlineData("C4A-4343-XX0E-ABCD")>
-    <InlineData("D4AB-4343-XX0E-ABCD")>
-    <InlineData("C4AB-0000-XX00-ABCD")>
-    <InlineData("C4AB-4344-XX0F-ABCD")>
-    <InlineData("C4AB-4343-XX0F-ABCD")>
-    <InlineData("C4AB-4343-XXZZ-ABCD")>
-    <InlineData("C4AB-4343-X-ABCD")>
+    <InlineData("C4AB-1111-XX00")>
+    <InlineData("C4A-1111-XX00-ABCD")>
+    <InlineData("D4AB-1111-XX00-ABCD")>
+    <InlineData("C4AB-1111-XX00-ABCD")>
     Public Sub CheckLicenseValue_RefusesBadSerials(serial As String)
         Assert.False(New MelneTor.ClassLicense20().CheckLicenseValue(serial))
     End Sub

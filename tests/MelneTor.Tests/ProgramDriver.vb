@@ -201,6 +201,21 @@ Public NotInheritable Class ProgramDriver
         Later(Sub() m.Invoke(target, {args}))
     End Sub
 
+    ''' <summary>
+    ''' Clicks a control at a point with the left button (clicks = 2: a double-click), raising its
+    ''' mouse events in the order that a click sends them.
+    ''' </summary>
+    Public Shared Sub MouseClick(target As Control, at As Point, Optional clicks As Integer = 1)
+        Later(Sub()
+                  For n As Integer = 1 To clicks
+                      Dim e As New MouseEventArgs(MouseButtons.Left, n, at.X, at.Y, 0)
+                      For Each onMethod As String In If(n = 1, {"OnMouseDown", "OnClick", "OnMouseClick", "OnMouseUp"}, {"OnMouseDown", "OnDoubleClick", "OnMouseDoubleClick", "OnMouseUp"})
+                          target.GetType().GetMethod(onMethod, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {GetType(MouseEventArgs)}, Nothing).Invoke(target, {e})
+                      Next
+                  Next
+              End Sub)
+    End Sub
+
     Public Shared Sub ClickButton(form As Form, name As String)
         Dim b As Control = Find(Of Control)(form, name)
         Later(Sub() DirectCast(b, Button).PerformClick())

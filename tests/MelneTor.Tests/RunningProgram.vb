@@ -14,8 +14,11 @@ Public Class RunningProgram
         Me.New(Nothing)
     End Sub
 
-    ''' <summary>Starts the program after prepare has put files into the (new) folder.</summary>
-    Friend Sub New(prepare As Action(Of String))
+    ''' <summary>
+    ''' Starts the program after prepare has put files into the (new) folder; chooseSource answers
+    ''' the data source dialog on its XML tab (without it: a new XML file).
+    ''' </summary>
+    Friend Sub New(prepare As Action(Of String), Optional chooseSource As Action(Of Form) = Nothing)
         Directory.CreateDirectory(Folder)
         XmlFile = Path.Combine(Folder, "lager.xml")
         prepare?.Invoke(Folder)
@@ -37,8 +40,12 @@ Public Class RunningProgram
 
         Dim login As Form = ProgramDriver.WaitForm(Of MelneTor.FormLogin)()
         ProgramDriver.ClickItem(login, "SuperTabItem2")
-        ProgramDriver.ClickButton(login, "ButtonX4_NewFile")
-        ProgramDriver.AnswerFileDialog(XmlFile)
+        If chooseSource Is Nothing Then
+            ProgramDriver.ClickButton(login, "ButtonX4_NewFile")
+            ProgramDriver.AnswerFileDialog(XmlFile)
+        Else
+            chooseSource(login)
+        End If
         ProgramDriver.WaitGone(login)
         ProgramDriver.Settle()
     End Sub

@@ -40,12 +40,16 @@ End Module
 
 ''' <summary>
 ''' One run of the program in SQL mode against the stand-in (trait run=sql): a user name, then
-''' the connection string from SQLConnection.ini (an empty selection warns first) and table Lager.
+''' the connection string from SQLConnection.ini (an empty selection warns first; the list is
+''' edited and saved with a second entry) and table Lager.
 ''' </summary>
 Public Class SqlProgram
     Inherits ProgramRun
 
     Public ReadOnly EmptySelectionWarning As String
+    Public ReadOnly ListShownForEdit As String
+    Public ReadOnly ListSavedNotice As String
+    Public Const SecondConnection As String = "Data Source=127.0.0.1,3;Initial Catalog=zwei"
 
     Public Sub New()
         Me.New(Nothing)
@@ -66,6 +70,13 @@ Public Class SqlProgram
         Dim login As Form = ProgramDriver.WaitForm(Of MelneTor.FormLogin)()
         ProgramDriver.ClickButton(login, "ButtonX_connectsql")
         EmptySelectionWarning = ProgramDriver.Answer(DialogResult.OK)
+        ProgramDriver.ClickButton(login, "ButtonX1")
+        Dim edit As Form = ProgramDriver.WaitForm(Of MelneTor.Form_ChangeINI)()
+        ListShownForEdit = CStr(ProgramDriver.Prop(edit, "TextBox1", "Text"))
+        ProgramDriver.SetText(edit, "TextBox1", Db.ConnectionString & vbNewLine & vbNewLine & SecondConnection)
+        ProgramDriver.OnUi(Sub() ProgramDriver.Find(Of CheckBox)(edit, "CheckBox_Save").Checked = True)
+        ProgramDriver.ClickButton(edit, "ButtonX_Exit")
+        ListSavedNotice = ProgramDriver.Answer(DialogResult.OK)
         ProgramDriver.SetText(login, "TextBoxX_sqltable", "Lager")
         Dim list As ListBox = ProgramDriver.Find(Of ListBox)(login, "ListBox1")
         ProgramDriver.OnUi(Sub() list.SelectedIndex = 0)

@@ -17,8 +17,11 @@ Public Class SqlTests
     End Sub
 
     <Fact>
-    Public Sub Connect_EmptySelectionWarns_ThenReadsTheTable()
+    Public Sub Connect_EmptySelectionWarns_ListIsSaved_ThenReadsTheTable()
         Assert.Equal("SQL Anmeldung: Bitte Anmeldeformat auswählen!", P.EmptySelectionWarning)
+        Assert.StartsWith(Db.ConnectionString, P.ListShownForEdit)
+        Assert.Contains("SQL Connection File gespeichert", P.ListSavedNotice)
+        Assert.Equal({Db.ConnectionString, SqlProgram.SecondConnection}, File.ReadAllLines("SQLConnection.ini").Where(Function(l) l <> "").ToArray())
         SeedAndRefresh("S-1|Schraube|5", "S-2|Mutter|3")
         Assert.Equal({"S-1", "S-2"}, Shown(P))
         Assert.Equal(5D, CDec(Value(P, "S-1", "Value")))
@@ -28,15 +31,16 @@ Public Class SqlTests
     <Fact>
     Public Sub EditCell_UpdatesTheRowAtOnce()
         SeedAndRefresh("S-1|Schraube|5")
+        ProgramDriver.ClickItem(P.Main, "ButtonItem_RWTable")
+        AnswerInputBox("adminx")
         Dim g As DataGridView = P.Grid
+        ClickCell(P, "S-1", "ArtText")
         ProgramDriver.OnUi(Sub()
-                               g.ReadOnly = False
-                               g.CurrentCell = g.Rows(0).Cells("ArtText")
                                g.BeginEdit(True)
                                g.EditingControl.Text = "Holzschraube"
                                g.EndEdit()
-                               g.ReadOnly = True
                            End Sub)
+        ProgramDriver.ClickItem(P.Main, "ButtonItem_RWTable")
         Assert.Equal("Holzschraube", Db.Article("S-1")("ArtText"))
     End Sub
 
@@ -125,19 +129,20 @@ Public Class SqlTests
 
     <Fact>
     Public Sub UserAdministration_ListsAndResetsSessions_LoginCounter()
-        SeedAndRefresh("S-1|Schraube|5")
+        SeedAndRefresh("S-1|Schraube|5", "S-2|Mutter|3", "S-3|Bolzen|7")
+        Db.Execute("INSERT INTO LagerUSR (SessionID) VALUES (@p0)", "zweite Sitzung")
         ProgramDriver.ClickItem(P.Main, "ButtonItem9")
         ProgramDriver.Settle()
-        Assert.Equal("1", ProgramDriver.OnUi(Function() ProgramDriver.Item(P.Main, "LB_LoginCtr").Text))
+        Assert.Equal("2", ProgramDriver.OnUi(Function() ProgramDriver.Item(P.Main, "LB_LoginCtr").Text))
         ProgramDriver.ClickItem(P.Main, "BT_User")
         Dim admin As Form = ProgramDriver.WaitForm(Of MelneTor.Form_UserAdministration)()
         Dim sessions As DataGridView = ProgramDriver.Find(Of DataGridView)(admin, "DataGridViewX1")
-        Assert.Equal(1, ProgramDriver.OnUi(Function() sessions.Rows.Count))
+        Assert.Equal(2, ProgramDriver.OnUi(Function() sessions.Rows.Count))
         ProgramDriver.ClickItem(admin, "BT_KillUser")
         ProgramDriver.Answer(DialogResult.Yes)
         Assert.Contains("Alle aktiven Benutzereinträge zurückgesetzt", ProgramDriver.Answer(DialogResult.OK))
         Assert.Equal(0, Db.Query("SELECT * FROM LagerUSR").Rows.Count)
-        Assert.Equal({"S-1"}, Shown(P))
+        Assert.Equal({"S-1", "S-2", "S-3"}, Shown(P))
         Db.Execute("INSERT INTO LagerUSR (SessionID) VALUES (@p0)", "wieder angemeldet")
     End Sub
 End Class
