@@ -266,6 +266,9 @@ Partial Public Class Form1
             .WindowState = FormWindowState.Maximized
             .ShowDialog()
         End With
+        ' Mono's preview leaves its own controller on the document; without a printing one a
+        ' second preview stays empty and Print() draws into the old preview.
+        PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController()
     End Sub
 
     Private Sub BT_TablePrint_Click(sender As System.Object, e As System.EventArgs) Handles BT_TablePrint.Click

@@ -307,20 +307,24 @@ Namespace DevComponents.DotNetBar.Controls
         ''' <summary>
         ''' An added row that is still pending is committed before the current cell moves to
         ''' another row: Mono's grid commits it in the middle of the move, and the row, sorted into
-        ''' its place, leaves the rest of the move on rows that are gone.
+        ''' its place, leaves the rest of the move on rows that are gone. Clearing the current cell
+        ''' (row -1, as Mono does while the first row of a list is added) is no move.
         ''' </summary>
         Protected Overrides Function SetCurrentCellAddressCore(columnIndex As Integer, rowIndex As Integer, setAnchorCellAddress As Boolean, validateCurrentCell As Boolean, throughMouseClick As Boolean) As Boolean
-            If _source IsNot Nothing AndAlso _source.Position >= 0 AndAlso rowIndex <> _source.Position Then
+            If _source IsNot Nothing AndAlso _source.Position >= 0 AndAlso rowIndex >= 0 AndAlso rowIndex <> _source.Position Then
                 Dim pending As DataRowView = TryCast(_source.Current, DataRowView)
                 If pending IsNot Nothing AndAlso pending.IsNew Then _source.EndEdit()
             End If
             Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
         End Function
 
-        ''' <summary>A click on a row header makes its row current, as in .NET; Mono only selects it.</summary>
+        ''' <summary>
+        ''' A plain click on a row header makes its row current, as in .NET; Mono only selects it.
+        ''' With Ctrl or Shift Mono adds to the selection, as .NET does.
+        ''' </summary>
         Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
             Dim hit As HitTestInfo = HitTest(e.X, e.Y)
-            If hit.Type = DataGridViewHitTestType.RowHeader AndAlso (CurrentRow Is Nothing OrElse CurrentRow.Index <> hit.RowIndex) Then MoveToRow(hit.RowIndex)
+            If hit.Type = DataGridViewHitTestType.RowHeader AndAlso (ModifierKeys And (Keys.Control Or Keys.Shift)) = Keys.None AndAlso (CurrentRow Is Nothing OrElse CurrentRow.Index <> hit.RowIndex) Then MoveToRow(hit.RowIndex)
             MyBase.OnMouseDown(e)
         End Sub
 
@@ -454,6 +458,13 @@ Namespace DevComponents.DotNetBar.Controls
     Public Class RichTextBoxEx
         Inherits RichTextBox
         Public ReadOnly Property BackgroundStyle As New ElementStyle
+
+        ''' <summary>Finds the text from start and selects it, as .NET does; Mono's Find leaves the selection.</summary>
+        Public Shadows Function Find(str As String, start As Integer, options As RichTextBoxFinds) As Integer
+            Dim at As Integer = MyBase.Find(str, start, options)
+            If at >= 0 Then [Select](at, str.Length)
+            Return at
+        End Function
     End Class
 
     ''' <summary>An on/off switch: a click toggles Value and raises ValueChanged.</summary>

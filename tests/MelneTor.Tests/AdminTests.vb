@@ -124,30 +124,6 @@ Public Class SetupAndInfoTests
         End Try
         Assert.Equal({"A1"}, Shown(P))
     End Sub
-
-    <Fact>
-    Public Sub PrintPreview_ShowsTheTablePagesWithColumnTitles()
-        Seed(P, "A1|Eins|5", "A2|Zwei|3")
-        ProgramDriver.ClickItem(P.Main, "BT_PagePreview")
-        Dim preview As PrintPreviewDialog = DirectCast(ProgramDriver.WaitForm(Function(f) TypeOf f Is PrintPreviewDialog), PrintPreviewDialog)
-        ' The preview control renders the document's pages when it first paints.
-        Dim pageInfos As Reflection.FieldInfo = GetType(PrintPreviewControl).GetField("page_infos", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        ProgramDriver.WaitUntil(Function() If(DirectCast(pageInfos.GetValue(preview.PrintPreviewControl), Array)?.Length, 0) >= 1)
-        Dim page As Bitmap = ProgramDriver.OnUi(Function() New Bitmap(DirectCast(pageInfos.GetValue(preview.PrintPreviewControl), Drawing.Printing.PreviewPageInfo())(0).Image))
-        ' The column headers are a light grey band; their titles are dark marks in it, beside the
-        ' column borders that cross the whole band.
-        Dim bits As Imaging.BitmapData = page.LockBits(New Rectangle(Point.Empty, page.Size), Imaging.ImageLockMode.ReadOnly, Imaging.PixelFormat.Format32bppArgb)
-        Dim pixels(page.Width * page.Height - 1) As Integer
-        Runtime.InteropServices.Marshal.Copy(bits.Scan0, pixels, 0, pixels.Length)
-        page.UnlockBits(bits)
-        Dim w As Integer = page.Width
-        Dim dark As Func(Of Integer, Integer, Boolean) = Function(x, y) Color.FromArgb(pixels(y * w + x)).GetBrightness() < 0.5F
-        Dim band As Integer() = Enumerable.Range(0, page.Height).Where(Function(y) Enumerable.Range(0, w).Count(Function(x) pixels(y * w + x) = Color.LightGray.ToArgb()) > w \ 4).ToArray()
-        Assert.NotEmpty(band)
-        Assert.Contains(Enumerable.Range(0, w), Function(x) band.Any(Function(y) dark(x, y)) AndAlso Not band.All(Function(y) dark(x, y)))
-        ProgramDriver.Later(Sub() preview.Close())
-        ProgramDriver.WaitGone(preview)
-    End Sub
 End Class
 
 <Collection("program")>
@@ -159,14 +135,45 @@ Public Class PrintAndViewTests
     End Sub
 
     <Fact>
-    Public Sub TablePrint_GoesThroughThePrintDialogToThePrinter()
-        Seed(P, "A1|Eins|5")
+    Public Sub PrintPreview_ShowsTheTablePagesWithColumnTitlesEachTime_ThenPrintReachesThePrinter()
+        Seed(P, "A1|Eins|5", "A2|Zwei|3")
+        Dim page As Bitmap = Nothing
+        For Each time As Integer In {1, 2}
+            ProgramDriver.ClickItem(P.Main, "BT_PagePreview")
+            Dim preview As PrintPreviewDialog = DirectCast(ProgramDriver.WaitForm(Function(f) TypeOf f Is PrintPreviewDialog), PrintPreviewDialog)
+            ' The preview control renders the document's pages when it first paints.
+            Dim pageInfos As Reflection.FieldInfo = GetType(PrintPreviewControl).GetField("page_infos", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            ProgramDriver.WaitUntil(Function() If(DirectCast(pageInfos.GetValue(preview.PrintPreviewControl), Array)?.Length, 0) >= 1)
+            page = ProgramDriver.OnUi(Function() New Bitmap(DirectCast(pageInfos.GetValue(preview.PrintPreviewControl), Drawing.Printing.PreviewPageInfo())(0).Image))
+            ProgramDriver.Later(Sub() preview.Close())
+            ProgramDriver.WaitGone(preview)
+        Next
+        ' The column headers are a light grey band; their titles are dark marks in it, beside the
+        ' column borders that cross the whole band.
+        Dim bits As Imaging.BitmapData = page.LockBits(New Rectangle(Point.Empty, page.Size), Imaging.ImageLockMode.ReadOnly, Imaging.PixelFormat.Format32bppArgb)
+        Dim pixels(page.Width * page.Height - 1) As Integer
+        Runtime.InteropServices.Marshal.Copy(bits.Scan0, pixels, 0, pixels.Length)
+        page.UnlockBits(bits)
+        Dim w As Integer = page.Width
+        Dim dark As Func(Of Integer, Integer, Boolean) = Function(x, y) Color.FromArgb(pixels(y * w + x)).GetBrightness() < 0.5F
+        Dim band As Integer() = Enumerable.Range(0, page.Height).Where(Function(y) Enumerable.Range(0, w).Count(Function(x) pixels(y * w + x) = Color.LightGray.ToArgb()) > w \ 4).ToArray()
+        Assert.NotEmpty(band)
+        Assert.Contains(Enumerable.Range(0, w), Function(x) band.Any(Function(y) dark(x, y)) AndAlso Not band.All(Function(y) dark(x, y)))
+
+        ' Daten -> Tabelle Drucken, through the print dialog, sends a job to the printer queue.
+        Dim jobs As Func(Of Integer) = Function()
+                                           Using lpstat As Process = Process.Start(New ProcessStartInfo("lpstat", "-W all -o") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                                               Return lpstat.StandardOutput.ReadToEnd().Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Length
+                                           End Using
+                                       End Function
+        Dim before As Integer = jobs()
         ProgramDriver.ClickItem(P.Main, "BT_TablePrint")
         Dim dialog As Form = ProgramDriver.WaitForm(Function(f) f.Text = "Print")
         ProgramDriver.Later(Sub() dialog.DialogResult = DialogResult.OK)
         ProgramDriver.WaitGone(dialog)
         ProgramDriver.Settle()
         Assert.Empty(ProgramDriver.OpenForms().Where(Function(f) ProgramDriver.IsMessageBox(f)))
+        Assert.Equal(before + 1, jobs())
     End Sub
 
     <Fact>

@@ -148,4 +148,22 @@ Public Class DetailsTests
         Assert.Equal("Kunde Y", Value(P, "A1", "DispatchF1"))
         Assert.Equal("Admin", Value(P, "A1", "DispatchUser"))
     End Sub
+
+    <Fact>
+    Public Sub Note_FindSelectsTheMatch_FindAgainTheNextOne()
+        Seed(P, "A1|Schraube|5")
+        Dim details As Form = OpenDetails("A1")
+        ProgramDriver.ClickItem(details, "SuperTabItem3")
+        Dim note As RichTextBox = ProgramDriver.Find(Of RichTextBox)(details, "rtfText")
+        ProgramDriver.OnUi(Sub()
+                               details.ActiveControl = note
+                               note.Text = "Notiz alpha beta gamma beta"
+                           End Sub)
+        For Each at As Integer In {12, 23}
+            ProgramDriver.ClickItem(details, "BT_find")
+            AnswerInputBox("beta")
+            ProgramDriver.WaitUntil(Function() note.SelectionStart = at AndAlso note.SelectionLength = 4)
+        Next
+        Close(details)
+    End Sub
 End Class

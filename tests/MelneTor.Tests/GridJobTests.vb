@@ -41,6 +41,19 @@ Public Class GridJobTests
     End Sub
 
     <Fact>
+    Public Sub NewArticle_InEmptyTable_IsShownAndDetailsOpenIt()
+        Seed(P)
+        ProgramDriver.ClickItem(P.Main, "BindingNavigatorAddNewItem")
+        AnswerInput("A-100")
+        Assert.Equal({"A-100"}, Shown(P))
+        ProgramDriver.ClickButton(P.Main, "BT_Details")
+        Dim details As Form = ProgramDriver.WaitForm(Of MelneTor.Form_Details)()
+        Assert.Equal("A-100", ProgramDriver.Prop(details, "TB_artnr", "Text"))
+        ProgramDriver.ClickButton(details, "ButtonX_Exit")
+        ProgramDriver.WaitGone(details)
+    End Sub
+
+    <Fact>
     Public Sub NewArticle_ThenClickOnAnotherRow_KeepsTheArticle()
         Seed(P, "A1|Eins|5", "A2|Zwei|3")
         ProgramDriver.ClickItem(P.Main, "BindingNavigatorAddNewItem")
@@ -117,9 +130,10 @@ Public Class GridJobTests
     End Sub
 
     <Fact>
-    Public Sub ChangeText_SetsFieldOnAllSelectedRows()
+    Public Sub ChangeText_SetsFieldOnRowsSelectedWithCtrlClick()
         Seed(P, "A1|Eins|5", "A2|Zwei|3", "A3|Drei|7")
-        SelectRows(P, "A1", "A3")
+        ClickCell(P, "A1")
+        ProgramDriver.HoldKey(Keys.Control, P.Grid, Sub() ClickCell(P, "A3"))
         ProgramDriver.ClickItem(P.Main, "BT_EditText")
         AnswerInput("Neu")
         Assert.Contains("2 Datensätze ändern", ProgramDriver.Answer(DialogResult.Yes))

@@ -216,6 +216,34 @@ Public NotInheritable Class ProgramDriver
               End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Holds a modifier key (Ctrl, Shift) down on the X server while a step runs, as a user holds
+    ''' it during a click: the pointer goes over the control, where the key's events arrive.
+    ''' </summary>
+    Public Shared Sub HoldKey(key As Keys, over As Control, stepWhileHeld As Action)
+        Dim display As IntPtr = XOpenDisplay(IntPtr.Zero)
+        Dim keycode As UInteger = XKeysymToKeycode(display, New IntPtr(If(key = Keys.Shift, &HFFE1, &HFFE3)))
+        Dim at As Point = OnUi(Function() over.PointToScreen(New Point(over.Width \ 2, over.Height \ 2)))
+        XTestFakeMotionEvent(display, -1, at.X, at.Y, UIntPtr.Zero)
+        XTestFakeKeyEvent(display, keycode, True, UIntPtr.Zero)
+        XFlush(display)
+        Try
+            WaitUntil(Function() (Control.ModifierKeys And key) = key)
+            stepWhileHeld()
+        Finally
+            XTestFakeKeyEvent(display, keycode, False, UIntPtr.Zero)
+            XCloseDisplay(display)
+            WaitUntil(Function() (Control.ModifierKeys And key) = Keys.None)
+        End Try
+    End Sub
+
+    Private Declare Function XOpenDisplay Lib "libX11.so.6" (name As IntPtr) As IntPtr
+    Private Declare Function XCloseDisplay Lib "libX11.so.6" (display As IntPtr) As Integer
+    Private Declare Function XFlush Lib "libX11.so.6" (display As IntPtr) As Integer
+    Private Declare Function XKeysymToKeycode Lib "libX11.so.6" (display As IntPtr, keysym As IntPtr) As Byte
+    Private Declare Function XTestFakeKeyEvent Lib "libXtst.so.6" (display As IntPtr, keycode As UInteger, isPress As Boolean, delay As UIntPtr) As Integer
+    Private Declare Function XTestFakeMotionEvent Lib "libXtst.so.6" (display As IntPtr, screen As Integer, x As Integer, y As Integer, delay As UIntPtr) As Integer
+
     Public Shared Sub ClickButton(form As Form, name As String)
         Dim b As Control = Find(Of Control)(form, name)
         Later(Sub() DirectCast(b, Button).PerformClick())
