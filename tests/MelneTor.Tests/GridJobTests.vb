@@ -41,19 +41,6 @@ Public Class GridJobTests
     End Sub
 
     <Fact>
-    Public Sub NewArticle_InEmptyTable_IsShownAndDetailsOpenIt()
-        Seed(P)
-        ProgramDriver.ClickItem(P.Main, "BindingNavigatorAddNewItem")
-        AnswerInput("A-100")
-        Assert.Equal({"A-100"}, Shown(P))
-        ProgramDriver.ClickButton(P.Main, "BT_Details")
-        Dim details As Form = ProgramDriver.WaitForm(Of MelneTor.Form_Details)()
-        Assert.Equal("A-100", ProgramDriver.Prop(details, "TB_artnr", "Text"))
-        ProgramDriver.ClickButton(details, "ButtonX_Exit")
-        ProgramDriver.WaitGone(details)
-    End Sub
-
-    <Fact>
     Public Sub NewArticle_ThenClickOnAnotherRow_KeepsTheArticle()
         Seed(P, "A1|Eins|5", "A2|Zwei|3")
         ProgramDriver.ClickItem(P.Main, "BindingNavigatorAddNewItem")
@@ -65,17 +52,24 @@ Public Class GridJobTests
         Assert.Equal(ProgramDriver.OnUi(Function() g.CurrentRow.Cells("ArtNr").Value), ProgramDriver.OnUi(Function() DirectCast(bs.Current, DataRowView)("ArtNr")))
     End Sub
 
-    <Fact>
-    Public Sub NewArticle_ThenDetails_ShowsTheNewArticle()
-        Seed(P, "A1|Eins|5", "A2|Zwei|3")
+    <Theory>
+    <InlineData()>
+    <InlineData("A1|Eins|5", "A2|Zwei|3")>
+    Public Sub NewArticle_ThenDetails_ShowsTheNewArticle(ParamArray seeded As String())
+        ' Without seeded rows the new article is the first one of an empty table.
+        Seed(P, seeded)
         ProgramDriver.ClickItem(P.Main, "BindingNavigatorAddNewItem")
         AnswerInput("N1")
+        Dim kept As String()() = seeded.Select(Function(s) s.Split("|"c)).ToArray()
+        Assert.Equal(kept.Select(Function(f) f(0)).Append("N1").OrderBy(Function(nr) nr), Shown(P).OrderBy(Function(nr) nr))
         ProgramDriver.ClickButton(P.Main, "BT_Details")
         Dim details As Form = ProgramDriver.WaitForm(Of MelneTor.Form_Details)()
         Assert.Equal("N1", ProgramDriver.Prop(details, "TB_artnr", "Text"))
         ProgramDriver.ClickButton(details, "ButtonX_Exit")
         ProgramDriver.WaitGone(details)
-        Assert.Equal("Zwei", Value(P, "A2", "ArtText"))
+        For Each f As String() In kept
+            Assert.Equal(f(1), Value(P, f(0), "ArtText"))
+        Next
     End Sub
 
     <Fact>
@@ -133,7 +127,7 @@ Public Class GridJobTests
     Public Sub ChangeText_SetsFieldOnRowsSelectedWithCtrlClick()
         Seed(P, "A1|Eins|5", "A2|Zwei|3", "A3|Drei|7")
         ClickCell(P, "A1")
-        ProgramDriver.HoldKey(Keys.Control, P.Grid, Sub() ClickCell(P, "A3"))
+        ProgramDriver.HoldCtrl(P.Grid, Sub() ClickCell(P, "A3"))
         ProgramDriver.ClickItem(P.Main, "BT_EditText")
         AnswerInput("Neu")
         Assert.Contains("2 Datensätze ändern", ProgramDriver.Answer(DialogResult.Yes))

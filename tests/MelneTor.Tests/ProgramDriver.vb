@@ -217,23 +217,23 @@ Public NotInheritable Class ProgramDriver
     End Sub
 
     ''' <summary>
-    ''' Holds a modifier key (Ctrl, Shift) down on the X server while a step runs, as a user holds
-    ''' it during a click: the pointer goes over the control, where the key's events arrive.
+    ''' Holds Ctrl down on the X server while a step runs, as a user holds it during a click: the
+    ''' pointer goes over the control, where the key's events arrive.
     ''' </summary>
-    Public Shared Sub HoldKey(key As Keys, over As Control, stepWhileHeld As Action)
+    Public Shared Sub HoldCtrl(over As Control, stepWhileHeld As Action)
         Dim display As IntPtr = XOpenDisplay(IntPtr.Zero)
-        Dim keycode As UInteger = XKeysymToKeycode(display, New IntPtr(If(key = Keys.Shift, &HFFE1, &HFFE3)))
+        Dim keycode As UInteger = XKeysymToKeycode(display, New IntPtr(&HFFE3)) ' Control_L
         Dim at As Point = OnUi(Function() over.PointToScreen(New Point(over.Width \ 2, over.Height \ 2)))
         XTestFakeMotionEvent(display, -1, at.X, at.Y, UIntPtr.Zero)
         XTestFakeKeyEvent(display, keycode, True, UIntPtr.Zero)
         XFlush(display)
         Try
-            WaitUntil(Function() (Control.ModifierKeys And key) = key)
+            WaitUntil(Function() (Control.ModifierKeys And Keys.Control) = Keys.Control)
             stepWhileHeld()
         Finally
             XTestFakeKeyEvent(display, keycode, False, UIntPtr.Zero)
             XCloseDisplay(display)
-            WaitUntil(Function() (Control.ModifierKeys And key) = Keys.None)
+            WaitUntil(Function() (Control.ModifierKeys And Keys.Control) = Keys.None)
         End Try
     End Sub
 
