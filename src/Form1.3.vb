@@ -165,7 +165,7 @@ Partial Public Class Form1
         Dim selektiertesFeld As String = Me.DataGridViewX1.Columns(e.ColumnIndex).Name
         Select Case selektiertesFeld
             Case "ApproachDT"
-                _BackupZugangDate = CDate((DataGridViewX1.Item(e.ColumnIndex, e.RowIndex).Value).ToString())
+                If IsDate(DataGridViewX1.Item(e.ColumnIndex, e.RowIndex).Value) Then _BackupZugangDate = CDate((DataGridViewX1.Item(e.ColumnIndex, e.RowIndex).Value).ToString())
             Case "ApproachF1"
                 _BackupZugangText1 = (DataGridViewX1.Item(e.ColumnIndex, e.RowIndex).Value).ToString()
             Case "ApproachF2"

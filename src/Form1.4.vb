@@ -73,6 +73,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ButtonItem_AddArtErweiterung_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem_AddArtErweiterung.Click
+        If BindingSource1.Count <= 0 Then Exit Sub
         If DataGridViewX1.SelectedRows.Count <= 0 Then
             DataGridViewX1.CurrentRow.Selected = True
         End If
@@ -166,7 +167,8 @@ Partial Public Class Form1
         Dim MyIndex As Integer
         Dim FeldDRV As DataRowView
         ' With nothing selected, the current row is selected so that at least one row is booked.
-        ' This requires a current row; an empty grid has none.
+        ' This requires a current row; with an empty grid nothing happens.
+        If BindingSource1.Count <= 0 Then Exit Sub
         If DataGridViewX1.SelectedRows.Count <= 0 Then
             DataGridViewX1.CurrentRow.Selected = True
         End If

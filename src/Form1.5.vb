@@ -105,36 +105,42 @@ Partial Public Class Form1
                     ' The cell's Format is placed into a composite format. An empty Format gives
                     ' "{0:}", and a null value prints as empty text.
                     svalue = String.Format("{0:" + sfString + "}", pcell.Value)
-                    e.Graphics.DrawString(svalue, pcell.InheritedStyle.Font, New SolidBrush(pcell.InheritedStyle.ForeColor), New RectangleF(colLeft(intCnt), intY, colWidth(intCnt), headerHeight), oStringFormat)
+                    Using cellBrush As New SolidBrush(pcell.InheritedStyle.ForeColor)
+                        e.Graphics.DrawString(svalue, pcell.InheritedStyle.Font, cellBrush, New RectangleF(colLeft(intCnt), intY, colWidth(intCnt), headerHeight), oStringFormat)
+                    End Using
                 ElseIf colType(intCnt) Is GetType(DataGridViewButtonColumn) Then
                     ' Button
-                    oButton.Text = pcell.Value.ToString
+                    oButton.Text = Convert.ToString(pcell.Value)
                     ' The shared oButton is sized to the cell and rendered into a bitmap, so the
                     ' printout shows that control's look rather than the grid cell's.
                     oButton.Size = New Size(CType(colWidth(intCnt), Integer), headerHeight)
                     obmp = New Bitmap(oButton.Width, oButton.Height)
                     oButton.DrawToBitmap(obmp, New Rectangle(0, 0, obmp.Width, obmp.Height))
                     e.Graphics.DrawImage(obmp, New Point(CType(colLeft(intCnt), Integer), intY))
+                    obmp.Dispose()
                 ElseIf colType(intCnt) Is GetType(DataGridViewCheckBoxColumn) Then
                     ' Checkbox
                     oCheckbox.Size = New Size(14, 14)
                     ' A 14x14 checkbox is centred in a white, cell-sized bitmap. Example: a 60x25
                     ' cell puts it at x = 23.
-                    oCheckbox.Checked = CType(pcell.Value, Boolean)
+                    oCheckbox.Checked = Not IsDBNull(pcell.Value) AndAlso CType(pcell.Value, Boolean)
                     oPicBmp = New Bitmap(CType(colWidth(intCnt), Integer), headerHeight)
                     opicGraph = Graphics.FromImage(oPicBmp)
                     opicGraph.FillRectangle(Brushes.White, New Rectangle(0, 0, oPicBmp.Width, oPicBmp.Height))
                     oCheckbox.DrawToBitmap(oPicBmp, New Rectangle((oPicBmp.Width - oCheckbox.Width) / 2, (oPicBmp.Height - oCheckbox.Height) / 2, oCheckbox.Width, oCheckbox.Height))
                     e.Graphics.DrawImage(oPicBmp, New Point(CType(colLeft(intCnt), Integer), intY))
+                    opicGraph.Dispose()
+                    oPicBmp.Dispose()
                 ElseIf colType(intCnt) Is GetType(DataGridViewComboBoxColumn) Then
                     ' ComboBox
                     oComboBox.Size = New Size(CType(colWidth(intCnt), Integer), headerHeight)
                     oBoxbmp = New Bitmap(oComboBox.Width, oComboBox.Height)
                     oComboBox.DrawToBitmap(oBoxbmp, New Rectangle(0, 0, oBoxbmp.Width, oBoxbmp.Height))
                     e.Graphics.DrawImage(oBoxbmp, New Point(CType(colLeft(intCnt), Integer), intY))
+                    oBoxbmp.Dispose()
                     ' The text is drawn over the rendered combo box bitmap and kept out of the
                     ' rightmost 16 px of the cell.
-                    e.Graphics.DrawString(pcell.Value.ToString, pcell.InheritedStyle.Font, New SolidBrush(pcell.InheritedStyle.ForeColor), New RectangleF(colLeft(intCnt) + 1, intY, colWidth(intCnt) - 16, headerHeight), oStringFormatComboBox)
+                    e.Graphics.DrawString(Convert.ToString(pcell.Value), pcell.InheritedStyle.Font, New SolidBrush(pcell.InheritedStyle.ForeColor), New RectangleF(colLeft(intCnt) + 1, intY, colWidth(intCnt) - 16, headerHeight), oStringFormatComboBox)
                 ElseIf colType(intCnt) Is GetType(DataGridViewImageColumn) Then
                     ' Image
                     Dim oCellSize As New Rectangle(colLeft(intCnt), intY, colWidth(intCnt), headerHeight)
@@ -170,7 +176,7 @@ Partial Public Class Form1
             ' number.
             strPageNo = nPageNo.ToString + " of " + Math.Ceiling(DruckQuelleDGV.Rows.Count / RowsPerPage).ToString
         End If
-        e.Graphics.DrawString(DruckUserName, DruckQuelleDGV.Font, Brushes.Black, e.MarginBounds.Left + (e.MarginBounds.Width - e.Graphics.MeasureString(strPageNo, DruckQuelleDGV.Font, e.MarginBounds.Width).Width), e.MarginBounds.Top + e.MarginBounds.Height + 25)
+        e.Graphics.DrawString(DruckUserName, DruckQuelleDGV.Font, Brushes.Black, e.MarginBounds.Left + (e.MarginBounds.Width - e.Graphics.MeasureString(DruckUserName, DruckQuelleDGV.Font, e.MarginBounds.Width).Width), e.MarginBounds.Top + e.MarginBounds.Height + 25)
         ' The footer lines sit 25 px and 40 px below the bottom margin.
         e.Graphics.DrawString(Now.ToLongDateString + " " + Now.ToShortTimeString, DruckQuelleDGV.Font, Brushes.Black, e.MarginBounds.Left, e.MarginBounds.Top + e.MarginBounds.Height + 25)
         e.Graphics.DrawString(strPageNo, DruckQuelleDGV.Font, Brushes.Black, e.MarginBounds.Left + ((e.MarginBounds.Width - e.Graphics.MeasureString(strPageNo, DruckQuelleDGV.Font, e.MarginBounds.Width).Width) / 2), e.MarginBounds.Top + e.MarginBounds.Height + 40)
@@ -340,12 +346,13 @@ Partial Public Class Form1
         If formSelectWG.ListBox1.SelectedIndex >= 0 Then
             ' The selected entry is ANDed onto any existing filter. With no wildcard in the entry,
             ' LIKE matches the whole location value.
-            Dim strFilter As String = "(ItemLocation like '" & formSelectWG.ListBox1.SelectedItem & "')"
+            Dim strFilter As String = "(ItemLocation like '" & formSelectWG.ListBox1.SelectedItem.Replace("'", "''") & "')"
             If Not String.IsNullOrEmpty(BindingSource1.Filter) Then
                 strFilter = BindingSource1.Filter + " and " + strFilter
             End If
             SetFilter(strFilter)
         End If
+        formSelectWG.Dispose()
     End Sub
 
     Private Sub BTx1_Wg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTx1_Wg.Click
@@ -357,12 +364,13 @@ Partial Public Class Form1
         If formSelectWG.ListBox1.SelectedIndex >= 0 Then
             ' The group condition is ANDed onto any existing filter in the same way as the
             ' location filter.
-            Dim strFilter As String = "(ItemGroup like '" & formSelectWG.ListBox1.SelectedItem & "')"
+            Dim strFilter As String = "(ItemGroup like '" & formSelectWG.ListBox1.SelectedItem.Replace("'", "''") & "')"
             If Not String.IsNullOrEmpty(BindingSource1.Filter) Then
                 strFilter = BindingSource1.Filter + " and " + strFilter
             End If
             SetFilter(strFilter)
         End If
+        formSelectWG.Dispose()
 
     End Sub
 
@@ -382,8 +390,8 @@ Partial Public Class Form1
         Dim daResult As DialogResult = form_DateSelect.ShowDialog()
         If daResult = Windows.Forms.DialogResult.OK Then
             strD1 = form_DateSelect.DateTimeInput1.Value.Date & " 00:00"
-            strD2 = form_DateSelect.DateTimeInput2.Value.Date & " 23:59"
-            ' The range covers whole days, from 00:00 of the first date to 23:59 of the second. It
+            strD2 = form_DateSelect.DateTimeInput2.Value.Date & " 23:59:59"
+            ' The range covers whole days, from 00:00 of the first date to 23:59:59 of the second. It
             ' replaces any existing filter rather than adding to it.
             strFilter = " ApproachDT >= '" + strD1 + "' AND ApproachDT <= '" + strD2 + "'"
             SetFilter(strFilter)

@@ -22,11 +22,11 @@ Partial Public Class Form1
         If r = Windows.Forms.DialogResult.OK Then
             Dim sDate1 As String
             Dim sDate2 As String
-            ' Widens the selection to whole days, from 00:00 on the first date to 23:59 on the
+            ' Widens the selection to whole days, from 00:00 on the first date to 23:59:59 on the
             ' second. Picking the same date twice filters that single day. The dates are written
             ' as text in the current culture's format.
             sDate1 = _Form.DateTimeInput1.Value.Date & " 00:00"
-            sDate2 = _Form.DateTimeInput2.Value.Date & " 23:59"
+            sDate2 = _Form.DateTimeInput2.Value.Date & " 23:59:59"
             sFilter = " DispatchDT >= '" & sDate1 & "' AND DispatchDT <= '" & sDate2 & "'"
             SetFilter(sFilter)
             ' The range is remembered after the filter is set, so the next dialog opens with the
@@ -94,7 +94,7 @@ Partial Public Class Form1
         Dim sFilterValue As String = _formEingabe.start(myHeader & Me.DataGridViewX1.Columns(myField).HeaderText, "")
         ' Cancel leaves the current filter unchanged.
         If _formEingabe.DialogResult <> Windows.Forms.DialogResult.OK Then Exit Sub
-        sFilter = "(" & myField & " like '" & sFilterValue & "')"
+        sFilter = "(" & myField & " like '" & sFilterValue.Replace("'", "''") & "')"
         ' Filters accumulate: each new condition is ANDed onto the current one. Applying a second
         ' value for the same field narrows the list further instead of replacing the first value.
         If Not String.IsNullOrEmpty(Me.BindingSource1.Filter) Then
@@ -126,7 +126,7 @@ Partial Public Class Form1
         Try
             ' The button caption is used as the column name. This filter replaces any existing
             ' filter instead of adding to it.
-            Dim sFilter As String = Me.ButtonX_SearchX.Text & " like '" & myNr & "'"
+            Dim sFilter As String = Me.ButtonX_SearchX.Text & " like '" & myNr.Replace("'", "''") & "'"
             SetFilter(sFilter)
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -143,7 +143,7 @@ Partial Public Class Form1
         End If
         ' ArtNr is wrapped in % so that any part of the number matches. The ArtText search below
         ' uses the text exactly as typed, so the user has to add wildcards.
-        Dim sFilter As String = "(ArtNr like '%" & myArtNr & "%')"
+        Dim sFilter As String = "(ArtNr like '%" & myArtNr.Replace("'", "''") & "%')"
         If Not String.IsNullOrEmpty(Me.BindingSource1.Filter) Then
             sFilter = Me.BindingSource1.Filter & " and " & sFilter
         End If
@@ -156,7 +156,7 @@ Partial Public Class Form1
             MessageBox.Show("Spalte ist ausgeblendet! Suchen nicht möglich.", sender.text, MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End If
-        Dim sFilter As String = "(ArtText like '" & Me.TextBoxX_SearchArtNr.Text & "')"
+        Dim sFilter As String = "(ArtText like '" & Me.TextBoxX_SearchArtNr.Text.Replace("'", "''") & "')"
         If Not String.IsNullOrEmpty(Me.BindingSource1.Filter) Then
             sFilter = Me.BindingSource1.Filter & " and " & sFilter
         End If
@@ -249,8 +249,11 @@ Partial Public Class Form1
             cmd1.Parameters.AddWithValue("@ApproachF1", drv.Item("ApproachF1"))
             cmd1.Parameters.AddWithValue("@ApproachF2", drv.Item("ApproachF2"))
             cmd1.Parameters.AddWithValue("@ApproachF3", drv.Item("ApproachF3"))
-            cmd1.ExecuteNonQuery()
-            conn.Close()
+            Try
+                cmd1.ExecuteNonQuery()
+            Finally
+                conn.Close()
+            End Try
         End If
 
         ' CurrentRow can be Nothing, and then positioning on the ArtNr cell is skipped.
@@ -334,8 +337,11 @@ Partial Public Class Form1
             cmd1.Parameters.AddWithValue("@ApproachF1", drv.Item("ApproachF1"))
             cmd1.Parameters.AddWithValue("@ApproachF2", drv.Item("ApproachF2"))
             cmd1.Parameters.AddWithValue("@ApproachF3", drv.Item("ApproachF3"))
-            cmd1.ExecuteNonQuery()
-            conn.Close()
+            Try
+                cmd1.ExecuteNonQuery()
+            Finally
+                conn.Close()
+            End Try
         End If
 
         ' The article data is copied only after the INSERT, which writes just the eight Approach
@@ -401,7 +407,7 @@ Partial Public Class Form1
         If Me.ListBoxWarengruppen.SelectedIndex < 0 Then Exit Sub
         ' Partial match on the group name, ANDed onto the current filter. Clicking a second group
         ' adds another condition rather than replacing the first one.
-        Dim sFilter As String = "(ItemGroup like '%" & Me.ListBoxWarengruppen.SelectedItem & "%')"
+        Dim sFilter As String = "(ItemGroup like '%" & Me.ListBoxWarengruppen.SelectedItem.Replace("'", "''") & "%')"
         If Not String.IsNullOrEmpty(Me.BindingSource1.Filter) Then
             sFilter = Me.BindingSource1.Filter & " and " & sFilter
         End If
@@ -411,7 +417,7 @@ Partial Public Class Form1
     End Sub
     Private Sub ListBoxLagerorte_Click(ByVal sender As System.Object, ByVal e As EventArgs) Handles ListBoxLagerorte.Click
         If Me.ListBoxLagerorte.SelectedIndex < 0 Then Exit Sub
-        Dim sFilter As String = "(ItemLocation like '%" & Me.ListBoxLagerorte.SelectedItem & "%')"
+        Dim sFilter As String = "(ItemLocation like '%" & Me.ListBoxLagerorte.SelectedItem.Replace("'", "''") & "%')"
         If Not String.IsNullOrEmpty(Me.BindingSource1.Filter) Then
             sFilter = Me.BindingSource1.Filter & " and " & sFilter
         End If

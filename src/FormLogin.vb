@@ -110,10 +110,10 @@ Public Class FormLogin
 
         lb1.Items.Insert(0, myFile)
 
-        ' The array is sized before filling, and the Try swallows the index error when the list
-        ' holds fewer than RecentFiles_MaxConst entries, so those slots stay Nothing. Only the
-        ' first RecentFiles_MaxConst entries of the list are kept.
-        Dim myfilenamelist(RecentFiles_MaxConst) As String
+        ' The array holds as many entries as the list, at most RecentFiles_MaxConst, and the Try
+        ' swallows the index error past its end. Only the first RecentFiles_MaxConst entries of
+        ' the list are kept.
+        Dim myfilenamelist(Math.Min(lb1.Items.Count, RecentFiles_MaxConst) - 1) As String
         For i As Integer = 0 To RecentFiles_MaxConst - 1
             Try
                 myfilenamelist(i) = lb1.Items.Item(i)
@@ -196,7 +196,7 @@ Public Class FormLogin
             If NewConnectionStringDialog.CheckBox_Save.Checked Then
 
                 If ListBox1.Items.Count > 0 Then
-                    ReDim sarray(ListBox1.Items.Count)
+                    ReDim sarray(ListBox1.Items.Count - 1)
                     ListBox1.Items.CopyTo(sarray, 0)
                     Write_List(Form1.gbConnectionFileName, sarray)
                     MessageBox.Show("SQL Connection File gespeichert", "")
@@ -207,9 +207,10 @@ Public Class FormLogin
     End Sub
 
     Private Sub ButtonX4_Service_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX4_Service.Click
-        ' This does not check the selection, so with none selected the warning appears and user
-        ' administration still opens. Unlike StartSQLConnect, this form stays open afterwards.
+        ' With no connection selected, GetSQLAnmeldung warns and user administration does not
+        ' open. Unlike StartSQLConnect, this form stays open afterwards.
         GetSQLAnmeldung()
+        If ListBox1.SelectedIndex < 0 Then Exit Sub
         Form1.Label_SQLTabelle.Text = TextBoxX_sqltable.Text
         Dim myForm_Service As Form_UserAdministration = New Form_UserAdministration
 
@@ -251,8 +252,17 @@ Public Class FormLogin
             Dim mystream As New FileStream(sFileName, FileMode.Open, FileAccess.Read, FileShare.None)
             ' Einlesen der Datei in das DataSet
             Dim myReader As XmlReader = XmlReader.Create(mystream, New XmlReaderSettings With {.DtdProcessing = DtdProcessing.Prohibit, .XmlResolver = Nothing})
-            Form1.DS_Data.ReadXml(myReader)
-            mystream.Close()
+            Try
+                Form1.DS_Data.ReadXml(myReader)
+            Catch ex As Exception
+                ' A file that is no article list is reported, the rows read from it are dropped
+                ' and the dialog stays open for another choice.
+                Form1.DS_Data.Clear()
+                MessageBox.Show(ex.Message, sFileName, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
+            Finally
+                mystream.Close()
+            End Try
             Form1.OpenMode = Form1.OpenXml
 
             'FileName setzen:
@@ -279,8 +289,17 @@ Public Class FormLogin
             Dim mystream As New FileStream(myOpenFileDialog.FileName, FileMode.Open, FileAccess.Read, FileShare.None)
             ' Einlesen der Datei in das DataSet
             Dim myReader As XmlReader = XmlReader.Create(mystream, New XmlReaderSettings With {.DtdProcessing = DtdProcessing.Prohibit, .XmlResolver = Nothing})
-            Form1.DS_Data.ReadXml(myReader)
-            mystream.Close()
+            Try
+                Form1.DS_Data.ReadXml(myReader)
+            Catch ex As Exception
+                ' A file that is no article list is reported, the rows read from it are dropped
+                ' and the dialog stays open for another choice.
+                Form1.DS_Data.Clear()
+                MessageBox.Show(ex.Message, myOpenFileDialog.FileName, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
+            Finally
+                mystream.Close()
+            End Try
             Form1.OpenMode = Form1.OpenXml
 
             'FileName setzen:

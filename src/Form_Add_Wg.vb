@@ -53,6 +53,7 @@ Public Class Form_Add_Wg
         If myInputBox.DialogResult = DialogResult.OK Then
             ListBox1.Items.Add(myInputBox.TextBoxX1.Text)
         End If
+        myInputBox.Dispose()
         LabelItem_Count.Text = ListBox1.Items.Count.ToString
     End Sub
 
@@ -84,6 +85,7 @@ Public Class Form_Add_Wg
             End Try
             ListBox1.Items.Add(myInputBox.TextBoxX1.Text)
         End If
+        myInputBox.Dispose()
     End Sub
 
     Private Sub ButtonItem_Del_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem_Del.Click

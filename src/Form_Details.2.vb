@@ -256,7 +256,9 @@ Partial Public Class Form_Details
             ' file are swallowed, so a bad stored path does not interrupt binding.
             If Not String.IsNullOrEmpty(LB_picture.Text) Then
                 PictureBox1.SizeMode = PictureBoxSizeMode.Zoom
+                Dim oldImage As Image = PictureBox1.Image
                 PictureBox1.Image = Image.FromFile(LB_picture.Text)
+                If oldImage IsNot Nothing Then oldImage.Dispose()
                 PictureBox1.Enabled = True
             End If
         Catch ex As Exception
@@ -453,7 +455,9 @@ Partial Public Class Form_Details
                 LB_picture.Text = folder_OpenFileDialog.FileName
 
                 PictureBox1.SizeMode = PictureBoxSizeMode.Zoom
+                Dim oldImage As Image = PictureBox1.Image
                 PictureBox1.Image = Image.FromFile(LB_picture.Text)
+                If oldImage IsNot Nothing Then oldImage.Dispose()
                 PictureBox1.Enabled = True
             End If
 

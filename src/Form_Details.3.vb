@@ -26,11 +26,12 @@ Partial Public Class Form_Details
             Case "bReplace"
                 MessageBox.Show("Not implemented yet.")
             ' Style And Not (Style And Bold) clears only the bold bit, so Bold|Italic (3) becomes
-            ' Italic (2); the other style toggles work the same way.
-            Case "bBold" : If rtfText.SelectionFont.Bold Then rtfText.SelectionFont = New Font(rtfText.SelectionFont, rtfText.SelectionFont.Style And Not (rtfText.SelectionFont.Style And FontStyle.Bold)) Else rtfText.SelectionFont = New Font(rtfText.SelectionFont, rtfText.SelectionFont.Style Or FontStyle.Bold)
-            Case "bItalic" : If rtfText.SelectionFont.Italic Then rtfText.SelectionFont = New Font(rtfText.SelectionFont, rtfText.SelectionFont.Style And Not (rtfText.SelectionFont.Style And FontStyle.Italic)) Else rtfText.SelectionFont = New Font(rtfText.SelectionFont, rtfText.SelectionFont.Style Or FontStyle.Italic)
-            Case "bUnderline" : If rtfText.SelectionFont.Underline Then rtfText.SelectionFont = New Font(rtfText.SelectionFont, rtfText.SelectionFont.Style And Not (rtfText.SelectionFont.Style And FontStyle.Underline)) Else rtfText.SelectionFont = New Font(rtfText.SelectionFont, rtfText.SelectionFont.Style Or FontStyle.Underline)
-            Case "bStrikethrough" : If rtfText.SelectionFont.Strikeout Then rtfText.SelectionFont = New Font(rtfText.SelectionFont, rtfText.SelectionFont.Style And Not (rtfText.SelectionFont.Style And FontStyle.Strikeout)) Else rtfText.SelectionFont = New Font(rtfText.SelectionFont, rtfText.SelectionFont.Style Or FontStyle.Strikeout)
+            ' Italic (2); the other style toggles work the same way. A selection over several
+            ' fonts has no SelectionFont and is left as it is.
+            Case "bBold" : If rtfText.SelectionFont Is Nothing Then Exit Select Else If rtfText.SelectionFont.Bold Then rtfText.SelectionFont = New Font(rtfText.SelectionFont, rtfText.SelectionFont.Style And Not (rtfText.SelectionFont.Style And FontStyle.Bold)) Else rtfText.SelectionFont = New Font(rtfText.SelectionFont, rtfText.SelectionFont.Style Or FontStyle.Bold)
+            Case "bItalic" : If rtfText.SelectionFont Is Nothing Then Exit Select Else If rtfText.SelectionFont.Italic Then rtfText.SelectionFont = New Font(rtfText.SelectionFont, rtfText.SelectionFont.Style And Not (rtfText.SelectionFont.Style And FontStyle.Italic)) Else rtfText.SelectionFont = New Font(rtfText.SelectionFont, rtfText.SelectionFont.Style Or FontStyle.Italic)
+            Case "bUnderline" : If rtfText.SelectionFont Is Nothing Then Exit Select Else If rtfText.SelectionFont.Underline Then rtfText.SelectionFont = New Font(rtfText.SelectionFont, rtfText.SelectionFont.Style And Not (rtfText.SelectionFont.Style And FontStyle.Underline)) Else rtfText.SelectionFont = New Font(rtfText.SelectionFont, rtfText.SelectionFont.Style Or FontStyle.Underline)
+            Case "bStrikethrough" : If rtfText.SelectionFont Is Nothing Then Exit Select Else If rtfText.SelectionFont.Strikeout Then rtfText.SelectionFont = New Font(rtfText.SelectionFont, rtfText.SelectionFont.Style And Not (rtfText.SelectionFont.Style And FontStyle.Strikeout)) Else rtfText.SelectionFont = New Font(rtfText.SelectionFont, rtfText.SelectionFont.Style Or FontStyle.Strikeout)
             Case "bAlignLeft" : rtfText.SelectionAlignment = HorizontalAlignment.Left
             Case "bAlignCenter" : rtfText.SelectionAlignment = HorizontalAlignment.Center
             Case "bAlignRight" : rtfText.SelectionAlignment = HorizontalAlignment.Right
@@ -93,6 +94,7 @@ Partial Public Class Form_Details
             TB_approachdt.Text = dlg.CurrentDate.ToString("dd.MM.yyyy")
             TB_approachdt.Update()
         End If
+        dlg.Dispose()
 
     End Sub
 

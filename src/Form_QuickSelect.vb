@@ -99,6 +99,7 @@ Public Class Form_QuickSelect
                 ' Part 0 of the value is the caption and part 1 is the filter. Anything after a
                 ' second ";" is dropped, so a filter cannot contain ";".
                 mig = buttontext.Split(";"c)
+                ButtonIndex = 0
 
                 ' The key is compared in lower case, so "Button07" also matches. The number must
                 ' be exactly two digits: "button7" matches no case. A key followed by a space
@@ -290,7 +291,7 @@ Public Class Form_QuickSelect
                         ButtonIndex = 60
                 End Select
 
-                ' ButtonIndex starts at 0. If the first line has an unknown key, its filter goes
+                ' ButtonIndex starts each line at 0. A line with an unknown key puts its filter
                 ' into index 0, which no button reads.
                 ButtonContent(ButtonIndex) = mig(1)
             Catch ex As Exception

@@ -54,7 +54,7 @@ Public Class Form_UserAdministration
 
         ' The grid still holds the rows read at load, now gone from the database.
         DataGridViewX1.Visible = False
-        MessageBox.Show("Alle aktiven Benutzereinträge zurückgesetzt. Bitte Anwendung schliessen und neu starten!", sender.ToString, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        MessageBox.Show("Alle aktiven Benutzereinträge zurückgesetzt. Bitte Anwendung schliessen und neu starten!", sender.Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
 
         Me.Close()
 

@@ -266,10 +266,10 @@ Public Class Form_XLSImport
                 Dim comm As New SqlCommand("INSERT INTO " & Form1.Label_SQLTabelle.Text & " " _
                                              & "(Idx, ArtNr, ArtText, Charge, Value, Unit, Info, ItemLocation, ItemGroup, ItemCodeId" _
                                              & ", HomeDir1, ApproachDT, ApproachUser, ApproachF1, ApproachF2, ApproachF3, DispatchDT, DispatchUser" _
-                                             & ", DispatchF1, DispatchF2, DispatchF3, TextF1, TextF2, TextF3) " _
+                                             & ", DispatchF1, DispatchF2, DispatchF3, TextF1, TextF2, TextF3, TextF4, TextF5) " _
                                              & "VALUES (@Idx, @ArtNr, @ArtText, @Charge, @Value, @Unit, @Info, @ItemLocation, @ItemGroup, @ItemCodeId" _
                                              & ", @HomeDir1, @ApproachDT, @ApproachUser, @ApproachF1, @ApproachF2, @ApproachF3, @DispatchDT, @DispatchUser" _
-                                             & ", @DispatchF1, @DispatchF2, @DispatchF3, @TextF1, @TextF2, @TextF3)", Cn1)
+                                             & ", @DispatchF1, @DispatchF2, @DispatchF3, @TextF1, @TextF2, @TextF3, @TextF4, @TextF5)", Cn1)
                 comm.Parameters.AddWithValue("@Idx", adr_N.Item("Idx"))
                 comm.Parameters.AddWithValue("@ArtNr", adr_N.Item("ArtNr"))
                 comm.Parameters.AddWithValue("@ArtText", adr_N.Item("ArtText"))
@@ -296,8 +296,11 @@ Public Class Form_XLSImport
                 comm.Parameters.AddWithValue("@TextF3", adr_N.Item("TextF3"))
                 comm.Parameters.AddWithValue("@TextF4", adr_N.Item("TextF4"))
                 comm.Parameters.AddWithValue("@TextF5", adr_N.Item("TextF5"))
-                comm.ExecuteNonQuery()
-                Cn1.Close()
+                Try
+                    comm.ExecuteNonQuery()
+                Finally
+                    Cn1.Close()
+                End Try
 
             End If
         Next
@@ -458,8 +461,11 @@ Public Class Form_XLSImport
         End If
 
         Cursor = Cursors.WaitCursor
-        Do_ImportFromGrid()
-        Cursor = Cursors.Default
+        Try
+            Do_ImportFromGrid()
+        Finally
+            Cursor = Cursors.Default
+        End Try
         ' Close still raises FormClosing. The grid still holds rows, so the user is asked again
         ' and can answer No.
         If CB_AutoExit1.Checked Then

@@ -119,6 +119,7 @@ Module Module1
         mycounter += Form1.ListBoxWarengruppen.Items.Count
         mycounter += Form1.ListBoxLagerorte.Items.Count
         mycounter += Form1._GBEinheiten.Count
+        mycounter += Form1._GBArtTextVorlagen.Count
         If mycounter <= 0 Then Exit Sub
         Dim fs As System.IO.StreamWriter
         Try
@@ -371,9 +372,9 @@ Module Module1
         sw = New System.IO.StreamWriter(myFilename, False, System.Text.Encoding.GetEncoding(1252))
         For Each myRow In myDGV.Rows
             For Each mycell In myRow.Cells
-                If mycell.Visible Then cFile += mycell.Value.ToString & myTrenner
+                If mycell.Visible Then cFile += Convert.ToString(mycell.Value) & myTrenner
             Next
-            cFile = cFile.TrimEnd(myTrenner) 'letzten Strichpunkt löschen
+            If cFile.EndsWith(myTrenner) Then cFile = cFile.Remove(cFile.Length - 1) 'letzten Strichpunkt löschen
             sw.WriteLine(cFile)
             cFile = ""
         Next
@@ -386,9 +387,10 @@ Module Module1
     End Sub
     Public Sub SaveFile2XML(ByVal myDS As DataSet, ByVal myTable As String, ByVal filename As String, ByVal verbose As Boolean)
         Dim comment As String = "Created with " & Form1.Text
+        Dim fs As System.IO.FileStream = Nothing
         Try
             ' Put the table to a file
-            Dim fs As New System.IO.FileStream(filename, System.IO.FileMode.Create)
+            fs = New System.IO.FileStream(filename, System.IO.FileMode.Create)
             Dim en As System.Text.Encoding = System.Text.Encoding.GetEncoding(1252)
             'GetEncoding(1252) => normales ANSI
             'GetEncoding("iso-8859-1") => normales Textfile
@@ -408,6 +410,8 @@ Module Module1
             output.Close()
         Catch ex As Exception
             If verbose Then MessageBox.Show(ex.Message, "Write Error! ", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If fs IsNot Nothing Then fs.Close()
         End Try
     End Sub
 
@@ -416,7 +420,7 @@ Module Module1
         Return System.Text.RegularExpressions.Regex.Replace(Source, "[^0-9]", "")
     End Function
     Public Function IsValidAlphaNumericString(ByVal strAlphanum As String) As Boolean
-        Dim anrgx As New System.Text.RegularExpressions.Regex("/d+")
+        Dim anrgx As New System.Text.RegularExpressions.Regex("\d+")
         Return anrgx.IsMatch(strAlphanum.Trim)
 
     End Function

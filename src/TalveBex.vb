@@ -68,7 +68,8 @@ Module TalveBex
         alg = System.Security.Cryptography.Rijndael.Create
 
         alg.IV = System.Text.Encoding.ASCII.GetBytes("qwert".PadRight(16, "x"))
-        alg.Key = System.Text.Encoding.ASCII.GetBytes(key.PadRight(16, "x"))
+        ' The key is padded to the next key size Rijndael takes: 16, 24 or 32 bytes.
+        alg.Key = System.Text.Encoding.ASCII.GetBytes(key.PadRight(If(key.Length > 24, 32, If(key.Length > 16, 24, 16)), "x"))
 
         alg.Padding = System.Security.Cryptography.PaddingMode.Zeros '// null-pad the last block.
 

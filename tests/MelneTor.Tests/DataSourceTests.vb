@@ -16,14 +16,23 @@ Public Class DataSourceTests
     End Function
 
     <Fact, Trait("run", "openxml")>
-    Public Sub OpenXmlFile_ReadsItsArticlesAndConnectsToIt()
+    Public Sub OpenXmlFile_BrokenOneIsReported_ThenReadsItsArticlesAndConnectsToIt()
         Dim xmlFile As String = Nothing
+        Dim failure As String = Nothing
         Dim p As New RunningProgram(Sub(folder) xmlFile = WriteArticleFile(folder, "andere.xml", "O1"),
                                     Sub(login)
+                                        ' The file breaks off after its first article; once mended it opens.
+                                        Dim whole As String = File.ReadAllText(xmlFile)
+                                        File.WriteAllText(xmlFile, whole.Replace("</NewDataSet>", "<Table1>"))
+                                        ProgramDriver.ClickButton(login, "ButtonX3")
+                                        ProgramDriver.AnswerFileDialog(xmlFile)
+                                        failure = ProgramDriver.Answer(DialogResult.OK)
+                                        File.WriteAllText(xmlFile, whole)
                                         ProgramDriver.ClickButton(login, "ButtonX3")
                                         ProgramDriver.AnswerFileDialog(xmlFile)
                                     End Sub)
         Try
+            Assert.StartsWith(xmlFile, failure)
             Assert.Equal({"O1"}, Shown(p))
             Assert.Equal(xmlFile, Connection(p))
         Finally
@@ -32,27 +41,35 @@ Public Class DataSourceTests
     End Sub
 
     <Fact, Trait("run", "recent")>
-    Public Sub RecentFile_MissingOneIsOfferedForRemoval_ExistingOneOpens()
+    Public Sub RecentFile_MissingOneIsOfferedForRemoval_BrokenOneIsReported_ExistingOneOpens()
         Dim xmlFile As String = Nothing
+        Dim broken As String = Nothing
         Dim question As String = Nothing
+        Dim failure As String = Nothing
         Dim left As String() = Nothing
         Dim p As New RunningProgram(Sub(folder)
                                         xmlFile = WriteArticleFile(folder, "zuletzt.xml", "R1")
-                                        File.WriteAllLines(Path.Combine(Application.UserAppDataPath, "Recent_Files_List.txt"), {Path.Combine(folder, "weg.xml"), xmlFile})
+                                        broken = Path.Combine(folder, "kaputt.xml")
+                                        File.WriteAllText(broken, "<NewDataSet><Table1><ArtNr>K1")
+                                        File.WriteAllLines(Path.Combine(Application.UserAppDataPath, "Recent_Files_List.txt"), {Path.Combine(folder, "weg.xml"), broken, xmlFile})
                                     End Sub,
                                     Sub(login)
                                         Dim recent As ListBox = ProgramDriver.Find(Of ListBox)(login, "ListBox_XMLFile")
-                                        ProgramDriver.WaitUntil(Function() recent.Items.Count = 2)
+                                        ProgramDriver.WaitUntil(Function() recent.Items.Count = 3)
                                         ProgramDriver.OnUi(Sub() recent.SelectedIndex = 0)
                                         ProgramDriver.ClickButton(login, "ButtonX4")
                                         question = ProgramDriver.Answer(DialogResult.Yes)
                                         left = ProgramDriver.OnUi(Function() recent.Items.Cast(Of String)().ToArray())
                                         ProgramDriver.OnUi(Sub() recent.SelectedIndex = 0)
+                                        ProgramDriver.ClickButton(login, "ButtonX4")
+                                        failure = ProgramDriver.Answer(DialogResult.OK)
+                                        ProgramDriver.OnUi(Sub() recent.SelectedItem = xmlFile)
                                         ProgramDriver.Raise(recent, "OnDoubleClick", EventArgs.Empty)
                                     End Sub)
         Try
             Assert.Contains("Markierte Datei existiert nicht", question)
-            Assert.Equal({xmlFile}, left)
+            Assert.Equal({broken, xmlFile}, left)
+            Assert.StartsWith(broken, failure)
             Assert.Equal({"R1"}, Shown(p))
             Assert.Equal(xmlFile, Connection(p))
         Finally

@@ -30,11 +30,16 @@ Public Class FilterTests
     End Sub
 
     <Fact>
-    Public Sub QuickSearchArtText_UsesTypedWildcards_HiddenColumnRefuses()
+    Public Sub QuickSearchArtText_UsesTypedWildcards_TakesApostrophe_HiddenColumnRefuses()
         SeedStock()
         ProgramDriver.SetText(P.Main, "TextBoxX_SearchArtNr", "Schr%")
         ProgramDriver.ClickButton(P.Main, "BT_SearchArtText")
         Assert.Equal({"A100", "A101"}, Shown(P))
+
+        Seed(P, "A100|Schraube|5", "C300|Peter's Schraube|1")
+        ProgramDriver.SetText(P.Main, "TextBoxX_SearchArtNr", "Peter's%")
+        ProgramDriver.ClickButton(P.Main, "BT_SearchArtText")
+        Assert.Equal({"C300"}, Shown(P))
 
         SeedStock()
         Dim g As DataGridView = P.Grid
@@ -57,7 +62,7 @@ Public Class FilterTests
     End Sub
 
     <Fact>
-    Public Sub ColumnFilter_OffersCurrentValueAndSuggestions()
+    Public Sub ColumnFilter_OffersCurrentValueAndSuggestions_TakesApostrophe()
         SeedStock()
         SelectRows(P, "B200")
         ProgramDriver.ClickItem(P.Main, "BTx1_ArtText")
@@ -69,6 +74,13 @@ Public Class FilterTests
         ProgramDriver.SetText(box, "TextBoxX1", "S%")
         ProgramDriver.ClickButton(box, "ButtonX_OK")
         Assert.Equal({"A100", "A101"}, Shown(P))
+
+        Seed(P, "A100|Schraube|5", "C300|Peter's Schraube|1")
+        SelectRows(P, "C300")
+        ProgramDriver.ClickItem(P.Main, "BTx1_ArtText")
+        box = ProgramDriver.WaitForm(Of MelneTor.Form_Input_Box)()
+        ProgramDriver.ClickButton(box, "ButtonX_OK")
+        Assert.Equal({"C300"}, Shown(P))
     End Sub
 
     <Fact>

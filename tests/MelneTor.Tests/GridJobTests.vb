@@ -88,7 +88,12 @@ Public Class GridJobTests
     End Sub
 
     <Fact>
-    Public Sub BookOut_SelectedRowsGetZeroAndDispatchData()
+    Public Sub BookOut_EmptyGridBooksNothing_SelectedRowsGetZeroAndDispatchData()
+        Seed(P)
+        ProgramDriver.ClickItem(P.Main, "ButtonItem_Auslagerung")
+        ProgramDriver.Settle()
+        Assert.DoesNotContain(ProgramDriver.OpenForms(), Function(f) TypeOf f Is MelneTor.FormBuchen)
+
         Seed(P, "A1|Eins|5", "A2|Zwei|3", "A3|Drei|7")
         SelectRows(P, "A1", "A2")
         ProgramDriver.ClickItem(P.Main, "ButtonItem_Auslagerung")
@@ -167,7 +172,12 @@ Public Class GridJobTests
     End Sub
 
     <Fact>
-    Public Sub ArtNrExtension_IsAppendedToSelectedRows()
+    Public Sub ArtNrExtension_EmptyGridAsksNothing_IsAppendedToSelectedRows()
+        Seed(P)
+        ProgramDriver.ClickItem(P.Main, "ButtonItem_AddArtErweiterung")
+        ProgramDriver.Settle()
+        Assert.DoesNotContain(ProgramDriver.OpenForms(), Function(f) TypeOf f Is MelneTor.Form_Input_Box)
+
         Seed(P, "A1|Eins|5", "A2|Zwei|3")
         SelectRows(P, "A1")
         ProgramDriver.ClickItem(P.Main, "ButtonItem_AddArtErweiterung")

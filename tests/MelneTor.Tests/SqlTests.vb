@@ -110,10 +110,10 @@ Public Class SqlTests
     End Sub
 
     <Fact>
-    Public Sub ImportCsv_InsertsTheRows()
+    Public Sub ImportCsv_InsertsTheRowsWithAllTextFields()
         SeedAndRefresh("S-1|Schraube|5")
         Dim csvFile As String = Path.Combine(Path.GetTempPath(), "melnetor-sql-import.csv")
-        File.WriteAllLines(csvFile, {"ArtNr;ArtText;Value", "I-1;Eins;1", "I-2;Zwei;2"})
+        File.WriteAllLines(csvFile, {"ArtNr;ArtText;Value;TextF4;TextF5", "I-1;Eins;1;;", "I-2;Zwei;2;Fach 4;Fach 5"})
         ProgramDriver.ClickItem(P.Main, "ButtonItem_Import1")
         Dim import As Form = ProgramDriver.WaitForm(Of MelneTor.Form_XLSImport)()
         ProgramDriver.ClickButton(import, "ButtonX1")
@@ -124,6 +124,8 @@ Public Class SqlTests
         ProgramDriver.Later(Sub() import.Close())
         ProgramDriver.Answer(DialogResult.Yes)
         Assert.Equal(2D, CDec(Db.Article("I-2")("Value")))
+        Assert.Equal("Fach 4", Db.Article("I-2")("TextF4"))
+        Assert.Equal("Fach 5", Db.Article("I-2")("TextF5"))
         Assert.Equal(3, Db.Query("SELECT * FROM Lager").Rows.Count)
     End Sub
 
