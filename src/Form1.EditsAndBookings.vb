@@ -93,7 +93,7 @@ Partial Public Class Form1
         FImportxls.ShowDialog()
     End Sub
 
-    Private Sub ButtonItem_ArtNrVorlagen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem_ArtTextVorlagen.Click
+    Private Sub ButtonItem_ArtTextVorlagen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem_ArtTextVorlagen.Click
         Dim FWgZG As New Form_Add_Wg
         FWgZG.Text = sender.Text
         FWgZG.Bar1.Visible = True

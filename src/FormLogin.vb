@@ -310,7 +310,7 @@ Public Class FormLogin
         End If
     End Sub
 
-    Private Sub ListBox2_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListBox_XMLFile.SelectedValueChanged
+    Private Sub ListBox_XMLFile_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListBox_XMLFile.SelectedValueChanged
         ' ButtonX4 starts disabled and is enabled only while an item is selected.
         If ListBox_XMLFile.SelectedIndex >= 0 Then
             Me.ButtonX4.Enabled = True
@@ -319,7 +319,7 @@ Public Class FormLogin
         End If
     End Sub
 
-    Private Sub ListBox2_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListBox_XMLFile.DoubleClick
+    Private Sub ListBox_XMLFile_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListBox_XMLFile.DoubleClick
         OpenMarkedFile()
     End Sub
 

@@ -196,7 +196,7 @@ Partial Public Class Form_Details
         Me.Close()
     End Sub
 
-    Private Sub ButtonItem1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem1.Click
+    Private Sub ButtonItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem1.Click
         Me.Close()
     End Sub
 
@@ -292,7 +292,7 @@ Partial Public Class Form_Details
 
     End Sub
 
-    Private Sub ButtonItem_AddCharge_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem_AddArtErweiterung.Click
+    Private Sub ButtonItem_AddArtErweiterung_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem_AddArtErweiterung.Click
         Dim AddArtEx As New Form_Input_Box
         AddArtEx.Text = ButtonItem_AddArtErweiterung.Text & ": " & Me.TB_artnr.Text
         AddArtEx.ShowDialog()
@@ -423,7 +423,7 @@ Partial Public Class Form_Details
         Label_Web.Text = ""
     End Sub
 
-    Private Sub BT_PictureOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_PictureView.Click
+    Private Sub BT_PictureView_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_PictureView.Click
         Try
             Process.Start(LB_picture.Text)
         Catch ex As Exception

@@ -9,7 +9,7 @@ Public Class Form_Setup
     ''' "TextF5", so each of them must exist in this grid.
     ''' </summary>
     Public myDGV As DataGridView
-    Private Sub Form_BDEDataSetup_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form_Setup_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         TabItem1.Text = CStr(Class1.t_Tabelle)
         CheckBoxFilterAutoSuggest.Text = "Suchen: Automatisch vorschlagen"
         CheckBox_DetailsAfterNewItem.Text = "Detailansicht nach neuem Datensatz"
@@ -39,7 +39,7 @@ Public Class Form_Setup
     End Sub
 
 
-    Private Sub Form_BDEDataSetup_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
+    Private Sub Form_Setup_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
         For Each c As DataGridViewColumn In myDGV.Columns
             ' One row per main-grid column, in its order. ColFeldname is read-only, so it stays a
             ' valid key for the write-back by name.
@@ -70,7 +70,7 @@ Public Class Form_Setup
 
     End Sub
 
-    Private Sub Form_BDEDataSetup_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub Form_Setup_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         ' Commits any cell still in edit mode before the form goes away.
         dgvKonfig.EndEdit()
     End Sub

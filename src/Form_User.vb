@@ -23,13 +23,13 @@ Public Class Form_User
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX1.Click
+    Private Sub ButtonX1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX1.Click
         Form1.Label_User.Text = Me.TextBoxUser.Text
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX2.Click
+    Private Sub ButtonX2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX2.Click
         Me.DialogResult = Windows.Forms.DialogResult.Cancel
         Me.Close()
     End Sub
@@ -43,7 +43,7 @@ Public Class Form_User
         End If
     End Sub
 
-    Private Sub TextBoxX1_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxUser.Leave
+    Private Sub TextBoxUser_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxUser.Leave
         ' Only empty text is caught; a name of spaces passes.
         If String.IsNullOrEmpty(Me.TextBoxUser.Text) Then
             Me.TextBoxUser.BackColor = Color.Red
@@ -53,7 +53,7 @@ Public Class Form_User
         End If
     End Sub
 
-    Private Sub TextBoxX1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxUser.TextChanged
+    Private Sub TextBoxUser_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxUser.TextChanged
     End Sub
 
     Private Sub ButtonX_SaveId_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX_SaveId.Click
