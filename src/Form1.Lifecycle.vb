@@ -113,8 +113,8 @@ Partial Public Class Form1
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         'VERSION -------------------------------
-        Label_Version.Text = Class1.t_languageLabel & Class1.t_Version
-        Me.Text = Me.Text & " " & Class1.t_languageLabel & Class1.t_Version
+        Label_Version.Text = Class_Texts.t_languageLabel & Class_Texts.t_Version
+        Me.Text = Me.Text & " " & Class_Texts.t_languageLabel & Class_Texts.t_Version
 
 
 
@@ -123,8 +123,8 @@ Partial Public Class Form1
         BT_MarkAll.Text = "Alle Auswählen"
 
         Me.BindingNavigatorAddNewItem.Text = "Neuer Datensatz"
-        ButtonItem_Auslagerung.Text = Class1.t_Auslagerung
-        ButtonItem_Einlagerung.Text = Class1.t_Einlagerung
+        ButtonItem_Auslagerung.Text = Class_Texts.t_Auslagerung
+        ButtonItem_Einlagerung.Text = Class_Texts.t_Einlagerung
 
         Me.ButtonItem_AddArtErweiterung.Text = "Art Nr Erweiterung hinzufügen"
 

@@ -228,7 +228,7 @@ Partial Public Class Form1
         If DataGridViewX1.SelectedRows.Count <= 0 Then DataGridViewX1.CurrentRow.Selected = True
 
         ' Button2 ("No") is the default, so pressing Enter does not delete.
-        Dim daresult As Windows.Forms.DialogResult = MessageBox.Show(Class1.t_RecordsLoeschen, "DEL Record", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
+        Dim daresult As Windows.Forms.DialogResult = MessageBox.Show(Class_Texts.t_RecordsLoeschen, "DEL Record", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
         If daresult = Windows.Forms.DialogResult.Yes Then
             Dim strSQLquery As String
             Me.Cursor = Cursors.WaitCursor

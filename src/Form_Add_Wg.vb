@@ -92,7 +92,7 @@ Public Class Form_Add_Wg
         '-----------------------------------
         If ListBox1.SelectedIndex < 0 Then Exit Sub
         ' No is the default button, so Enter alone never deletes.
-        Dim myResult As DialogResult = MessageBox.Show(Class1.t_RecordsLoeschen, ButtonItem_Del.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
+        Dim myResult As DialogResult = MessageBox.Show(Class_Texts.t_RecordsLoeschen, ButtonItem_Del.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
         If myResult = DialogResult.Yes Then
             DeleteSelectedItemsInListbox(ListBox1)
         End If

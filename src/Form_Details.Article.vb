@@ -13,9 +13,9 @@ Partial Public Class Form_Details
     Private Sub Form_Details_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
-        ButtonItem_Auslagerung.Text = Class1.t_Auslagerung
-        GroupPanel_zugang.Text = Class1.t_Einlagerung
-        GroupPanel_abgang.Text = Class1.t_Auslagerung
+        ButtonItem_Auslagerung.Text = Class_Texts.t_Auslagerung
+        GroupPanel_zugang.Text = Class_Texts.t_Einlagerung
+        GroupPanel_abgang.Text = Class_Texts.t_Auslagerung
 
         ' The caption reuses the grid's header text, so the button names the column the same way
         ' the grid does.

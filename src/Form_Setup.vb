@@ -10,7 +10,7 @@ Public Class Form_Setup
     ''' </summary>
     Public myDGV As DataGridView
     Private Sub Form_Setup_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        TabItem1.Text = CStr(Class1.t_Tabelle)
+        TabItem1.Text = CStr(Class_Texts.t_Tabelle)
         CheckBoxFilterAutoSuggest.Text = "Suchen: Automatisch vorschlagen"
         CheckBox_DetailsAfterNewItem.Text = "Detailansicht nach neuem Datensatz"
         LabelX_Note1.Text = "* Änderungen erfordern Neustart der Software!"

@@ -2,7 +2,7 @@ Public Class Form_User
 
     Private Sub Form_User_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Text = Me.Text + ": " + Form1.Text
-        Me.ButtonX_SaveId.Text = Class1.t_IdSpeichern
+        Me.ButtonX_SaveId.Text = Class_Texts.t_IdSpeichern
         Me.TextBoxUser.Text = My.Settings.LastUser
         Me.TBRechner.Text = Environment.MachineName.ToString
 

@@ -444,7 +444,7 @@ Public Class Form_XLSImport
         If BindingSourceImport.Count <= 0 Then Exit Sub
         If Form1.DemoVersion = True Then
             Dim result As DialogResult
-            result = MessageBox.Show(CStr(Class1.t_DemoGrenze3), ButtonX2.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+            result = MessageBox.Show(CStr(Class_Texts.t_DemoGrenze3), ButtonX2.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question)
             If result = Windows.Forms.DialogResult.No Then
                 Exit Sub
             End If

@@ -380,7 +380,7 @@ Module Module1
         Next
         sw.Close()
         Form1.Cursor = Cursors.Default
-        MessageBox.Show(Class1.t_xlsspeichern & vbNewLine & myFilename, Form1.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
+        MessageBox.Show(Class_Texts.t_xlsspeichern & vbNewLine & myFilename, Form1.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
 
         sw.Close()
 

@@ -2,7 +2,7 @@
 ''' Interface texts, German only. Texts that begin or end with a space or colon are meant to have a
 ''' count, name or value joined on at run time.
 ''' </summary>
-Public Class Class1
+Public Class Class_Texts
 
 
     ''' <summary>
