@@ -11,22 +11,22 @@ Partial Public Class Form1
 #Region "Form1"
 
     Private Sub ChangeFxTextFields1(ByVal myBT As String, ByVal myField As String)
-        Dim Q As String = "Ändern " & myBT
+        Dim myText As String = "Ändern " & myBT
         ' With nothing selected, the current row is selected so that the change hits at least one
         ' row. The callers check BindingSource1.Count first, because an empty grid has no current
         ' row.
         If DataGridViewX1.SelectedRows.Count <= 0 Then
             DataGridViewX1.CurrentRow.Selected = True
         End If
-        Dim X0 As New Form_Input_Box
-        Dim tmp As String = X0.start(Q, "")
-        X0.Text = "Neue Warengruppe auswählen:"
+        Dim FIB As New Form_Input_Box
+        Dim tmp As String = FIB.start(myText, "")
+        FIB.Text = "Neue Warengruppe auswählen:"
         ' Any result other than OK leaves the rows untouched.
-        If X0.DialogResult <> Windows.Forms.DialogResult.OK Then
+        If FIB.DialogResult <> Windows.Forms.DialogResult.OK Then
             Exit Sub
         Else
             Dim X As New Class_ChangeValues
-            X.ChangeFx2(DataGridViewX1, Q, myField, X0.TextBoxX1.Text, False)
+            X.ChangeFx2(DataGridViewX1, myText, myField, FIB.TextBoxX1.Text, False)
         End If
     End Sub
     Private Sub BT_EditTextF2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_EditTextF2.Click

@@ -230,12 +230,12 @@ Partial Public Class Form1
         ' Button2 ("No") is the default, so pressing Enter does not delete.
         Dim daresult As Windows.Forms.DialogResult = MessageBox.Show(Class_Texts.t_RecordsLoeschen, "DEL Record", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
         If daresult = Windows.Forms.DialogResult.Yes Then
-            Dim strSQLquery As String
+            Dim item_IDX As String
             Me.Cursor = Cursors.WaitCursor
             ' Each selected row leaves the grid. The SQL table row with the same Idx is deleted
             ' only when OpenMode is OpenSql.
             For Each ThisRow As DataGridViewRow In DataGridViewX1.SelectedRows
-                strSQLquery = ThisRow.Cells("Idx").Value
+                item_IDX = ThisRow.Cells("Idx").Value
                 DataGridViewX1.Rows.Remove(ThisRow)
 
                 'Delete from   table
@@ -247,7 +247,7 @@ Partial Public Class Form1
                         Dim RecordAdapter = New SqlClient.SqlDataAdapter()
                         Dim sqlC As New SqlCommand("DELETE FROM " + Label_SQLTabelle.Text + " WHERE (Idx = @Idx)", SQLcn)
                         ' A missing Idx is sent as an empty string.
-                        sqlC.Parameters.AddWithValue("@Idx", If(strSQLquery, String.Empty))
+                        sqlC.Parameters.AddWithValue("@Idx", If(item_IDX, String.Empty))
                         sqlC.ExecuteNonQuery()
                     End Using
                 End If

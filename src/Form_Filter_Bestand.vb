@@ -13,31 +13,31 @@ Public Class Form_Filter_Bestand
         End If
     End Sub
     Private Sub ButtonX_Exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX_Exit.Click
-        Dim str1 As String
-        Dim num1 As String = Nothing
+        Dim sFilter As String
+        Dim sMenge1 As String = Nothing
 
         ' On invalid input the dialog stays open without feedback.
-        If Not ComboBox1.Items.Contains(ComboBox1.Text) OrElse Not TryFormatQuantity(TB_NumV1.Text, num1) Then
+        If Not ComboBox1.Items.Contains(ComboBox1.Text) OrElse Not TryFormatQuantity(TB_NumV1.Text, sMenge1) Then
             Return
         End If
 
         ' FilterModeString must hold the field name on entry and is overwritten with the finished
         ' expression below, so a second OK would nest it. Example: field "Menge", "<" and "5,5"
         ' give "(Menge <5.5)".
-        str1 = "(" + Me.FilterModeString + " " + ComboBox1.Text + num1 + ")"
+        sFilter = "(" + Me.FilterModeString + " " + ComboBox1.Text + sMenge1 + ")"
 
         ' The second condition is added only when both operator and number are filled; one alone
         ' is ignored.
         If (Not String.IsNullOrEmpty(ComboBox2.Text) And (Not String.IsNullOrEmpty(TB_NumV2.Text))) Then
-            Dim num2 As String = Nothing
-            If Not ComboBox2.Items.Contains(ComboBox2.Text) OrElse Not TryFormatQuantity(TB_NumV2.Text, num2) Then
+            Dim sMenge2 As String = Nothing
+            If Not ComboBox2.Items.Contains(ComboBox2.Text) OrElse Not TryFormatQuantity(TB_NumV2.Text, sMenge2) Then
                 Return
             End If
-            str1 = str1 + " AND (" + Me.FilterModeString + " " + ComboBox2.Text + num2 + ")"
+            sFilter = sFilter + " AND (" + Me.FilterModeString + " " + ComboBox2.Text + sMenge2 + ")"
         End If
 
 
-        Me.FilterModeString = str1
+        Me.FilterModeString = sFilter
         Me.FilterModeString = Me.FilterModeString.Replace(Convert.ToChar(","), Convert.ToChar("."))
 
 

@@ -64,8 +64,8 @@ Public Class Form_QuickSelect
     Private Sub ReadQuickSelectKeys()
 
         Dim zeile As String
-        Dim teile As String = ""
-        Dim mig() As String
+        Dim schluessel As String = ""
+        Dim teile() As String
         Dim fileReader As System.IO.StreamReader
         Dim buttontext As String = ""
         Dim ButtonIndex As Integer
@@ -94,206 +94,206 @@ Public Class Form_QuickSelect
                 ' gives the key "button07" and the value "Caption;filter", so an "=" later in the
                 ' value is kept. If a line has no "=", IndexOf returns -1 and Substring(0, -1)
                 ' throws. The catch below then skips only that line.
-                teile = zeile.Substring(0, zeile.IndexOf("="c))
+                schluessel = zeile.Substring(0, zeile.IndexOf("="c))
                 buttontext = zeile.Substring(zeile.IndexOf("="c) + 1)
                 ' Part 0 of the value is the caption and part 1 is the filter. Anything after a
                 ' second ";" is dropped, so a filter cannot contain ";".
-                mig = buttontext.Split(";"c)
+                teile = buttontext.Split(";"c)
                 ButtonIndex = 0
 
                 ' The key is compared in lower case, so "Button07" also matches. The number must
                 ' be exactly two digits: "button7" matches no case. A key followed by a space
                 ' before "=" also matches nothing. If a key appears twice, the later line sets
                 ' both the caption and the filter.
-                Select Case teile.ToLower
+                Select Case schluessel.ToLower
                     Case "button01"
-                        ' The caption is set before mig(1) is read. A value with no ";" still
+                        ' The caption is set before teile(1) is read. A value with no ";" still
                         ' changes the caption, but then the code throws, so that button's filter
                         ' is not set.
-                        ButtonX1.Text = mig(0)
+                        ButtonX1.Text = teile(0)
                         ButtonIndex = 1
                     Case "button02"
-                        ButtonX2.Text = mig(0)
+                        ButtonX2.Text = teile(0)
                         ButtonIndex = 2
                     Case "button03"
-                        ButtonX3.Text = mig(0)
+                        ButtonX3.Text = teile(0)
                         ButtonIndex = 3
                     Case "button04"
-                        ButtonX4.Text = mig(0)
+                        ButtonX4.Text = teile(0)
                         ButtonIndex = 4
                     Case "button05"
-                        ButtonX5.Text = mig(0)
+                        ButtonX5.Text = teile(0)
                         ButtonIndex = 5
                     Case "button06"
-                        ButtonX6.Text = mig(0)
+                        ButtonX6.Text = teile(0)
                         ButtonIndex = 6
                     Case "button07"
-                        ButtonX7.Text = mig(0)
+                        ButtonX7.Text = teile(0)
                         ButtonIndex = 7
                     Case "button08"
-                        ButtonX8.Text = mig(0)
+                        ButtonX8.Text = teile(0)
                         ButtonIndex = 8
                     Case "button09"
-                        ButtonX9.Text = mig(0)
+                        ButtonX9.Text = teile(0)
                         ButtonIndex = 9
                     Case "button10"
-                        ButtonX10.Text = mig(0)
+                        ButtonX10.Text = teile(0)
                         ButtonIndex = 10
                     Case "button11"
-                        ButtonX11.Text = mig(0)
+                        ButtonX11.Text = teile(0)
                         ButtonIndex = 11
                     Case "button12"
-                        ButtonX12.Text = mig(0)
+                        ButtonX12.Text = teile(0)
                         ButtonIndex = 12
                     Case "button13"
-                        ButtonX13.Text = mig(0)
+                        ButtonX13.Text = teile(0)
                         ButtonIndex = 13
                     Case "button14"
-                        ButtonX14.Text = mig(0)
+                        ButtonX14.Text = teile(0)
                         ButtonIndex = 14
                     Case "button15"
-                        ButtonX15.Text = mig(0)
+                        ButtonX15.Text = teile(0)
                         ButtonIndex = 15
                     Case "button16"
-                        ButtonX16.Text = mig(0)
+                        ButtonX16.Text = teile(0)
                         ButtonIndex = 16
                     Case "button17"
-                        ButtonX17.Text = mig(0)
+                        ButtonX17.Text = teile(0)
                         ButtonIndex = 17
                     Case "button18"
-                        ButtonX18.Text = mig(0)
+                        ButtonX18.Text = teile(0)
                         ButtonIndex = 18
                     Case "button19"
-                        ButtonX19.Text = mig(0)
+                        ButtonX19.Text = teile(0)
                         ButtonIndex = 19
                     Case "button20"
-                        ButtonX20.Text = mig(0)
+                        ButtonX20.Text = teile(0)
                         ButtonIndex = 20
                     Case "button21"
-                        ButtonX21.Text = mig(0)
+                        ButtonX21.Text = teile(0)
                         ButtonIndex = 21
                     Case "button22"
-                        ButtonX22.Text = mig(0)
+                        ButtonX22.Text = teile(0)
                         ButtonIndex = 22
                     Case "button23"
-                        ButtonX23.Text = mig(0)
+                        ButtonX23.Text = teile(0)
                         ButtonIndex = 23
                     Case "button24"
-                        ButtonX24.Text = mig(0)
+                        ButtonX24.Text = teile(0)
                         ButtonIndex = 24
                     Case "button25"
-                        ButtonX25.Text = mig(0)
+                        ButtonX25.Text = teile(0)
                         ButtonIndex = 25
                     Case "button26"
-                        ButtonX26.Text = mig(0)
+                        ButtonX26.Text = teile(0)
                         ButtonIndex = 26
                     Case "button27"
-                        ButtonX27.Text = mig(0)
+                        ButtonX27.Text = teile(0)
                         ButtonIndex = 27
                     Case "button28"
-                        ButtonX28.Text = mig(0)
+                        ButtonX28.Text = teile(0)
                         ButtonIndex = 28
                     Case "button29"
-                        ButtonX29.Text = mig(0)
+                        ButtonX29.Text = teile(0)
                         ButtonIndex = 29
                     Case "button30"
-                        ButtonX30.Text = mig(0)
+                        ButtonX30.Text = teile(0)
                         ButtonIndex = 30
                     Case "button31"
-                        ButtonX31.Text = mig(0)
+                        ButtonX31.Text = teile(0)
                         ButtonIndex = 31
                     Case "button32"
-                        ButtonX32.Text = mig(0)
+                        ButtonX32.Text = teile(0)
                         ButtonIndex = 32
                     Case "button33"
-                        ButtonX33.Text = mig(0)
+                        ButtonX33.Text = teile(0)
                         ButtonIndex = 33
                     Case "button34"
-                        ButtonX34.Text = mig(0)
+                        ButtonX34.Text = teile(0)
                         ButtonIndex = 34
                     Case "button35"
-                        ButtonX35.Text = mig(0)
+                        ButtonX35.Text = teile(0)
                         ButtonIndex = 35
                     Case "button36"
-                        ButtonX36.Text = mig(0)
+                        ButtonX36.Text = teile(0)
                         ButtonIndex = 36
                     Case "button37"
-                        ButtonX37.Text = mig(0)
+                        ButtonX37.Text = teile(0)
                         ButtonIndex = 37
                     Case "button38"
-                        ButtonX38.Text = mig(0)
+                        ButtonX38.Text = teile(0)
                         ButtonIndex = 38
                     Case "button39"
-                        ButtonX39.Text = mig(0)
+                        ButtonX39.Text = teile(0)
                         ButtonIndex = 39
                     Case "button40"
-                        ButtonX40.Text = mig(0)
+                        ButtonX40.Text = teile(0)
                         ButtonIndex = 40
                     Case "button41"
-                        ButtonX41.Text = mig(0)
+                        ButtonX41.Text = teile(0)
                         ButtonIndex = 41
                     Case "button42"
-                        ButtonX42.Text = mig(0)
+                        ButtonX42.Text = teile(0)
                         ButtonIndex = 42
                     Case "button43"
-                        ButtonX43.Text = mig(0)
+                        ButtonX43.Text = teile(0)
                         ButtonIndex = 43
                     Case "button44"
-                        ButtonX44.Text = mig(0)
+                        ButtonX44.Text = teile(0)
                         ButtonIndex = 44
                     Case "button45"
-                        ButtonX45.Text = mig(0)
+                        ButtonX45.Text = teile(0)
                         ButtonIndex = 45
                     Case "button46"
-                        ButtonX46.Text = mig(0)
+                        ButtonX46.Text = teile(0)
                         ButtonIndex = 46
                     Case "button47"
-                        ButtonX47.Text = mig(0)
+                        ButtonX47.Text = teile(0)
                         ButtonIndex = 47
                     Case "button48"
-                        ButtonX48.Text = mig(0)
+                        ButtonX48.Text = teile(0)
                         ButtonIndex = 48
                     Case "button49"
-                        ButtonX49.Text = mig(0)
+                        ButtonX49.Text = teile(0)
                         ButtonIndex = 49
                     Case "button50"
-                        ButtonX50.Text = mig(0)
+                        ButtonX50.Text = teile(0)
                         ButtonIndex = 50
                     Case "button51"
-                        ButtonX51.Text = mig(0)
+                        ButtonX51.Text = teile(0)
                         ButtonIndex = 51
                     Case "button52"
-                        ButtonX52.Text = mig(0)
+                        ButtonX52.Text = teile(0)
                         ButtonIndex = 52
                     Case "button53"
-                        ButtonX53.Text = mig(0)
+                        ButtonX53.Text = teile(0)
                         ButtonIndex = 53
                     Case "button54"
-                        ButtonX54.Text = mig(0)
+                        ButtonX54.Text = teile(0)
                         ButtonIndex = 54
                     Case "button55"
-                        ButtonX55.Text = mig(0)
+                        ButtonX55.Text = teile(0)
                         ButtonIndex = 55
                     Case "button56"
-                        ButtonX56.Text = mig(0)
+                        ButtonX56.Text = teile(0)
                         ButtonIndex = 56
                     Case "button57"
-                        ButtonX57.Text = mig(0)
+                        ButtonX57.Text = teile(0)
                         ButtonIndex = 57
                     Case "button58"
-                        ButtonX58.Text = mig(0)
+                        ButtonX58.Text = teile(0)
                         ButtonIndex = 58
                     Case "button59"
-                        ButtonX59.Text = mig(0)
+                        ButtonX59.Text = teile(0)
                         ButtonIndex = 59
                     Case "button60"
-                        ButtonX60.Text = mig(0)
+                        ButtonX60.Text = teile(0)
                         ButtonIndex = 60
                 End Select
 
                 ' ButtonIndex starts each line at 0. A line with an unknown key puts its filter
                 ' into index 0, which no button reads.
-                ButtonContent(ButtonIndex) = mig(1)
+                ButtonContent(ButtonIndex) = teile(1)
             Catch ex As Exception
                 ' A bad line is reported only in debug mode. Parsing always continues with the
                 ' next line.
