@@ -331,7 +331,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
-        Save2XLSFile(Me.DataGridViewX1, ";"c)
+        Save2XLSFile(Me.DataGridViewX1, XlsDelimiter)
     End Sub
 
     Private Sub BT_EditText_Click(sender As System.Object, e As System.EventArgs) Handles BT_EditText.Click

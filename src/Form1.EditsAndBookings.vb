@@ -19,7 +19,7 @@ Partial Public Class Form1
             DataGridViewX1.CurrentRow.Selected = True
         End If
         Dim FIB As New Form_Input_Box
-        Dim tmp As String = FIB.start(myText, "")
+        FIB.start(myText, "")
         FIB.Text = "Neue Warengruppe auswählen:"
         ' Any result other than OK leaves the rows untouched.
         If FIB.DialogResult <> Windows.Forms.DialogResult.OK Then

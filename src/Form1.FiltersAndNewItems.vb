@@ -12,7 +12,7 @@ Partial Public Class Form1
     'backup Zugang Daten
 
     Private Sub BTx1_DispatchDT_Click(ByVal sender As System.Object, ByVal e As EventArgs) Handles BTx1_DispatchDT.Click
-        Dim sFilter As New String("")
+        Dim sFilter As String = ""
 
         Dim _Form As New From_Datum
         _Form.Text = "FILTER " & Me.BTx1_DispatchDT.Text
@@ -239,7 +239,6 @@ Partial Public Class Form1
         If OpenMode = OpenSql Then
             Dim conn As New SqlConnection(SQLConnectionstringNeu)
             conn.Open()
-            Dim da As New SqlDataAdapter
             Dim cmd1 As New SqlCommand("INSERT INTO " & Me.Label_SQLTabelle.Text & " (Idx, ArtNr, Value, ApproachDT, ApproachUser, ApproachF1, ApproachF2, ApproachF3) VALUES (@Idx, @ArtNr, @Value, @ApproachDT, @ApproachUser, @ApproachF1, @ApproachF2, @ApproachF3)", conn)
             cmd1.Parameters.AddWithValue("@Idx", drv.Item("Idx"))
             cmd1.Parameters.AddWithValue("@ArtNr", drv.Item("ArtNr"))
@@ -327,7 +326,6 @@ Partial Public Class Form1
         If OpenMode = OpenSql Then
             Dim conn As New SqlConnection(SQLConnectionstringNeu)
             conn.Open()
-            Dim da As New SqlDataAdapter
             Dim cmd1 As New SqlCommand("INSERT INTO " & Me.Label_SQLTabelle.Text & " (Idx, ArtNr, Value, ApproachDT, ApproachUser, ApproachF1, ApproachF2, ApproachF3) VALUES (@Idx, @ArtNr, @Value, @ApproachDT, @ApproachUser, @ApproachF1, @ApproachF2, @ApproachF3)", conn)
             cmd1.Parameters.AddWithValue("@Idx", drv.Item("Idx"))
             cmd1.Parameters.AddWithValue("@ArtNr", drv.Item("ArtNr"))
@@ -398,9 +396,7 @@ Partial Public Class Form1
 
         Dim _Idx1 As String = Me.Label_User.Text.Substring(0, iChar)
         Dim _Idx2 As String = Date.Now.ToString("yyyyMMddHHmmssF")
-        Dim sNewPrimaryKey As String = _Idx2 & "." & _Idx1
-
-        Return sNewPrimaryKey
+        Return _Idx2 & "." & _Idx1
     End Function
 
     Private Sub ListBoxWarengruppen_Click(ByVal sender As System.Object, ByVal e As EventArgs) Handles ListBoxWarengruppen.Click

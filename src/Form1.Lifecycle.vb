@@ -358,7 +358,6 @@ Partial Public Class Form1
                 sqlConnection1.Open()
 
                 '............WRITE MODE
-                Dim adapter As New SqlDataAdapter()
                 Dim cmd As New SqlCommand("INSERT INTO " & UsrTable & " (SessionID) VALUES (@SessionID)", sqlConnection1)
                 cmd.Parameters.AddWithValue("@SessionID", _SessionID)
                 cmd.ExecuteNonQuery()
@@ -436,7 +435,6 @@ Partial Public Class Form1
                 sqlConnection1.Open()
 
                 '............WRITE MODE
-                Dim adapter As New SqlDataAdapter()
                 'Delete all records with actual SessionID
                 Dim cmd As New SqlCommand("DELETE FROM " & Label_SQLTabelle.Text & "USR WHERE (SessionID = @SessionID)", sqlConnection1)
                 cmd.Parameters.AddWithValue("@SessionID", _SessionID)

@@ -244,7 +244,6 @@ Partial Public Class Form1
                     Using SQLcn As New SqlClient.SqlConnection(SQLConnectionstringNeu)
                         SQLcn.Open()
                         'query SQL
-                        Dim RecordAdapter = New SqlClient.SqlDataAdapter()
                         Dim sqlC As New SqlCommand("DELETE FROM " + Label_SQLTabelle.Text + " WHERE (Idx = @Idx)", SQLcn)
                         ' A missing Idx is sent as an empty string.
                         sqlC.Parameters.AddWithValue("@Idx", If(item_IDX, String.Empty))

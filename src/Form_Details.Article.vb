@@ -249,8 +249,6 @@ Partial Public Class Form_Details
  
     ''''die ist für live update des textbox
     Private Sub LB_picture_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LB_picture.TextChanged
-        Dim myEx As Exception
-
         Try
             ' An empty path keeps whatever image is shown. Load errors from a missing or invalid
             ' file are swallowed, so a bad stored path does not interrupt binding.
@@ -262,30 +260,26 @@ Partial Public Class Form_Details
                 PictureBox1.Enabled = True
             End If
         Catch ex As Exception
-            myEx = ex
         End Try
     End Sub
 
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
-        Dim myEx As Exception
         Try
             Process.Start(LB_picture.Text)
         Catch ex As Exception
-            myEx = ex
             ' The message includes the path, so the user can see which file failed to open.
-            MessageBox.Show(myEx.Message & vbCrLf & LB_picture.Text, "Picture Box", MessageBoxButtons.OK, MessageBoxIcon.Hand)
+            MessageBox.Show(ex.Message & vbCrLf & LB_picture.Text, "Picture Box", MessageBoxButtons.OK, MessageBoxIcon.Hand)
         End Try
     End Sub
 
     Private Sub BT_EditArtNr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_EditArtNr.Click
-        Dim state As Boolean = True
         ' A checked button makes the article number editable, and unchecking makes it read-only
         ' again.
         Select Case BT_EditArtNr.Checked
             Case Is = False
                 TB_artnr.ReadOnly = True
 
-            Case Is = state
+            Case Is = True
                 TB_artnr.ReadOnly = False
 
         End Select
@@ -346,10 +340,8 @@ Partial Public Class Form_Details
         Try
             Process.Start(Label_Web.Text)
         Catch ex As Exception
-            Dim myEx As Exception
-            myEx = ex
             ' The caption comes from the clicked control's text, read late-bound.
-            MessageBox.Show(myEx.Message, sender.text, MessageBoxButtons.OK, MessageBoxIcon.Hand)
+            MessageBox.Show(ex.Message, sender.text, MessageBoxButtons.OK, MessageBoxIcon.Hand)
         End Try
     End Sub
 
@@ -397,11 +389,9 @@ Partial Public Class Form_Details
         Try
             Process.Start(Label_Web.Text)
         Catch ex As Exception
-            Dim myEx As Exception
-            myEx = ex
 
             ' The caption comes from the clicked button's text, read late-bound.
-            MessageBox.Show(myEx.Message, sender.text, MessageBoxButtons.OK, MessageBoxIcon.Hand)
+            MessageBox.Show(ex.Message, sender.text, MessageBoxButtons.OK, MessageBoxIcon.Hand)
         End Try
     End Sub
 
@@ -427,10 +417,8 @@ Partial Public Class Form_Details
         Try
             Process.Start(LB_picture.Text)
         Catch ex As Exception
-            Dim myEx As Exception
-            myEx = ex
             ' The message includes the path, so the user can see which file failed to open.
-            MessageBox.Show(myEx.Message & vbCrLf & LB_picture.Text, "Picture Box", MessageBoxButtons.OK, MessageBoxIcon.Hand)
+            MessageBox.Show(ex.Message & vbCrLf & LB_picture.Text, "Picture Box", MessageBoxButtons.OK, MessageBoxIcon.Hand)
         End Try
   
     End Sub

@@ -44,7 +44,6 @@ Public Class Form_UserAdministration
             Using conn As New SqlConnection(Form1.SQLConnectionstringNeu) ' Microsoft SQL Server Verbindung aufbauen
                 conn.Open()
                 Dim cmd As SqlCommand
-                Dim adp As New SqlDataAdapter
                 ' DELETE without WHERE removes every session row, this instance's own entry
                 ' included, so a restart is asked for.
                 cmd = New SqlCommand("DELETE FROM " & DB_Tabelle, conn)

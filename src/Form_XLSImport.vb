@@ -104,16 +104,16 @@ Public Class Form_XLSImport
         adr_Y = CType(Me.BindingSourceImport.Current, DataRowView)
         ColumnName = ""
         SrcCol1 = 0
-        SrcCol2 = CType(adr_Y.Row.ItemArray.Length - 1, Integer)
+        SrcCol2 = adr_Y.Row.ItemArray.Length - 1
         For y1 = SrcCol1 To SrcCol2
             Try
                 ColumnName = CStr(adr_Y.Item(y1))
                 ColumnName = ColumnName.ToLower
                 ' Names match case-insensitively after Form1.vbANF is trimmed from both ends. If
                 ' two columns have the same name, the later one wins.
-                ColumnName = ColumnName.Trim(CChar(Form1.vbANF))
+                ColumnName = ColumnName.Trim(Form1.vbANF)
             Catch Ex As Exception
-                MessageBox.Show("ERROR in Header Line (Row 1)" & Chr(13) & Chr(10) & Chr(13) & Chr(10) & Ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                MessageBox.Show("ERROR in Header Line (Row 1)" & vbCrLf & vbCrLf & Ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             End Try
             Select Case ColumnName
@@ -182,7 +182,6 @@ Public Class Form_XLSImport
         ' the loop below.
         ProgressBarItem1.Maximum = BindingSourceImport.Count - 1
         Cn1 = New SqlClient.SqlConnection(Form1.SQLConnectionstringNeu)
-        Dim dataAdapter1 As New SqlDataAdapter()
         For x1 As Integer = 1 To BindingSourceImport.Count - 1
             ProgressBarItem1.Increment(1)
             ' Repaints the form so the progress bar moves during this synchronous loop.
@@ -202,7 +201,7 @@ Public Class Form_XLSImport
             '-------- ArtNr -----------------
             Try
                 ArtikelNummer = CStr(adr_Y.Item(idx_ArtNr))
-                ArtikelNummer = ArtikelNummer.Trim(CChar(Form1.vbANF))
+                ArtikelNummer = ArtikelNummer.Trim(Form1.vbANF)
             Catch Ex As Exception
                 ' This message appears once for each bad row, not once per import.
                 MessageBox.Show("Achtung Datenfehler: min. eine Artikel Nr nicht korrekt angegeben! Artikel wurde mit ArtNr XXXXXX importiert.", "ERROR Import XLS / CSV Artikeldaten", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -323,7 +322,7 @@ Public Class Form_XLSImport
             If String.IsNullOrEmpty(adv_Art) = True Then
                 adv_Ziel.Item(adv_Name) = DBNull.Value
             Else
-                adv_Ziel.Item(adv_Name) = adv_Art.Trim(CChar(Form1.vbANF))
+                adv_Ziel.Item(adv_Name) = adv_Art.Trim(Form1.vbANF)
             End If
 
         Catch Ex As Exception

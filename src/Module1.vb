@@ -213,7 +213,7 @@ Module Module1
             Dim csarray As Specialized.StringCollection = My.Settings.GridSetting1
             Dim myarray() As String
             For i As Integer = 0 To csarray.Count - 1
-                myarray = csarray(i).Split(CType(",", Char))
+                myarray = csarray(i).Split(","c)
                 myDGV.Columns(myarray(1)).DisplayIndex = myarray(0)
                 myDGV.Columns(myarray(1)).Width = myarray(2)
             Next
@@ -236,7 +236,6 @@ Module Module1
 
         Using SQLcon2 As New System.Data.SqlClient.SqlConnection(Form1.SQLConnectionstringNeu)
             SQLcon2.Open()
-            Dim SQlAdapter2 As New System.Data.SqlClient.SqlDataAdapter()
             Dim SQlCommand2 As System.Data.SqlClient.SqlCommand = New System.Data.SqlClient.SqlCommand( _
             "UPDATE " & Form1.Label_SQLTabelle.Text & _
             " SET ArtNr = @ArtNr, ArtText = @ArtText, Charge = @Charge, Value = @Value, Unit = @Unit, " & _
@@ -350,7 +349,6 @@ Module Module1
     Public Sub Save2XLSFile(ByVal myDGV As System.Windows.Forms.DataGridView, ByVal xTrennzeichen As Char)
 
         Dim myFilename As String
-        Dim myTrenner As Char = xTrennzeichen
         If Form1.BindingSource1.Count <= 0 Then Exit Sub 'nix drin 
 
         Dim SaveFileDialog1 As New Windows.Forms.SaveFileDialog
@@ -372,9 +370,9 @@ Module Module1
         sw = New System.IO.StreamWriter(myFilename, False, System.Text.Encoding.GetEncoding(1252))
         For Each myRow In myDGV.Rows
             For Each mycell In myRow.Cells
-                If mycell.Visible Then cFile += Convert.ToString(mycell.Value) & myTrenner
+                If mycell.Visible Then cFile += Convert.ToString(mycell.Value) & xTrennzeichen
             Next
-            If cFile.EndsWith(myTrenner) Then cFile = cFile.Remove(cFile.Length - 1) 'letzten Strichpunkt löschen
+            If cFile.EndsWith(xTrennzeichen) Then cFile = cFile.Remove(cFile.Length - 1) 'letzten Strichpunkt löschen
             sw.WriteLine(cFile)
             cFile = ""
         Next
