@@ -1,4 +1,4 @@
-''' <summary>Jobs 7, 17 to 19: cell edit with the admin's read-only toggle, setup, admin menu, about box.</summary>
+''' <summary>Cell edit with the admin's read-only toggle, setup, admin menu, about box.</summary>
 <Collection("program")>
 Public Class AdminTests
     Private ReadOnly P As RunningProgram

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Job 2: an existing or a recent XML file, chosen in the data source dialog that Form1_Shown
+''' An existing or a recent XML file, chosen in the data source dialog that Form1_Shown
 ''' shows at start. The program ends with each, so each runs in a process of its own.
 ''' </summary>
 Public Class DataSourceTests

@@ -1,4 +1,4 @@
-''' <summary>Job 8: the details of an article.</summary>
+''' <summary>The details of an article.</summary>
 <Collection("program")>
 Public Class DetailsTests
     Private ReadOnly P As RunningProgram

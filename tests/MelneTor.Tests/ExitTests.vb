@@ -1,5 +1,5 @@
 ''' <summary>
-''' Job 4: the grid's files at start and what is kept at exit. Runs in a process of its own
+''' The grid's files at start and what is kept at exit. Runs in a process of its own
 ''' (trait run=exit), since the program ends here.
 ''' </summary>
 <Trait("run", "exit")>

@@ -1,4 +1,4 @@
-''' <summary>Job 12: the filters of the main window.</summary>
+''' <summary>The filters of the main window.</summary>
 <Collection("program")>
 Public Class FilterTests
     Private ReadOnly P As RunningProgram

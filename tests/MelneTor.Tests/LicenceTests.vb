@@ -1,4 +1,4 @@
-''' <summary>The licence serial check behind job 1: bad serials are refused, so demo mode stays.</summary>
+''' <summary>The licence serial check at start: bad serials are refused, so demo mode stays.</summary>
 Public Class LicenceTests
 
     <Theory>

@@ -1,4 +1,4 @@
-''' <summary>Jobs 13 to 15: lists, export and import.</summary>
+''' <summary>Lists, export and import.</summary>
 <Collection("program")>
 Public Class ListAndFileTests
     Private ReadOnly P As RunningProgram

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' One run of the program for the whole test collection: the program keeps its table in Shared
-''' fields, so like a user's session it is started once. Start-up is job 1: a user name (an empty
+''' fields, so like a user's session it is started once. Start-up asks for a user name (an empty
 ''' one warns first) and a new XML file.
 ''' </summary>
 Public Class RunningProgram

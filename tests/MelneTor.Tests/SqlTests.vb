@@ -1,4 +1,4 @@
-''' <summary>Issue 3: the jobs in SQL mode against the SQL Server stand-in.</summary>
+''' <summary>The program in SQL mode against the SQL Server stand-in.</summary>
 <Collection("sql"), Trait("run", "sql")>
 Public Class SqlTests
     Private ReadOnly P As SqlProgram

@@ -1,6 +1,6 @@
-''' <summary>Jobs on the article grid: new article, arrival, cell edit, book out, bulk changes, delete.</summary>
+''' <summary>The article grid: new article, arrival, cell edit, book out, bulk changes, delete.</summary>
 <Collection("program")>
-Public Class GridJobTests
+Public Class GridTests
     Private ReadOnly P As RunningProgram
 
     Public Sub New(p As RunningProgram)
