@@ -38,7 +38,7 @@ Public Class Form_Filter_Bestand
 
 
         Me.FilterModeString = sFilter
-        Me.FilterModeString = Me.FilterModeString.Replace(Convert.ToChar(","), Convert.ToChar("."))
+        Me.FilterModeString = Me.FilterModeString.Replace(","c, "."c)
 
 
         Me.DialogResult = System.Windows.Forms.DialogResult.OK

@@ -36,8 +36,8 @@ Public Class Form_User
 
     Private Sub CheckBoxPassword_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxPassword.CheckedChanged
         If Me.CheckBoxPassword.Checked = True Then
-            ' ChrW(0) turns masking off.
-            Me.TextBoxX_Password.PasswordChar = ChrW(0)
+            ' The null character turns masking off.
+            Me.TextBoxX_Password.PasswordChar = ControlChars.NullChar
         Else
             Me.TextBoxX_Password.PasswordChar = "*"c
         End If

@@ -424,7 +424,7 @@ Public Class Form_XLSImport
             ' Only the last checked box counts. If none is checked the delimiter stays Chr(0), so
             ' each line stays one field.
             If CheckBoxX_TrennSemi.Checked Then DelimiterChar = ";"c
-            If CheckBoxX_TrennTab.Checked Then DelimiterChar = Chr(9)
+            If CheckBoxX_TrennTab.Checked Then DelimiterChar = ControlChars.Tab
             If CheckBoxX_TrennKomma.Checked Then DelimiterChar = ","c
 
             ' The return value is ignored. On failure the grid is bound to whatever DT1 already

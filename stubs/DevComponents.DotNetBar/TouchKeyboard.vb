@@ -29,11 +29,11 @@ Namespace DevComponents.DotNetBar.Keyboard
                 .Text = "Keyboard", .FormBorderStyle = FormBorderStyle.FixedToolWindow,
                 .ShowInTaskbar = False, .StartPosition = FormStartPosition.Manual,
                 .ClientSize = New Size(12 * 30 + 4, 4 * 30 + 4)}
-            Dim rows As String() = {"1234567890,.", "QWERTZUIOPÜ-", "ASDFGHJKLÖÄ ", "YXCVBNM" & ChrW(8) & ChrW(13)}
+            Dim rows As String() = {"1234567890,.", "QWERTZUIOPÜ-", "ASDFGHJKLÖÄ ", "YXCVBNM" & ControlChars.Back & ControlChars.Cr}
             For r As Integer = 0 To rows.Length - 1
                 For c As Integer = 0 To rows(r).Length - 1
                     Dim key As Char = rows(r)(c)
-                    Dim caption As String = If(key = ChrW(8), "←", If(key = ChrW(13), "↵", If(key = " "c, "␣", key.ToString())))
+                    Dim caption As String = If(key = ControlChars.Back, "←", If(key = ControlChars.Cr, "↵", If(key = " "c, "␣", key.ToString())))
                     Dim b As New Button With {.Text = caption, .Size = New Size(30, 30), .Location = New Point(2 + c * 30, 2 + r * 30), .TabStop = False}
                     AddHandler b.Click, Sub(s, e) TypeKey(key)
                     window.Controls.Add(b)
@@ -52,13 +52,13 @@ Namespace DevComponents.DotNetBar.Keyboard
             Dim box As TextBoxBase = TryCast(focused, TextBoxBase)
             If box Is Nothing Then Return
             Select Case key
-                Case ChrW(8)
+                Case ControlChars.Back
                     If box.SelectionLength = 0 AndAlso box.SelectionStart > 0 Then
                         box.SelectionStart -= 1
                         box.SelectionLength = 1
                     End If
                     box.SelectedText = ""
-                Case ChrW(13)
+                Case ControlChars.Cr
                     form.SelectNextControl(box, True, True, True, True)
                 Case Else
                     box.SelectedText = key.ToString()
