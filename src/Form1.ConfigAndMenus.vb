@@ -266,8 +266,9 @@ Partial Public Class Form1
             .WindowState = FormWindowState.Maximized
             .ShowDialog()
         End With
-        ' Mono's preview leaves its own controller on the document; without a printing one a
-        ' second preview stays empty and Print() draws into the old preview.
+        ' Mono's preview and print dialog leave their own controller on the document, so both put a
+        ' printing one back: without it the next preview stays empty (after printing it prints) and
+        ' Print() draws into the old preview.
         PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController()
     End Sub
 
@@ -300,6 +301,7 @@ Partial Public Class Form1
             Catch Ex As Exception
                 MessageBox.Show(Ex.Message)
             End Try
+            PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController()
         End If
     End Sub
 

@@ -135,19 +135,21 @@ Public Class PrintAndViewTests
     End Sub
 
     <Fact>
-    Public Sub PrintPreview_ShowsTheTablePagesWithColumnTitlesEachTime_ThenPrintReachesThePrinter()
+    Public Sub PrintPreview_ShowsTheTablePagesWithColumnTitlesEachTime_PrintReachesThePrinter_AndAPreviewAfterItStillShowsItsPage()
         Seed(P, "A1|Eins|5", "A2|Zwei|3")
-        Dim page As Bitmap = Nothing
-        For Each time As Integer In {1, 2}
-            ProgramDriver.ClickItem(P.Main, "BT_PagePreview")
-            Dim preview As PrintPreviewDialog = DirectCast(ProgramDriver.WaitForm(Function(f) TypeOf f Is PrintPreviewDialog), PrintPreviewDialog)
-            ' The preview control renders the document's pages when it first paints.
-            Dim pageInfos As Reflection.FieldInfo = GetType(PrintPreviewControl).GetField("page_infos", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-            ProgramDriver.WaitUntil(Function() If(DirectCast(pageInfos.GetValue(preview.PrintPreviewControl), Array)?.Length, 0) >= 1)
-            page = ProgramDriver.OnUi(Function() New Bitmap(DirectCast(pageInfos.GetValue(preview.PrintPreviewControl), Drawing.Printing.PreviewPageInfo())(0).Image))
-            ProgramDriver.Later(Sub() preview.Close())
-            ProgramDriver.WaitGone(preview)
-        Next
+        Dim preview As Func(Of Bitmap) = Function()
+                                             ProgramDriver.ClickItem(P.Main, "BT_PagePreview")
+                                             Dim dialog As PrintPreviewDialog = DirectCast(ProgramDriver.WaitForm(Function(f) TypeOf f Is PrintPreviewDialog), PrintPreviewDialog)
+                                             ' The preview control renders the document's pages when it first paints.
+                                             Dim pageInfos As Reflection.FieldInfo = GetType(PrintPreviewControl).GetField("page_infos", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                             ProgramDriver.WaitUntil(Function() If(DirectCast(pageInfos.GetValue(dialog.PrintPreviewControl), Array)?.Length, 0) >= 1)
+                                             Dim shown As Bitmap = ProgramDriver.OnUi(Function() New Bitmap(DirectCast(pageInfos.GetValue(dialog.PrintPreviewControl), Drawing.Printing.PreviewPageInfo())(0).Image))
+                                             ProgramDriver.Later(Sub() dialog.Close())
+                                             ProgramDriver.WaitGone(dialog)
+                                             Return shown
+                                         End Function
+        preview()
+        Dim page As Bitmap = preview()
         ' The column headers are a light grey band; their titles are dark marks in it, beside the
         ' column borders that cross the whole band.
         Dim bits As Imaging.BitmapData = page.LockBits(New Rectangle(Point.Empty, page.Size), Imaging.ImageLockMode.ReadOnly, Imaging.PixelFormat.Format32bppArgb)
@@ -160,7 +162,7 @@ Public Class PrintAndViewTests
         Assert.NotEmpty(band)
         Assert.Contains(Enumerable.Range(0, w), Function(x) band.Any(Function(y) dark(x, y)) AndAlso Not band.All(Function(y) dark(x, y)))
 
-        ' Daten -> Tabelle Drucken, through the print dialog, sends a job to the printer queue.
+        ' Daten -> Tabelle Drucken, through the print dialog's OK button, sends a job to the printer queue.
         Dim jobs As Func(Of Integer) = Function()
                                            Using lpstat As Process = Process.Start(New ProcessStartInfo("lpstat", "-W all -o") With {.UseShellExecute = False, .RedirectStandardOutput = True})
                                                Return lpstat.StandardOutput.ReadToEnd().Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Length
@@ -168,11 +170,15 @@ Public Class PrintAndViewTests
                                        End Function
         Dim before As Integer = jobs()
         ProgramDriver.ClickItem(P.Main, "BT_TablePrint")
-        Dim dialog As Form = ProgramDriver.WaitForm(Function(f) f.Text = "Print")
-        ProgramDriver.Later(Sub() dialog.DialogResult = DialogResult.OK)
-        ProgramDriver.WaitGone(dialog)
+        Dim print As Form = ProgramDriver.WaitForm(Function(f) f.Text = "Print")
+        ProgramDriver.Later(Sub() DirectCast(print.AcceptButton, Button).PerformClick())
+        ProgramDriver.WaitGone(print)
         ProgramDriver.Settle()
         Assert.Empty(ProgramDriver.OpenForms().Where(Function(f) ProgramDriver.IsMessageBox(f)))
+        Assert.Equal(before + 1, jobs())
+
+        ' The preview after printing shows its page and sends nothing to the printer.
+        Assert.Equal(page.Size, preview().Size)
         Assert.Equal(before + 1, jobs())
     End Sub
 
